@@ -1,0 +1,50 @@
+Partial Class Quote_Inputs_Universal
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents PartnershipGridButton As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents sPartnership As MyCheckDevEdit
+    Friend WithEvents cPartnership As MyCheckDevEdit
+    Friend WithEvents PartnershipLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tPolicyMaxLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tPolicyMaxImage As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PolicyMaxDivider As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PartnersGroupPanel As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cPartnersNone As MyCheckDevEdit
+    Friend WithEvents PartnersNoneLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cPartnersOneInsured As MyCheckDevEdit
+    Friend WithEvents PartnersOneInsuredLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cPartnersBothInsured As MyCheckDevEdit
+    Friend WithEvents PartnersBothInsuredLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PartnersGridButton As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents BirthdateLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sBirthdayLast30Days As MyCheckDevEdit
+    Friend WithEvents cBirthdayLast30Days As MyCheckDevEdit
+    Friend WithEvents SpouseWaiverGridButton As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents sSpouseWaiver As MyCheckDevEdit
+    Friend WithEvents cSpouseWaiver As MyCheckDevEdit
+    Friend WithEvents SpouseWaiverLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SpouseSurvivorshipLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sCash As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cCash As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents sInflation As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cInflation As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents sSpouseSurvivorship As MyCheckDevEdit
+    Friend WithEvents cSpouseSurvivorship As MyCheckDevEdit
+    Friend WithEvents MaximumBenefitsMlbLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MaximumBenefitsMmbLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents MlbGridButton As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents BenefitUseMLBLabel As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sBenefitPeriodUseMLB As MyCheckDevEdit
+    Friend WithEvents cBenefitPeriodUseMLB As MyCheckDevEdit
+    Friend WithEvents sBirthdate As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents cBirthdate As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents AgeGridButton As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents sMlbImage As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents cMlbImage As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents cAlfImage As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents sAlfImage As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents cHhcElimWaiver As MyCheckDevEdit
+    Friend WithEvents PivotGridControl1 As DevExpress.XtraPivotGrid.PivotGridControl
+    Friend WithEvents PivotGridField5 As DevExpress.XtraPivotGrid.PivotGridField
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+End Class

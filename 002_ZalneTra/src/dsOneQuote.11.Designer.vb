@@ -1,0 +1,606 @@
+Partial Public Class dsOneQuote
+    Inherits Global.System.Data.DataSet
+    
+    <Global.System.Serializable(), _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")> _
+    Partial Public Class alternateAlfCFDataTable
+        Inherits Global.System.Data.TypedTableBase(Of alternateAlfCFRow)
+        
+        Private columnheader_designed_for As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_benefit As Global.System.Data.DataColumn
+        
+        Private columnheader_mmb As Global.System.Data.DataColumn
+        
+        Private columnheader_benefit_duration As Global.System.Data.DataColumn
+        
+        Private columnheader_max_lifetime As Global.System.Data.DataColumn
+        
+        Private columnheader_rate_class As Global.System.Data.DataColumn
+        
+        Private columnheader_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_inflation_protection As Global.System.Data.DataColumn
+        
+        Private columnheader_mode As Global.System.Data.DataColumn
+        
+        Private columnreport_title As Global.System.Data.DataColumn
+        
+        Private columndisclaimer As Global.System.Data.DataColumn
+        
+        Private columnalf_theader As Global.System.Data.DataColumn
+        
+        Private columncf_mmb_theader As Global.System.Data.DataColumn
+        
+        Private columncf_mmb_theader_1 As Global.System.Data.DataColumn
+        
+        Private columncf_mmb_theader_2 As Global.System.Data.DataColumn
+        
+        Private columncf_mmb_theader_3 As Global.System.Data.DataColumn
+        
+        Private columncf_mmb_theader_4 As Global.System.Data.DataColumn
+        
+        Private columncf_mmb_theader_5 As Global.System.Data.DataColumn
+        
+        Private columncf_mmb_theader_6 As Global.System.Data.DataColumn
+        
+        Private columnalf_value As Global.System.Data.DataColumn
+        
+        Private columnpremium_1 As Global.System.Data.DataColumn
+        
+        Private columnpremium_2 As Global.System.Data.DataColumn
+        
+        Private columnpremium_3 As Global.System.Data.DataColumn
+        
+        Private columnpremium_4 As Global.System.Data.DataColumn
+        
+        Private columnpremium_5 As Global.System.Data.DataColumn
+        
+        Private columnpremium_6 As Global.System.Data.DataColumn
+        
+        Private columnsame_as_quote As Global.System.Data.DataColumn
+        
+        Private columnalforder As Global.System.Data.DataColumn
+        
+        Private columnquoteName As Global.System.Data.DataColumn
+        
+        Private columnhhc_theader As Global.System.Data.DataColumn
+        
+        Private columnhhc_value As Global.System.Data.DataColumn
+        
+        Private columnhhcorder As Global.System.Data.DataColumn
+        
+        Private columnhhc_alf_theader As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "alternateAlfCF"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_designed_forColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_designed_for
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_cf_benefitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_benefit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_mmbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mmb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_benefit_durationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_benefit_duration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_max_lifetimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_max_lifetime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_rate_classColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_rate_class
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_cf_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_inflation_protectionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_inflation_protection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property header_modeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property report_titleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnreport_title
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property disclaimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndisclaimer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property alf_theaderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnalf_theader
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property cf_mmb_theaderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncf_mmb_theader
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property cf_mmb_theader_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncf_mmb_theader_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property cf_mmb_theader_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncf_mmb_theader_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property cf_mmb_theader_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncf_mmb_theader_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property cf_mmb_theader_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncf_mmb_theader_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property cf_mmb_theader_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncf_mmb_theader_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property cf_mmb_theader_6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncf_mmb_theader_6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property alf_valueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnalf_value
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property premium_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property premium_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property premium_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property premium_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property premium_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property premium_6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property same_as_quoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsame_as_quote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property alforderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnalforder
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property quoteNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnquoteName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property hhc_theaderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnhhc_theader
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property hhc_valueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnhhc_value
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property hhcorderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnhhcorder
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public ReadOnly Property hhc_alf_theaderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnhhc_alf_theader
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
+         Global.System.ComponentModel.Browsable(False)> _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As alternateAlfCFRow
+            Get
+                Return CType(Me.Rows(index),alternateAlfCFRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event alternateAlfCFRowChanging As alternateAlfCFRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event alternateAlfCFRowChanged As alternateAlfCFRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event alternateAlfCFRowDeleting As alternateAlfCFRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Event alternateAlfCFRowDeleted As alternateAlfCFRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overloads Sub AddalternateAlfCFRow(ByVal row As alternateAlfCFRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overloads Function AddalternateAlfCFRow( _
+                    ByVal header_designed_for As String,  _
+                    ByVal header_cf_benefit As String,  _
+                    ByVal header_mmb As String,  _
+                    ByVal header_benefit_duration As String,  _
+                    ByVal header_max_lifetime As String,  _
+                    ByVal header_rate_class As String,  _
+                    ByVal header_elimination_period As String,  _
+                    ByVal header_cf_elimination_period As String,  _
+                    ByVal header_inflation_protection As String,  _
+                    ByVal header_mode As String,  _
+                    ByVal report_title As String,  _
+                    ByVal disclaimer As String,  _
+                    ByVal alf_theader As String,  _
+                    ByVal cf_mmb_theader As String,  _
+                    ByVal cf_mmb_theader_1 As String,  _
+                    ByVal cf_mmb_theader_2 As String,  _
+                    ByVal cf_mmb_theader_3 As String,  _
+                    ByVal cf_mmb_theader_4 As String,  _
+                    ByVal cf_mmb_theader_5 As String,  _
+                    ByVal cf_mmb_theader_6 As String,  _
+                    ByVal alf_value As String,  _
+                    ByVal premium_1 As String,  _
+                    ByVal premium_2 As String,  _
+                    ByVal premium_3 As String,  _
+                    ByVal premium_4 As String,  _
+                    ByVal premium_5 As String,  _
+                    ByVal premium_6 As String,  _
+                    ByVal same_as_quote As Integer,  _
+                    ByVal alforder As String,  _
+                    ByVal quoteName As String,  _
+                    ByVal hhc_theader As String,  _
+                    ByVal hhc_value As String,  _
+                    ByVal hhcorder As Integer,  _
+                    ByVal hhc_alf_theader As String) As alternateAlfCFRow
+            Dim rowalternateAlfCFRow As alternateAlfCFRow = CType(Me.NewRow,alternateAlfCFRow)
+            Dim columnValuesArray() As Object = New Object() {header_designed_for, header_cf_benefit, header_mmb, header_benefit_duration, header_max_lifetime, header_rate_class, header_elimination_period, header_cf_elimination_period, header_inflation_protection, header_mode, report_title, disclaimer, alf_theader, cf_mmb_theader, cf_mmb_theader_1, cf_mmb_theader_2, cf_mmb_theader_3, cf_mmb_theader_4, cf_mmb_theader_5, cf_mmb_theader_6, alf_value, premium_1, premium_2, premium_3, premium_4, premium_5, premium_6, same_as_quote, alforder, quoteName, hhc_theader, hhc_value, hhcorder, hhc_alf_theader}
+            rowalternateAlfCFRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowalternateAlfCFRow)
+            Return rowalternateAlfCFRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As alternateAlfCFDataTable = CType(MyBase.Clone,alternateAlfCFDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New alternateAlfCFDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Friend Sub InitVars()
+            Me.columnheader_designed_for = MyBase.Columns("header_designed_for")
+            Me.columnheader_cf_benefit = MyBase.Columns("header_cf_benefit")
+            Me.columnheader_mmb = MyBase.Columns("header_mmb")
+            Me.columnheader_benefit_duration = MyBase.Columns("header_benefit_duration")
+            Me.columnheader_max_lifetime = MyBase.Columns("header_max_lifetime")
+            Me.columnheader_rate_class = MyBase.Columns("header_rate_class")
+            Me.columnheader_elimination_period = MyBase.Columns("header_elimination_period")
+            Me.columnheader_cf_elimination_period = MyBase.Columns("header_cf_elimination_period")
+            Me.columnheader_inflation_protection = MyBase.Columns("header_inflation_protection")
+            Me.columnheader_mode = MyBase.Columns("header_mode")
+            Me.columnreport_title = MyBase.Columns("report_title")
+            Me.columndisclaimer = MyBase.Columns("disclaimer")
+            Me.columnalf_theader = MyBase.Columns("alf_theader")
+            Me.columncf_mmb_theader = MyBase.Columns("cf_mmb_theader")
+            Me.columncf_mmb_theader_1 = MyBase.Columns("cf_mmb_theader_1")
+            Me.columncf_mmb_theader_2 = MyBase.Columns("cf_mmb_theader_2")
+            Me.columncf_mmb_theader_3 = MyBase.Columns("cf_mmb_theader_3")
+            Me.columncf_mmb_theader_4 = MyBase.Columns("cf_mmb_theader_4")
+            Me.columncf_mmb_theader_5 = MyBase.Columns("cf_mmb_theader_5")
+            Me.columncf_mmb_theader_6 = MyBase.Columns("cf_mmb_theader_6")
+            Me.columnalf_value = MyBase.Columns("alf_value")
+            Me.columnpremium_1 = MyBase.Columns("premium_1")
+            Me.columnpremium_2 = MyBase.Columns("premium_2")
+            Me.columnpremium_3 = MyBase.Columns("premium_3")
+            Me.columnpremium_4 = MyBase.Columns("premium_4")
+            Me.columnpremium_5 = MyBase.Columns("premium_5")
+            Me.columnpremium_6 = MyBase.Columns("premium_6")
+            Me.columnsame_as_quote = MyBase.Columns("same_as_quote")
+            Me.columnalforder = MyBase.Columns("alforder")
+            Me.columnquoteName = MyBase.Columns("quoteName")
+            Me.columnhhc_theader = MyBase.Columns("hhc_theader")
+            Me.columnhhc_value = MyBase.Columns("hhc_value")
+            Me.columnhhcorder = MyBase.Columns("hhcorder")
+            Me.columnhhc_alf_theader = MyBase.Columns("hhc_alf_theader")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
+        Private Sub InitClass()
+            Me.columnheader_designed_for = New Global.System.Data.DataColumn("header_designed_for", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_designed_for)
+            Me.columnheader_cf_benefit = New Global.System.Data.DataColumn("header_cf_benefit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_cf_benefit)
+            Me.columnheader_mmb = New Global.System.Data.DataColumn("header_mmb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_mmb)
+            Me.columnheader_benefit_duration = New Global.System.Data.DataColumn("header_benefit_duration", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_benefit_duration)
+            Me.columnheader_max_lifetime = New Global.System.Data.DataColumn("header_max_lifetime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_max_lifetime)
+            Me.columnheader_rate_class = New Global.System.Data.DataColumn("header_rate_class", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_rate_class)
+            Me.columnheader_elimination_period = New Global.System.Data.DataColumn("header_elimination_period", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_elimination_period)
+            Me.columnheader_cf_elimination_period = New Global.System.Data.DataColumn("header_cf_elimination_period", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_cf_elimination_period)
+            Me.columnheader_inflation_protection = New Global.System.Data.DataColumn("header_inflation_protection", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_inflation_protection)
+            Me.columnheader_mode = New Global.System.Data.DataColumn("header_mode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnheader_mode)
+            Me.columnreport_title = New Global.System.Data.DataColumn("report_title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnreport_title)
+            Me.columndisclaimer = New Global.System.Data.DataColumn("disclaimer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndisclaimer)
+            Me.columnalf_theader = New Global.System.Data.DataColumn("alf_theader", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnalf_theader)
+            Me.columncf_mmb_theader = New Global.System.Data.DataColumn("cf_mmb_theader", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncf_mmb_theader)
+            Me.columncf_mmb_theader_1 = New Global.System.Data.DataColumn("cf_mmb_theader_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncf_mmb_theader_1)
+            Me.columncf_mmb_theader_2 = New Global.System.Data.DataColumn("cf_mmb_theader_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncf_mmb_theader_2)
+            Me.columncf_mmb_theader_3 = New Global.System.Data.DataColumn("cf_mmb_theader_3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncf_mmb_theader_3)
+            Me.columncf_mmb_theader_4 = New Global.System.Data.DataColumn("cf_mmb_theader_4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncf_mmb_theader_4)
+            Me.columncf_mmb_theader_5 = New Global.System.Data.DataColumn("cf_mmb_theader_5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncf_mmb_theader_5)
+            Me.columncf_mmb_theader_6 = New Global.System.Data.DataColumn("cf_mmb_theader_6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncf_mmb_theader_6)
+            Me.columnalf_value = New Global.System.Data.DataColumn("alf_value", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnalf_value)
+            Me.columnpremium_1 = New Global.System.Data.DataColumn("premium_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpremium_1)
+            Me.columnpremium_2 = New Global.System.Data.DataColumn("premium_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpremium_2)
+            Me.columnpremium_3 = New Global.System.Data.DataColumn("premium_3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpremium_3)
+            Me.columnpremium_4 = New Global.System.Data.DataColumn("premium_4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpremium_4)
+            Me.columnpremium_5 = New Global.System.Data.DataColumn("premium_5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpremium_5)
+            Me.columnpremium_6 = New Global.System.Data.DataColumn("premium_6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpremium_6)
+            Me.columnsame_as_quote = New Global.System.Data.DataColumn("same_as_quote", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsame_as_quote)
+            Me.columnalforder = New Global.System.Data.DataColumn("alforder", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnalforder)
+            Me.columnquoteName = New Global.System.Data.DataColumn("quoteName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnquoteName)
+            Me.columnhhc_theader = New Global.System.Data.DataColumn("hhc_theader", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhhc_theader)
+            Me.columnhhc_value = New Global.System.Data.DataColumn("hhc_value", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhhc_value)
+            Me.columnhhcorder = New Global.System.Data.DataColumn("hhcorder", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhhcorder)
+            Me.columnhhc_alf_theader = New Global.System.Data.DataColumn("hhc_alf_theader", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhhc_alf_theader)
+            Me.columnheader_designed_for.DefaultValue = CType("Designed for:",String)
+            Me.columnheader_cf_benefit.DefaultValue = CType("Monthly Cash-First Benefit:",String)
+            Me.columnheader_mmb.DefaultValue = CType("Maximum Monthly Benefit:",String)
+            Me.columnheader_benefit_duration.DefaultValue = CType("Benefit Duration (NH):",String)
+            Me.columnheader_max_lifetime.DefaultValue = CType("Maximum Lifetime Benefit:",String)
+            Me.columnheader_rate_class.DefaultValue = CType("Rate Classification:",String)
+            Me.columnheader_elimination_period.DefaultValue = CType("Elimination Period:",String)
+            Me.columnheader_cf_elimination_period.DefaultValue = CType("Cash-First Benefit Elimination Period:",String)
+            Me.columnheader_inflation_protection.DefaultValue = CType("Inflation Protection:",String)
+            Me.columnheader_mode.DefaultValue = CType("Mode:",String)
+            Me.columnreport_title.DefaultValue = CType("Alternate Assisted Living Options",String)
+            Me.columndisclaimer.DefaultValue = CType("The premiums above are based on the coverage illustrated on the first page of this "& _ 
+                    "quote.",String)
+            Me.columnsame_as_quote.DefaultValue = CType(0,Integer)
+            Me.columnhhcorder.DefaultValue = CType(0,Integer)
+        End Sub
+        
+    End Class
+    
+End Class
