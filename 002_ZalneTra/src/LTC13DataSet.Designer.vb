@@ -1,11 +1,513 @@
 Option Strict Off
 Option Explicit On
 
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
 Partial Public Class LTC13DataSet
     Inherits Global.System.Data.DataSet
     
+    Private tableBase As BaseDataTable
+    
+    Private tableRop As RopDataTable
+    
+    Private tableInflation As InflationDataTable
+    
+    Private tableLpo As LpoDataTable
+    
+    Private tableMisc As MiscDataTable
+    
+    Private tableNfo As NfoDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Base() As BaseDataTable
+        Get
+            Return Me.tableBase
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Rop() As RopDataTable
+        Get
+            Return Me.tableRop
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Inflation() As InflationDataTable
+        Get
+            Return Me.tableInflation
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Lpo() As LpoDataTable
+        Get
+            Return Me.tableLpo
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Misc() As MiscDataTable
+        Get
+            Return Me.tableMisc
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Nfo() As NfoDataTable
+        Get
+            Return Me.tableNfo
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "LTC13DataSet"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/LTC13DataSet.xsd"
+        Me.EnforceConstraints = true
+        Me.tableBase = New BaseDataTable()
+        MyBase.Tables.Add(Me.tableBase)
+        Me.tableRop = New RopDataTable()
+        MyBase.Tables.Add(Me.tableRop)
+        Me.tableInflation = New InflationDataTable()
+        MyBase.Tables.Add(Me.tableInflation)
+        Me.tableLpo = New LpoDataTable()
+        MyBase.Tables.Add(Me.tableLpo)
+        Me.tableMisc = New MiscDataTable()
+        MyBase.Tables.Add(Me.tableMisc)
+        Me.tableNfo = New NfoDataTable()
+        MyBase.Tables.Add(Me.tableNfo)
+    End Sub
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub BaseRowChangeEventHandler(ByVal sender As Object, ByVal e As BaseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub RopRowChangeEventHandler(ByVal sender As Object, ByVal e As RopRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub InflationRowChangeEventHandler(ByVal sender As Object, ByVal e As InflationRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub LpoRowChangeEventHandler(ByVal sender As Object, ByVal e As LpoRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub MiscRowChangeEventHandler(ByVal sender As Object, ByVal e As MiscRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub NfoRowChangeEventHandler(ByVal sender As Object, ByVal e As NfoRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class BaseDataTable
         Inherits Global.System.Data.TypedTableBase(Of BaseRow)
+        
+        Private columnId As Global.System.Data.DataColumn
+        
+        Private columnState As Global.System.Data.DataColumn
+        
+        Private columnPeriod As Global.System.Data.DataColumn
+        
+        Private columnSex As Global.System.Data.DataColumn
+        
+        Private columnAge18 As Global.System.Data.DataColumn
+        
+        Private columnAge36 As Global.System.Data.DataColumn
+        
+        Private columnAge37 As Global.System.Data.DataColumn
+        
+        Private columnAge38 As Global.System.Data.DataColumn
+        
+        Private columnAge39 As Global.System.Data.DataColumn
+        
+        Private columnAge40 As Global.System.Data.DataColumn
+        
+        Private columnAge41 As Global.System.Data.DataColumn
+        
+        Private columnAge42 As Global.System.Data.DataColumn
+        
+        Private columnAge43 As Global.System.Data.DataColumn
+        
+        Private columnAge44 As Global.System.Data.DataColumn
+        
+        Private columnAge45 As Global.System.Data.DataColumn
+        
+        Private columnAge46 As Global.System.Data.DataColumn
+        
+        Private columnAge47 As Global.System.Data.DataColumn
+        
+        Private columnAge48 As Global.System.Data.DataColumn
+        
+        Private columnAge49 As Global.System.Data.DataColumn
+        
+        Private columnAge50 As Global.System.Data.DataColumn
+        
+        Private columnAge51 As Global.System.Data.DataColumn
+        
+        Private columnAge52 As Global.System.Data.DataColumn
+        
+        Private columnAge53 As Global.System.Data.DataColumn
+        
+        Private columnAge54 As Global.System.Data.DataColumn
+        
+        Private columnAge55 As Global.System.Data.DataColumn
+        
+        Private columnAge56 As Global.System.Data.DataColumn
+        
+        Private columnAge57 As Global.System.Data.DataColumn
+        
+        Private columnAge58 As Global.System.Data.DataColumn
+        
+        Private columnAge59 As Global.System.Data.DataColumn
+        
+        Private columnAge60 As Global.System.Data.DataColumn
+        
+        Private columnAge61 As Global.System.Data.DataColumn
+        
+        Private columnAge62 As Global.System.Data.DataColumn
+        
+        Private columnAge63 As Global.System.Data.DataColumn
+        
+        Private columnAge64 As Global.System.Data.DataColumn
+        
+        Private columnAge65 As Global.System.Data.DataColumn
+        
+        Private columnAge66 As Global.System.Data.DataColumn
+        
+        Private columnAge67 As Global.System.Data.DataColumn
+        
+        Private columnAge68 As Global.System.Data.DataColumn
+        
+        Private columnAge69 As Global.System.Data.DataColumn
+        
+        Private columnAge70 As Global.System.Data.DataColumn
+        
+        Private columnAge71 As Global.System.Data.DataColumn
+        
+        Private columnAge72 As Global.System.Data.DataColumn
+        
+        Private columnAge73 As Global.System.Data.DataColumn
+        
+        Private columnAge74 As Global.System.Data.DataColumn
+        
+        Private columnAge75 As Global.System.Data.DataColumn
+        
+        Private columnAge76 As Global.System.Data.DataColumn
+        
+        Private columnAge77 As Global.System.Data.DataColumn
+        
+        Private columnAge78 As Global.System.Data.DataColumn
+        
+        Private columnAge79 As Global.System.Data.DataColumn
+        
+        Private columnAge80 As Global.System.Data.DataColumn
+        
+        Private columnAge81 As Global.System.Data.DataColumn
+        
+        Private columnAge82 As Global.System.Data.DataColumn
+        
+        Private columnAge83 As Global.System.Data.DataColumn
+        
+        Private columnAge84 As Global.System.Data.DataColumn
+        
+        Private columnAge85 As Global.System.Data.DataColumn
+        
+        Private columnAge86 As Global.System.Data.DataColumn
+        
+        Private columnAge87 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Base"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PeriodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPeriod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSex
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age36Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge36
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age37Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge37
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age38Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge38
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age39Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge39
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age40Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge40
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age41Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge41
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age42Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge42
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age43Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge43
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age44Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge44
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age45Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge45
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age46Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge46
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age47Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge47
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age48Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge48
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age49Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge49
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age50Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge50
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age51Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge51
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age52Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge52
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age53Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge53
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age54Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge54
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age55Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge55
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age56Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge56
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Age57Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAge57
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

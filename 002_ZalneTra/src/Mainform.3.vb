@@ -320,8 +320,8 @@ Partial Public Class Mainform
         ' Partnership becomes Yes only when the rate engine lists the state for partnership and
         ' VerifyPartnership for this age and inflation settings returns Err.None. Otherwise it
         ' stays None.
-        If Quote_Inputs_Universal.re.isPartnershipState(intQuote.ClientInputs.State) AndAlso
-          Quote_Inputs_Universal.re.VerifyPartnership(intQuote.ClientInputs.State, intQuote.ClientInputs.Age,
+        If Quote_Inputs_Universal.getRE.isPartnershipState(intQuote.ClientInputs.State) AndAlso
+          Quote_Inputs_Universal.getRE.VerifyPartnership(intQuote.ClientInputs.State, intQuote.ClientInputs.Age,
                         Enums.Partnership.Yes, intQuote.ClientInputs.InflationTerm, intQuote.ClientInputs.InflationOption) = MoORateEngine.Err.None Then
             intQuote.ClientInputs.Partnership = Enums.Partnership.Yes
         End If

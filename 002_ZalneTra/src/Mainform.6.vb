@@ -244,7 +244,7 @@ Partial Public Class Mainform
     ''' </summary>
     Private Sub ParseNames()
         ' we do all 3 names here because they are so similar
-        Dim thisCPN As MoORateEngine.FullNameParser = New FullNameParser
+        Dim thisCPN As FullNameParser = New FullNameParser
         Dim ncfn As String = cd.ClientInfo.FullName
         Dim nsfn As String = cd.SpouseInfo.FullName
         Dim nafn As String = cd.AgentInfo.FullName
@@ -961,12 +961,12 @@ Partial Public Class Mainform
     Private Sub PrintAction(ByVal pm As Quote_Print_Dialog.PrintModeEnum)
 
         ' for certain states, we need the agent's license number for printing
-        If Quote_Inputs_Universal.getQ.Item(0).State = MoORateEngine.Enums.State.Arkansas OrElse _
-            Quote_Inputs_Universal.getQ.Item(0).State = MoORateEngine.Enums.State.California Then
+        If Quote_Inputs_Universal.getQ(0).State = MoORateEngine.Enums.State.Arkansas OrElse _
+            Quote_Inputs_Universal.getQ(0).State = MoORateEngine.Enums.State.California Then
 
             ' The state name is used only to fill in the message text.
             Dim statename As String = ""
-            Select Case Quote_Inputs_Universal.getQ.Item(0).State
+            Select Case Quote_Inputs_Universal.getQ(0).State
                 Case MoORateEngine.Enums.State.Arkansas
                     statename = "Arkansas"
                 Case MoORateEngine.Enums.State.California

@@ -267,7 +267,7 @@ Partial Public Class Mainform
 
             ' The message text is the same in both cases except for the final clause, which
             ' isForGeneric chooses: either "your marketer" or a support mailbox address.
-            If isForGeneric() Then
+            If Quote_Strings.isForGeneric() Then
                 bigerror = bigerror + " your marketer."
             Else
                 bigerror = bigerror + ":  SoftwareDevelopers@support.example"

@@ -1785,6 +1785,13 @@ Partial Public Class MoORateEngine
                 SinglePay
             End Enum
             ''' <summary>
+            ''' A policy limit that is none of the listed amounts; the illustrations compare an Mlb
+            ''' amount with it.
+            ''' </summary>
+            Public Enum Mlb
+                Other
+            End Enum
+            ''' <summary>
             ''' getModalFrequencyFactors maps these to 1, 2, 4 and 12 payments per year.
             ''' </summary>
             Public Enum Mode

@@ -40,6 +40,9 @@ Public Class Quote_Strings
     Friend Shared Function isForDaldarix() As Boolean
         Return (System.Configuration.ConfigurationManager.AppSettings("MarketingOrganization") IsNot Nothing AndAlso System.Configuration.ConfigurationManager.AppSettings("MarketingOrganization") = "daldarix")
     End Function
+    Friend Shared Function isForGcusa() As Boolean
+        Return (System.Configuration.ConfigurationManager.AppSettings("MarketingOrganization") IsNot Nothing AndAlso System.Configuration.ConfigurationManager.AppSettings("MarketingOrganization") = "gcusa")
+    End Function
     Friend Shared Function isForGeneric() As Boolean
         Return (System.Configuration.ConfigurationManager.AppSettings("MarketingOrganization") IsNot Nothing AndAlso System.Configuration.ConfigurationManager.AppSettings("MarketingOrganization") = "generic")
     End Function

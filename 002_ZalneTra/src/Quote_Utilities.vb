@@ -82,7 +82,7 @@ Module Quote_Utilities
         Dim instream As Stream
         Dim ass As Assembly
         Try
-            ass = Assembly.LoadFrom(Application.ExecutablePath)
+            ass = Assembly.GetExecutingAssembly()
             outinfo = New FileStream(filename, FileMode.Create)
             instream = ass.GetManifestResourceStream("ZalneTra." & resourcename)
             iBytesWritten = instream.Read(arrybuff, 0, arrybuff.Length)

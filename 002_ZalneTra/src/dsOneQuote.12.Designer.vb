@@ -4,8 +4,436 @@ Option Explicit On
 Partial Public Class dsOneQuote
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class alternateVermontDataTable
         Inherits Global.System.Data.TypedTableBase(Of alternateVermontRow)
+        
+        Private columnheader_designed_for As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_benefit As Global.System.Data.DataColumn
+        
+        Private columnheader_mmb As Global.System.Data.DataColumn
+        
+        Private columnheader_benefit_duration As Global.System.Data.DataColumn
+        
+        Private columnheader_max_lifetime As Global.System.Data.DataColumn
+        
+        Private columnheader_rate_class As Global.System.Data.DataColumn
+        
+        Private columnheader_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_inflation_protection As Global.System.Data.DataColumn
+        
+        Private columnheader_mode As Global.System.Data.DataColumn
+        
+        Private columnreport_title As Global.System.Data.DataColumn
+        
+        Private columnelimination_header As Global.System.Data.DataColumn
+        
+        Private columnmmb_header As Global.System.Data.DataColumn
+        
+        Private columnduration_header As Global.System.Data.DataColumn
+        
+        Private columninflation_1_header As Global.System.Data.DataColumn
+        
+        Private columninflation_2_header As Global.System.Data.DataColumn
+        
+        Private columninflation_3_header As Global.System.Data.DataColumn
+        
+        Private columnelimination As Global.System.Data.DataColumn
+        
+        Private columnmmb As Global.System.Data.DataColumn
+        
+        Private columnduration As Global.System.Data.DataColumn
+        
+        Private columninflation_1_premium As Global.System.Data.DataColumn
+        
+        Private columninflation_2_premium As Global.System.Data.DataColumn
+        
+        Private columninflation_3_premium As Global.System.Data.DataColumn
+        
+        Private columnreport_description As Global.System.Data.DataColumn
+        
+        Private columnyearsorder As Global.System.Data.DataColumn
+        
+        Private columnquoteName As Global.System.Data.DataColumn
+        
+        Private columndisclaimer As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "alternateVermont"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_designed_forColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_designed_for
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_cf_benefitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_benefit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_mmbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mmb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_benefit_durationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_benefit_duration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_max_lifetimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_max_lifetime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_rate_classColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_rate_class
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_cf_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_inflation_protectionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_inflation_protection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_modeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property report_titleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnreport_title
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property elimination_headerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnelimination_header
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property mmb_headerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmmb_header
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property duration_headerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnduration_header
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_1_headerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_1_header
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_2_headerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_2_header
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_3_headerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_3_header
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property eliminationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnelimination
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property mmbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmmb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property durationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnduration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_1_premiumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_1_premium
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_2_premiumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_2_premium
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_3_premiumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_3_premium
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property report_descriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnreport_description
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property yearsorderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnyearsorder
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property quoteNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnquoteName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property disclaimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndisclaimer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As alternateVermontRow
+            Get
+                Return CType(Me.Rows(index),alternateVermontRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event alternateVermontRowChanging As alternateVermontRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event alternateVermontRowChanged As alternateVermontRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event alternateVermontRowDeleting As alternateVermontRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event alternateVermontRowDeleted As alternateVermontRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddalternateVermontRow(ByVal row As alternateVermontRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddalternateVermontRow( _
+                    ByVal header_designed_for As String,  _
+                    ByVal header_cf_benefit As String,  _
+                    ByVal header_mmb As String,  _
+                    ByVal header_benefit_duration As String,  _
+                    ByVal header_max_lifetime As String,  _
+                    ByVal header_rate_class As String,  _
+                    ByVal header_elimination_period As String,  _
+                    ByVal header_cf_elimination_period As String,  _
+                    ByVal header_inflation_protection As String,  _
+                    ByVal header_mode As String,  _
+                    ByVal report_title As String,  _
+                    ByVal elimination_header As String,  _
+                    ByVal mmb_header As String,  _
+                    ByVal duration_header As String,  _
+                    ByVal inflation_1_header As String,  _
+                    ByVal inflation_2_header As String,  _
+                    ByVal inflation_3_header As String,  _
+                    ByVal elimination As String,  _
+                    ByVal mmb As String,  _
+                    ByVal duration As String,  _
+                    ByVal inflation_1_premium As String,  _
+                    ByVal inflation_2_premium As String,  _
+                    ByVal inflation_3_premium As String,  _
+                    ByVal report_description As String,  _
+                    ByVal yearsorder As Integer,  _
+                    ByVal quoteName As String,  _
+                    ByVal disclaimer As String) As alternateVermontRow
+            Dim rowalternateVermontRow As alternateVermontRow = CType(Me.NewRow,alternateVermontRow)
+            Dim columnValuesArray() As Object = New Object() {header_designed_for, header_cf_benefit, header_mmb, header_benefit_duration, header_max_lifetime, header_rate_class, header_elimination_period, header_cf_elimination_period, header_inflation_protection, header_mode, report_title, elimination_header, mmb_header, duration_header, inflation_1_header, inflation_2_header, inflation_3_header, elimination, mmb, duration, inflation_1_premium, inflation_2_premium, inflation_3_premium, report_description, yearsorder, quoteName, disclaimer}
+            rowalternateVermontRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowalternateVermontRow)
+            Return rowalternateVermontRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As alternateVermontDataTable = CType(MyBase.Clone,alternateVermontDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New alternateVermontDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnheader_designed_for = MyBase.Columns("header_designed_for")
+            Me.columnheader_cf_benefit = MyBase.Columns("header_cf_benefit")
+            Me.columnheader_mmb = MyBase.Columns("header_mmb")
+            Me.columnheader_benefit_duration = MyBase.Columns("header_benefit_duration")
+            Me.columnheader_max_lifetime = MyBase.Columns("header_max_lifetime")
+            Me.columnheader_rate_class = MyBase.Columns("header_rate_class")
+            Me.columnheader_elimination_period = MyBase.Columns("header_elimination_period")
+            Me.columnheader_cf_elimination_period = MyBase.Columns("header_cf_elimination_period")
+            Me.columnheader_inflation_protection = MyBase.Columns("header_inflation_protection")
+            Me.columnheader_mode = MyBase.Columns("header_mode")
+            Me.columnreport_title = MyBase.Columns("report_title")
+            Me.columnelimination_header = MyBase.Columns("elimination_header")
+            Me.columnmmb_header = MyBase.Columns("mmb_header")
+            Me.columnduration_header = MyBase.Columns("duration_header")
+            Me.columninflation_1_header = MyBase.Columns("inflation_1_header")
+            Me.columninflation_2_header = MyBase.Columns("inflation_2_header")
+            Me.columninflation_3_header = MyBase.Columns("inflation_3_header")
+            Me.columnelimination = MyBase.Columns("elimination")
+            Me.columnmmb = MyBase.Columns("mmb")
+            Me.columnduration = MyBase.Columns("duration")
+            Me.columninflation_1_premium = MyBase.Columns("inflation_1_premium")
+            Me.columninflation_2_premium = MyBase.Columns("inflation_2_premium")
+            Me.columninflation_3_premium = MyBase.Columns("inflation_3_premium")
+            Me.columnreport_description = MyBase.Columns("report_description")
+            Me.columnyearsorder = MyBase.Columns("yearsorder")
+            Me.columnquoteName = MyBase.Columns("quoteName")
+            Me.columndisclaimer = MyBase.Columns("disclaimer")
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -1,8 +1,354 @@
 Partial Public Class dsOneQuote
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class alternateInflationDataTable
         Inherits Global.System.Data.TypedTableBase(Of alternateInflationRow)
+        
+        Private columnheader_designed_for As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_benefit As Global.System.Data.DataColumn
+        
+        Private columnheader_mmb As Global.System.Data.DataColumn
+        
+        Private columnheader_benefit_duration As Global.System.Data.DataColumn
+        
+        Private columnheader_max_lifetime As Global.System.Data.DataColumn
+        
+        Private columnheader_rate_class As Global.System.Data.DataColumn
+        
+        Private columnheader_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_inflation_protection As Global.System.Data.DataColumn
+        
+        Private columnheader_mode As Global.System.Data.DataColumn
+        
+        Private columnreport_title As Global.System.Data.DataColumn
+        
+        Private columndisclaimer As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_theader As Global.System.Data.DataColumn
+        
+        Private columnbenefit_multiplier_theader As Global.System.Data.DataColumn
+        
+        Private columntheader As Global.System.Data.DataColumn
+        
+        Private columntheader_1 As Global.System.Data.DataColumn
+        
+        Private columntheader_2 As Global.System.Data.DataColumn
+        
+        Private columntheader_3 As Global.System.Data.DataColumn
+        
+        Private columntheader_4 As Global.System.Data.DataColumn
+        
+        Private columntheader_5 As Global.System.Data.DataColumn
+        
+        Private columntheader_6 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_value As Global.System.Data.DataColumn
+        
+        Private columnbenefit_multiplier_value As Global.System.Data.DataColumn
+        
+        Private columnpremium_1 As Global.System.Data.DataColumn
+        
+        Private columnpremium_2 As Global.System.Data.DataColumn
+        
+        Private columnpremium_3 As Global.System.Data.DataColumn
+        
+        Private columnpremium_4 As Global.System.Data.DataColumn
+        
+        Private columnpremium_5 As Global.System.Data.DataColumn
+        
+        Private columnpremium_6 As Global.System.Data.DataColumn
+        
+        Private columnsame_as_quote As Global.System.Data.DataColumn
+        
+        Private columninflationorder As Global.System.Data.DataColumn
+        
+        Private columnmultiplierorder As Global.System.Data.DataColumn
+        
+        Private columnquoteName As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "alternateInflation"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_designed_forColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_designed_for
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_cf_benefitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_benefit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_mmbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mmb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_benefit_durationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_benefit_duration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_max_lifetimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_max_lifetime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_rate_classColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_rate_class
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_cf_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_inflation_protectionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_inflation_protection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_modeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property report_titleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnreport_title
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property disclaimerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndisclaimer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_theaderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_theader
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property benefit_multiplier_theaderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbenefit_multiplier_theader
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property theaderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntheader
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property theader_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntheader_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property theader_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntheader_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property theader_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntheader_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property theader_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntheader_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property theader_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntheader_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property theader_6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntheader_6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_valueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_value
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property benefit_multiplier_valueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbenefit_multiplier_value
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property same_as_quoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsame_as_quote
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -4,8 +4,508 @@ Option Explicit On
 Partial Public Class dsOneQuote
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class inflationProjectionDataTable
         Inherits Global.System.Data.TypedTableBase(Of inflationProjectionRow)
+        
+        Private columnheader_designed_for As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_benefit As Global.System.Data.DataColumn
+        
+        Private columnheader_mmb As Global.System.Data.DataColumn
+        
+        Private columnheader_benefit_duration As Global.System.Data.DataColumn
+        
+        Private columnheader_max_lifetime As Global.System.Data.DataColumn
+        
+        Private columnheader_rate_class As Global.System.Data.DataColumn
+        
+        Private columnheader_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_cf_elimination_period As Global.System.Data.DataColumn
+        
+        Private columnheader_inflation_protection As Global.System.Data.DataColumn
+        
+        Private columnheader_mode As Global.System.Data.DataColumn
+        
+        Private columnreport_title As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_1 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_2 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_3 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_4 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_5 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_6 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_7 As Global.System.Data.DataColumn
+        
+        Private columninflation_protection_header_8 As Global.System.Data.DataColumn
+        
+        Private columnyears As Global.System.Data.DataColumn
+        
+        Private columnpremium_1 As Global.System.Data.DataColumn
+        
+        Private columnpremium_2 As Global.System.Data.DataColumn
+        
+        Private columnpremium_3 As Global.System.Data.DataColumn
+        
+        Private columnpremium_4 As Global.System.Data.DataColumn
+        
+        Private columnpremium_5 As Global.System.Data.DataColumn
+        
+        Private columnpremium_6 As Global.System.Data.DataColumn
+        
+        Private columnpremium_7 As Global.System.Data.DataColumn
+        
+        Private columnpremium_8 As Global.System.Data.DataColumn
+        
+        Private columnsame_as_quote As Global.System.Data.DataColumn
+        
+        Private columnsectionTitle As Global.System.Data.DataColumn
+        
+        Private columnsectionOrder As Global.System.Data.DataColumn
+        
+        Private columnyearsorder As Global.System.Data.DataColumn
+        
+        Private columnquoteName As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "inflationProjection"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_designed_forColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_designed_for
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_cf_benefitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_benefit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_mmbColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mmb
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_benefit_durationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_benefit_duration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_max_lifetimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_max_lifetime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_rate_classColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_rate_class
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_cf_elimination_periodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_cf_elimination_period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_inflation_protectionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_inflation_protection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property header_modeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnheader_mode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property report_titleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnreport_title
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property inflation_protection_header_8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninflation_protection_header_8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property yearsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnyears
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property premium_8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpremium_8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property same_as_quoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsame_as_quote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property sectionTitleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsectionTitle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property sectionOrderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsectionOrder
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property yearsorderColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnyearsorder
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property quoteNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnquoteName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As inflationProjectionRow
+            Get
+                Return CType(Me.Rows(index),inflationProjectionRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event inflationProjectionRowChanging As inflationProjectionRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event inflationProjectionRowChanged As inflationProjectionRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event inflationProjectionRowDeleting As inflationProjectionRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event inflationProjectionRowDeleted As inflationProjectionRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddinflationProjectionRow(ByVal row As inflationProjectionRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddinflationProjectionRow( _
+                    ByVal header_designed_for As String,  _
+                    ByVal header_cf_benefit As String,  _
+                    ByVal header_mmb As String,  _
+                    ByVal header_benefit_duration As String,  _
+                    ByVal header_max_lifetime As String,  _
+                    ByVal header_rate_class As String,  _
+                    ByVal header_elimination_period As String,  _
+                    ByVal header_cf_elimination_period As String,  _
+                    ByVal header_inflation_protection As String,  _
+                    ByVal header_mode As String,  _
+                    ByVal report_title As String,  _
+                    ByVal inflation_protection_header_1 As String,  _
+                    ByVal inflation_protection_header_2 As String,  _
+                    ByVal inflation_protection_header_3 As String,  _
+                    ByVal inflation_protection_header_4 As String,  _
+                    ByVal inflation_protection_header_5 As String,  _
+                    ByVal inflation_protection_header_6 As String,  _
+                    ByVal inflation_protection_header_7 As String,  _
+                    ByVal inflation_protection_header_8 As String,  _
+                    ByVal years As String,  _
+                    ByVal premium_1 As String,  _
+                    ByVal premium_2 As String,  _
+                    ByVal premium_3 As String,  _
+                    ByVal premium_4 As String,  _
+                    ByVal premium_5 As String,  _
+                    ByVal premium_6 As String,  _
+                    ByVal premium_7 As String,  _
+                    ByVal premium_8 As String,  _
+                    ByVal same_as_quote As Integer,  _
+                    ByVal sectionTitle As String,  _
+                    ByVal sectionOrder As Integer,  _
+                    ByVal yearsorder As Integer,  _
+                    ByVal quoteName As String) As inflationProjectionRow
+            Dim rowinflationProjectionRow As inflationProjectionRow = CType(Me.NewRow,inflationProjectionRow)
+            Dim columnValuesArray() As Object = New Object() {header_designed_for, header_cf_benefit, header_mmb, header_benefit_duration, header_max_lifetime, header_rate_class, header_elimination_period, header_cf_elimination_period, header_inflation_protection, header_mode, report_title, inflation_protection_header_1, inflation_protection_header_2, inflation_protection_header_3, inflation_protection_header_4, inflation_protection_header_5, inflation_protection_header_6, inflation_protection_header_7, inflation_protection_header_8, years, premium_1, premium_2, premium_3, premium_4, premium_5, premium_6, premium_7, premium_8, same_as_quote, sectionTitle, sectionOrder, yearsorder, quoteName}
+            rowinflationProjectionRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowinflationProjectionRow)
+            Return rowinflationProjectionRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As inflationProjectionDataTable = CType(MyBase.Clone,inflationProjectionDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New inflationProjectionDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnheader_designed_for = MyBase.Columns("header_designed_for")
+            Me.columnheader_cf_benefit = MyBase.Columns("header_cf_benefit")
+            Me.columnheader_mmb = MyBase.Columns("header_mmb")
+            Me.columnheader_benefit_duration = MyBase.Columns("header_benefit_duration")
+            Me.columnheader_max_lifetime = MyBase.Columns("header_max_lifetime")
+            Me.columnheader_rate_class = MyBase.Columns("header_rate_class")
+            Me.columnheader_elimination_period = MyBase.Columns("header_elimination_period")
+            Me.columnheader_cf_elimination_period = MyBase.Columns("header_cf_elimination_period")
+            Me.columnheader_inflation_protection = MyBase.Columns("header_inflation_protection")
+            Me.columnheader_mode = MyBase.Columns("header_mode")
+            Me.columnreport_title = MyBase.Columns("report_title")
+            Me.columninflation_protection_header_1 = MyBase.Columns("inflation_protection_header_1")
+            Me.columninflation_protection_header_2 = MyBase.Columns("inflation_protection_header_2")
+            Me.columninflation_protection_header_3 = MyBase.Columns("inflation_protection_header_3")
+            Me.columninflation_protection_header_4 = MyBase.Columns("inflation_protection_header_4")
+            Me.columninflation_protection_header_5 = MyBase.Columns("inflation_protection_header_5")
+            Me.columninflation_protection_header_6 = MyBase.Columns("inflation_protection_header_6")
+            Me.columninflation_protection_header_7 = MyBase.Columns("inflation_protection_header_7")
+            Me.columninflation_protection_header_8 = MyBase.Columns("inflation_protection_header_8")
+            Me.columnyears = MyBase.Columns("years")
+            Me.columnpremium_1 = MyBase.Columns("premium_1")
+            Me.columnpremium_2 = MyBase.Columns("premium_2")
+            Me.columnpremium_3 = MyBase.Columns("premium_3")
+            Me.columnpremium_4 = MyBase.Columns("premium_4")
+            Me.columnpremium_5 = MyBase.Columns("premium_5")
+            Me.columnpremium_6 = MyBase.Columns("premium_6")
+            Me.columnpremium_7 = MyBase.Columns("premium_7")
+            Me.columnpremium_8 = MyBase.Columns("premium_8")
+            Me.columnsame_as_quote = MyBase.Columns("same_as_quote")
+            Me.columnsectionTitle = MyBase.Columns("sectionTitle")
+            Me.columnsectionOrder = MyBase.Columns("sectionOrder")
+            Me.columnyearsorder = MyBase.Columns("yearsorder")
+            Me.columnquoteName = MyBase.Columns("quoteName")
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

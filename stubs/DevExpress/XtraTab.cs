@@ -1,0 +1,143 @@
+// Stand-in for DevExpress.XtraTab (see README.md, Stand-ins): XtraTabControl and XtraTabPage are
+// the Windows Forms TabControl and TabPage with the settings the forms give them.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.LookAndFeel;
+using DevExpress.Utils;
+
+namespace DevExpress.XtraTab
+{
+    public enum TabOrientation { Default, Horizontal, Vertical }
+
+    /// <summary>Appearances of a tab page's header in each state and of its client area.</summary>
+    public class PageAppearance
+    {
+        public AppearanceObject Header { get; } = new AppearanceObject();
+        public AppearanceObject HeaderActive { get; } = new AppearanceObject();
+        public AppearanceObject HeaderDisabled { get; } = new AppearanceObject();
+        public AppearanceObject HeaderHotTracked { get; } = new AppearanceObject();
+        public AppearanceObject PageClient { get; } = new AppearanceObject();
+    }
+
+    public class TabPageChangedEventArgs : EventArgs
+    {
+        public TabPageChangedEventArgs(XtraTabPage prevPage, XtraTabPage page) { PrevPage = prevPage; Page = page; }
+        public XtraTabPage PrevPage { get; }
+        public XtraTabPage Page { get; }
+    }
+
+    public delegate void TabPageChangedEventHandler(object sender, TabPageChangedEventArgs e);
+
+    public class XtraTabPage : TabPage
+    {
+        int hiddenIndex = -1;
+        XtraTabControl hiddenFrom;
+
+        public XtraTabPage()
+        {
+            Appearance.PageClient.Changed += (s, e) => { if (Appearance.PageClient.Options.UseBackColor) BackColor = Appearance.PageClient.BackColor; };
+        }
+
+        public PageAppearance Appearance { get; } = new PageAppearance();
+
+        /// <summary>Whether the page stands among its control's tabs; a hidden page is taken out and put back in its place.</summary>
+        public bool PageVisible
+        {
+            get => hiddenFrom == null;
+            set
+            {
+                if (value && hiddenFrom != null)
+                {
+                    hiddenFrom.TabPages.Insert(Math.Min(hiddenIndex, hiddenFrom.TabPages.Count), this);
+                    hiddenFrom = null;
+                }
+                else if (!value && hiddenFrom == null && Parent is XtraTabControl tc)
+                {
+                    hiddenIndex = tc.TabPages.IndexOf(this);
+                    hiddenFrom = tc;
+                    tc.TabPages.Remove(this);
+                }
+            }
+        }
+    }
+
+    public class XtraTabControl : TabControl, ISupportInitialize
+    {
+        XtraTabPage previous;
+        object images;
+        bool initializing;
+
+        public XtraTabControl()
+        {
+            LookAndFeel = new UserLookAndFeel(this);
+            Appearance.Changed += (s, e) =>
+            {
+                if (Appearance.Options.UseBackColor && Appearance.BackColor != Color.Transparent) BackColor = Appearance.BackColor;
+            };
+        }
+
+        public event TabPageChangedEventHandler SelectedPageChanged;
+
+        public new AppearanceObject Appearance { get; } = new AppearanceObject();
+        public PageAppearance AppearancePage { get; } = new PageAppearance();
+        public UserLookAndFeel LookAndFeel { get; }
+        public DefaultBoolean HeaderAutoFill { get; set; }
+        public DefaultBoolean ShowTabHeader { get; set; }
+        public DefaultBoolean ShowHeaderFocus { get; set; }
+        public TabOrientation HeaderOrientation { get; set; }
+        public string PaintStyleName { get; set; }
+        public XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
+        public XtraEditors.Controls.BorderStyles BorderStylePage { get; set; }
+
+        public XtraTabPage SelectedTabPage
+        {
+            get => SelectedTab as XtraTabPage;
+            set => SelectedTab = value;
+        }
+
+        public int SelectedTabPageIndex
+        {
+            get => SelectedIndex;
+            set => SelectedIndex = value;
+        }
+
+        /// <summary>The images the pages' ImageIndex picks from: an ImageList or an ImageCollection.</summary>
+        public object Images
+        {
+            get => images;
+            set
+            {
+                images = value;
+                if (value is ImageList l) ImageList = l;
+                else if (value is ImageCollection c)
+                {
+                    var list = new ImageList { ColorDepth = ColorDepth.Depth32Bit, ImageSize = new Size(Math.Min(c.ImageSize.Width, 256), Math.Min(c.ImageSize.Height, 256)) };
+                    foreach (var image in c.Images) list.Images.Add(image);
+                    ImageList = list;
+                }
+            }
+        }
+
+        protected override void OnDeselecting(TabControlCancelEventArgs e)
+        {
+            base.OnDeselecting(e);
+            if (!e.Cancel && e.TabPage != null) previous = e.TabPage as XtraTabPage;
+        }
+
+        protected override void OnSelectedIndexChanged(EventArgs e)
+        {
+            base.OnSelectedIndexChanged(e);
+            var page = SelectedTabPage;
+            if (page == previous || initializing) return;
+            var prev = previous;
+            previous = page;
+            SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(prev, page));
+        }
+
+        public void BeginInit() { initializing = true; }
+        public void EndInit() { initializing = false; previous = SelectedTabPage; }
+    }
+}
