@@ -28,7 +28,7 @@ namespace DevExpress.XtraBars
 
     public class ItemClickEventArgs : EventArgs
     {
-        public ItemClickEventArgs(BarItem item, BarItemLink link) { Link = link; }
+        public ItemClickEventArgs(BarItemLink link) { Link = link; }
         public BarItemLink Link { get; }
     }
 
@@ -53,24 +53,20 @@ namespace DevExpress.XtraBars
         public BarShortcut(Keys key) { Key = key; }
     }
 
+    /// <summary>A group of items in the customization window, which the stand-in does not have.</summary>
     public class BarManagerCategory
     {
-        public BarManagerCategory(string name, Guid guid) : this(name, guid, true) { }
-        public BarManagerCategory(string name, Guid guid, bool visible) { Name = name; Guid = guid; Visible = visible; }
-        public string Name { get; }
-        public Guid Guid { get; }
-        public bool Visible { get; }
+        public BarManagerCategory(string name, Guid guid, bool visible = true) { }
     }
 
-    /// <summary>Where an item stands in a bar or sub-menu: the item, a group line before it, its paint style.</summary>
+    /// <summary>Where an item stands in a bar or sub-menu: the item and a group line before it.</summary>
     public class LinkPersistInfo
     {
         public LinkPersistInfo(BarItem item) : this(item, false) { }
         public LinkPersistInfo(BarItem item, bool beginGroup) { Item = item; BeginGroup = beginGroup; }
-        public LinkPersistInfo(BarLinkUserDefines userDefines, BarItem item, BarItemPaintStyle paintStyle) { Item = item; PaintStyle = paintStyle; }
+        public LinkPersistInfo(BarLinkUserDefines userDefines, BarItem item, BarItemPaintStyle paintStyle) { Item = item; }
         internal BarItem Item { get; }
         internal bool BeginGroup { get; }
-        internal BarItemPaintStyle PaintStyle { get; }
     }
 
     /// <summary>One place an item is shown: the tool strip item drawn for it.</summary>
@@ -348,7 +344,7 @@ namespace DevExpress.XtraBars
         }
 
         internal virtual void OnClick(BarItemLink link) => RaiseItemClick(link);
-        internal void RaiseItemClick(BarItemLink link) => ItemClick?.Invoke(this, new ItemClickEventArgs(this, link));
+        internal void RaiseItemClick(BarItemLink link) => ItemClick?.Invoke(this, new ItemClickEventArgs(link));
     }
 
     public class BarButtonItem : BarItem
@@ -394,7 +390,7 @@ namespace DevExpress.XtraBars
                 if (isChecked == value) return;
                 isChecked = value;
                 Refresh();
-                CheckedChanged?.Invoke(this, new ItemClickEventArgs(this, null));
+                CheckedChanged?.Invoke(this, new ItemClickEventArgs(null));
             }
         }
 

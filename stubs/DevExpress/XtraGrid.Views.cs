@@ -376,14 +376,13 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
     }
 
-    public class RowCellClickEventArgs : MouseEventArgs
+    public class RowCellClickEventArgs : DXMouseEventArgs
     {
         internal RowCellClickEventArgs(MouseButtons button, int clicks, int x, int y, int rowHandle, GridColumn column, object value)
             : base(button, clicks, x, y, 0) { RowHandle = rowHandle; Column = column; CellValue = value; }
         public int RowHandle { get; }
         public GridColumn Column { get; }
         public object CellValue { get; }
-        public bool Handled { get; set; }
     }
 
     public class RowCellStyleEventArgs : EventArgs

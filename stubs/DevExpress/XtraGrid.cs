@@ -90,9 +90,28 @@ namespace DevExpress.XtraGrid
         public void AddRange(BaseView[] views) { foreach (var v in views) { if (!Contains(v)) Add(v); v.GridControl = owner; } }
     }
 
-    /// <summary>The DataGridView the views draw on, double-buffered and in virtual mode.</summary>
+    /// <summary>
+    /// The DataGridView the views draw on, double-buffered and in virtual mode. UserInput tells
+    /// whether a change of current cell or selection comes from the mouse or keyboard.
+    /// </summary>
     internal class GridSurface : DataGridView
     {
+        internal bool UserInput;
+        internal int RowBeforeMouseDown = -1;
+
+        T ByUser<T>(Func<T> f) { UserInput = true; try { return f(); } finally { UserInput = false; } }
+        protected override void OnMouseDown(MouseEventArgs e) { RowBeforeMouseDown = CurrentCell?.RowIndex ?? -1; ByUser(() => { base.OnMouseDown(e); return 0; }); }
+        protected override void OnMouseUp(MouseEventArgs e) => ByUser(() => { base.OnMouseUp(e); return 0; });
+        protected override void OnMouseMove(MouseEventArgs e) => ByUser(() => { base.OnMouseMove(e); return 0; });
+        protected override void OnKeyDown(KeyEventArgs e) => ByUser(() => { base.OnKeyDown(e); return 0; });
+        protected override bool ProcessDialogKey(Keys keyData)
+        {
+            // Enter closes the editor and stays on the row.
+            if (keyData == Keys.Enter && IsCurrentCellInEditMode) { EndEdit(); return true; }
+            return ByUser(() => base.ProcessDialogKey(keyData));
+        }
+        protected override bool ProcessDataGridViewKey(KeyEventArgs e) => ByUser(() => base.ProcessDataGridViewKey(e));
+
         public GridSurface()
         {
             DoubleBuffered = true;

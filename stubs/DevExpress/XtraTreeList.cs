@@ -22,7 +22,7 @@ namespace DevExpress.XtraTreeList
 
     public class TreeList : Control, ISupportInitialize
     {
-        readonly DataGridView surface = new XtraGrid.GridSurface();
+        readonly XtraGrid.GridSurface surface = new XtraGrid.GridSurface();
         readonly Dictionary<DataRow, TreeListNode> rowNodes = new Dictionary<DataRow, TreeListNode>();
         List<TreeListNode> shown = new List<TreeListNode>();
         object dataSource;
@@ -43,14 +43,29 @@ namespace DevExpress.XtraTreeList
             surface.CellValueNeeded += (s, e) => e.Value = CellText(e.RowIndex, e.ColumnIndex);
             surface.CellValuePushed += OnCellValuePushed;
             surface.CellBeginEdit += (s, e) => { var c = (TreeListColumn)surface.Columns[e.ColumnIndex].Tag; e.Cancel = !c.OptionsColumn.AllowEdit || c.OptionsColumn.ReadOnly; };
-            surface.CurrentCellChanged += (s, e) => { if (!syncing && surface.CurrentCell != null) Focus(Shown(surface.CurrentCell.RowIndex), false); };
-            surface.SelectionChanged += (s, e) => { if (!syncing) Selection.Take(surface.SelectedRows.Cast<DataGridViewRow>().OrderBy(r => r.Index).Select(r => Shown(r.Index))); };
-            surface.CellMouseDown += (s, e) => wasCurrent = surface.CurrentCell != null && surface.CurrentCell.RowIndex == e.RowIndex && surface.CurrentCell.ColumnIndex == e.ColumnIndex;
-            surface.CellMouseClick += (s, e) => { if (wasCurrent && e.RowIndex >= 0 && ModifierKeys == Keys.None) surface.BeginEdit(true); };
+            surface.CurrentCellChanged += (s, e) =>
+            {
+                if (syncing) return;
+                if (!surface.UserInput) { Resync(); return; }
+                if (surface.CurrentCell != null) Focus(Shown(surface.CurrentCell.RowIndex), false);
+            };
+            surface.SelectionChanged += (s, e) =>
+            {
+                if (syncing) return;
+                if (!surface.UserInput) { Resync(); return; }
+                Selection.Take(surface.SelectedRows.Cast<DataGridViewRow>().OrderBy(r => r.Index).Select(r => Shown(r.Index)));
+            };
+            // A click on the focused row's cell opens its editor.
+            surface.CellMouseClick += (s, e) => { if (e.RowIndex >= 0 && e.RowIndex == surface.RowBeforeMouseDown && ModifierKeys == Keys.None) surface.BeginEdit(true); };
             surface.ColumnHeaderMouseClick += (s, e) => SortBy((TreeListColumn)surface.Columns[e.ColumnIndex].Tag);
             surface.DoubleClick += (s, e) => OnDoubleClick(e);
         }
-        bool wasCurrent;
+
+        /// <summary>Puts back the list's focus and selection after the surface moved them by itself.</summary>
+        void Resync()
+        {
+            if (IsHandleCreated) BeginInvoke((Action)ShowFocus); else ShowFocus();
+        }
 
         public TreeListColumnCollection Columns { get; }
         public TreeListNodes Nodes { get; }
@@ -134,8 +149,14 @@ namespace DevExpress.XtraTreeList
 
         public void BestFitColumns()
         {
-            surface.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells);
-            foreach (DataGridViewColumn c in surface.Columns) ((TreeListColumn)c.Tag).SetWidth(c.Width);
+            foreach (DataGridViewColumn c in surface.Columns)
+            {
+                var font = c.DefaultCellStyle.Font ?? surface.Font;
+                int w = TextRenderer.MeasureText(c.HeaderText, c.HeaderCell.Style.Font ?? font).Width + 24;
+                for (int r = 0; r < shown.Count; r++) w = Math.Max(w, TextRenderer.MeasureText(CellText(r, c.Index), font).Width + 10);
+                ((TreeListColumn)c.Tag).SetWidth(w);
+            }
+            BuildColumns();
         }
 
         public TreeListNode FindNodeByFieldValue(string fieldName, object value) =>
@@ -229,6 +250,7 @@ namespace DevExpress.XtraTreeList
             var node = Shown(e.RowIndex);
             if (node == null) return;
             var c = (TreeListColumn)surface.Columns[e.ColumnIndex].Tag;
+            if (Equals(Convert.ToString(node[c]), Convert.ToString(e.Value))) return;
             node[c] = e.Value;
             CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(node, c, node[c]));
         }
@@ -254,6 +276,7 @@ namespace DevExpress.XtraTreeList
                     HeaderText = c.Caption ?? c.FieldName,
                     Tag = c,
                     Width = Math.Max(5, c.Width),
+                    FillWeight = Math.Max(1, c.Width),
                     SortMode = DataGridViewColumnSortMode.Programmatic,
                 };
                 if (c.AppearanceCell.Options.UseFont) dc.DefaultCellStyle.Font = c.AppearanceCell.Font;
@@ -261,6 +284,7 @@ namespace DevExpress.XtraTreeList
                 if (c.SortOrder != SortOrder.None) dc.HeaderCell.SortGlyphDirection = c.SortOrder;
                 surface.Columns.Add(dc);
             }
+            surface.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill;
             surface.RowHeadersVisible = OptionsView.ShowIndicator;
             surface.MultiSelect = OptionsSelection.MultiSelect;
             if (Appearance.Row.Options.UseFont) surface.DefaultCellStyle.Font = Appearance.Row.Font;
