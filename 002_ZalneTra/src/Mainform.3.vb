@@ -364,7 +364,7 @@ Partial Public Class Mainform
     ''' getDefaultSettings then substitutes a folder under Personal.
     ''' </summary>
     Private Function thisIsABadFolderForQuotes(ByVal loc As String) As Boolean
-        loc = Trim(loc.ToLower)
+        loc = Trim(loc)
 
         If loc = "" Then : Return False ' blank is fine
         End If
@@ -427,7 +427,8 @@ Partial Public Class Mainform
         If pathsAreEqual(Environment.GetFolderPath(Environment.SpecialFolder.Startup), loc) Then Return True
         If pathsAreEqual(Environment.GetFolderPath(Environment.SpecialFolder.System), loc) Then Return True
         If pathsAreEqual(Environment.GetFolderPath(Environment.SpecialFolder.Templates), loc) Then Return True
-        If pathsAreEqual(System.IO.Path.GetPathRoot(Environment.GetFolderPath(Environment.SpecialFolder.System)), loc) Then Return True
+        ' Mono has no system folder (an empty path, which GetPathRoot refuses).
+        If Environment.GetFolderPath(Environment.SpecialFolder.System) <> "" AndAlso pathsAreEqual(System.IO.Path.GetPathRoot(Environment.GetFolderPath(Environment.SpecialFolder.System)), loc) Then Return True
         If pathsAreEqual(Environ("windir"), loc) Then Return True
         If pathsAreEqual(Environ("SystemRoot"), loc) Then Return True
 

@@ -316,8 +316,8 @@ Partial Public Class Mainform
     ''' </summary>
     Private Function removeTrailingPeriod(ByVal s As String) As String
         ' evidently sometimes we get a weird trailing period in the fileas string, remove it here
-        While Len(s) > 0 AndAlso Right(s, 1) = "." ' remove trailing periods
-            s = Left(s, Len(s) - 1)
+        While Len(s) > 0 AndAlso Strings.Right(s, 1) = "." ' remove trailing periods
+            s = Strings.Left(s, Len(s) - 1)
         End While
         Return s
     End Function
@@ -558,7 +558,7 @@ Partial Public Class Mainform
         ' "A" sorts above "9".
         If ext.Length = 4 AndAlso (ext.StartsWith("COM") Or ext.StartsWith("LPT")) Then
 
-            If Right(ext, 1) >= "0" And Right(ext, 1) <= "9" Then 'is this a COMn or LPTn field?
+            If Strings.Right(ext, 1) >= "0" And Strings.Right(ext, 1) <= "9" Then 'is this a COMn or LPTn field?
                 Return False
             End If
 
@@ -681,12 +681,12 @@ Partial Public Class Mainform
         If s.Contains(",") Then
             ' something other than last name pops up first
             ' get the last name first
-            first = Left(s, s.IndexOf(","))
-            last = Right(s, Len(s) - (s.IndexOf(",") + 1))
+            first = Strings.Left(s, s.IndexOf(","))
+            last = Strings.Right(s, Len(s) - (s.IndexOf(",") + 1))
             first = first.Trim
             last = last.Trim
             If last.Contains("&") Then
-                last = Left(last, last.IndexOf("&"))
+                last = Strings.Left(last, last.IndexOf("&"))
                 last = Trim(last)
             End If
             displayAsName = last + " " + first
@@ -697,7 +697,7 @@ Partial Public Class Mainform
             If s.Contains("&") Then
                 ' there's a name attached to the fileas string
                 ' simply assume this is the firstname
-                displayAsName = Left(s, s.IndexOf("&"))
+                displayAsName = Strings.Left(s, s.IndexOf("&"))
                 displayAsName = Trim(displayAsName)
             Else
                 displayAsName = s
@@ -728,15 +728,15 @@ Partial Public Class Mainform
             If s.Contains(",") Then  ' full spouse name
                 ' something other than last name pops up first
                 ' get the spouse last name first
-                first = Left(s, s.IndexOf(","))
-                last = Right(s, Len(s) - (s.IndexOf(",") + 1))
+                first = Strings.Left(s, s.IndexOf(","))
+                last = Strings.Right(s, Len(s) - (s.IndexOf(",") + 1))
                 first = first.Trim
                 last = last.Trim
 
                 ' Everything after the "&" is the spouse's part. A comma in it means the spouse
                 ' has a family name of their own, and getClientNameFromFileAs reorders that part.
                 If last.Contains("&") Then
-                    last = Right(last, Len(last) - (last.IndexOf("&") + 1))
+                    last = Strings.Right(last, Len(last) - (last.IndexOf("&") + 1))
                     last = Trim(last)
                 End If
 
@@ -751,7 +751,7 @@ Partial Public Class Mainform
             Else
                 ' there's a name attached to the fileas string
                 ' simply assume this is the partial spouse name (first name)
-                displayAsName = Right(s, Len(s) - (s.IndexOf("&") + 1))
+                displayAsName = Strings.Right(s, Len(s) - (s.IndexOf("&") + 1))
                 displayAsName = Trim(displayAsName)
             End If
         Else
@@ -776,8 +776,8 @@ Partial Public Class Mainform
         If s.Contains(",") Then
             ' something other than last name pops up first
             ' get the last name first
-            first = Left(s, s.IndexOf(","))
-            last = Right(s, Len(s) - (s.IndexOf(",") + 1))
+            first = Strings.Left(s, s.IndexOf(","))
+            last = Strings.Right(s, Len(s) - (s.IndexOf(",") + 1))
             first = first.Trim
             last = last.Trim
             displayAsName = last + " " + first

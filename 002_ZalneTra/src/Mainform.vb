@@ -228,7 +228,7 @@ Partial Public Class Mainform
             End Try
 
             If showaboutbox Then
-                ShowAboutBox(True)
+                Me.ShowAboutBox(True)
                 ' DoEvents handles pending window messages so the splash box can paint before the
                 ' long InitializeComponent call keeps the UI thread busy.
                 System.Windows.Forms.Application.DoEvents()

@@ -1074,7 +1074,8 @@ Public Class MaxPickerCustom
 
     ''' <summary>
     ''' Arrow keys are dialog keys, so they reach this method while a child such as gridPanel has
-    ''' focus; returning True marks them handled so focus does not move. Other keys return False.
+    ''' focus; returning True marks them handled so focus does not move. Esc raises Cancel. Other keys
+    ''' return False.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
@@ -1090,6 +1091,9 @@ Public Class MaxPickerCustom
                 Return True
             Case Keys.Down
                 moveMlb(-1)
+                Return True
+            Case Keys.Escape
+                RaiseEvent Cancel()
                 Return True
         End Select
 

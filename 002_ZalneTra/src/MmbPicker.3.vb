@@ -609,7 +609,7 @@ Partial Public Class MmbPicker
     ''' first applicant, and for two-applicant quotes row "1" for the second and row "2" for the
     ''' combined totals. The grid height is then sized to fit.
     ''' </summary>
-    Private Sub updateSum()
+    Private Sub updateSum() Handles Me.updateSummary
 
         MmbPickerDataSet.Summary.Rows.Clear()
 

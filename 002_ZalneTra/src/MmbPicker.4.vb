@@ -9,7 +9,7 @@ Imports System.Windows.Forms.PropertyGrid
 Partial Public Class MmbPicker
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub MmbPicker_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub MmbPicker_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' Builds the caption from the application's product version plus a fixed prompt.
         Me.Text = String.Format("{0} - v{1} - {2}", "ElbeVia® Solutions", Application.ProductVersion, "Please select your Policy Limit and Maximum Monthly Benefit")
 
@@ -20,28 +20,28 @@ Partial Public Class MmbPicker
             Me.GridView1.Columns("mmb").SortIndex = 1
             Me.GridView1.Columns("mlb").SortIndex = 2
             Me.GridView1.Columns("years").SortIndex = 3
-            Me.GridView1.Columns("mlb").AppearanceHeader.Font = New Drawing.Font("Tahoma", 10, FontStyle.Regular)
-            Me.GridView1.Columns("mmb").AppearanceHeader.Font = New Drawing.Font("Tahoma", 10, FontStyle.Bold)
-            Me.GridView1.Columns("mlb").AppearanceCell.Font = New Drawing.Font("Tahoma", 10, FontStyle.Regular)
-            Me.GridView1.Columns("mmb").AppearanceCell.Font = New Drawing.Font("Tahoma", 10, FontStyle.Bold)
+            Me.GridView1.Columns("mlb").AppearanceHeader.Font = New Font("Tahoma", 10, FontStyle.Regular)
+            Me.GridView1.Columns("mmb").AppearanceHeader.Font = New Font("Tahoma", 10, FontStyle.Bold)
+            Me.GridView1.Columns("mlb").AppearanceCell.Font = New Font("Tahoma", 10, FontStyle.Regular)
+            Me.GridView1.Columns("mmb").AppearanceCell.Font = New Font("Tahoma", 10, FontStyle.Bold)
         ElseIf mSortOrder = SortOrderEnum.MLB Then
             Me.GridView1.SortInfo.ClearSorting()
             Me.GridView1.Columns("mlb").SortIndex = 1
             Me.GridView1.Columns("mmb").SortIndex = 2
             Me.GridView1.Columns("years").SortIndex = 3
-            Me.GridView1.Columns("mlb").AppearanceHeader.Font = New Drawing.Font("Tahoma", 10, FontStyle.Bold)
-            Me.GridView1.Columns("mmb").AppearanceHeader.Font = New Drawing.Font("Tahoma", 10, FontStyle.Regular)
-            Me.GridView1.Columns("mlb").AppearanceCell.Font = New Drawing.Font("Tahoma", 10, FontStyle.Bold)
-            Me.GridView1.Columns("mmb").AppearanceCell.Font = New Drawing.Font("Tahoma", 10, FontStyle.Regular)
+            Me.GridView1.Columns("mlb").AppearanceHeader.Font = New Font("Tahoma", 10, FontStyle.Bold)
+            Me.GridView1.Columns("mmb").AppearanceHeader.Font = New Font("Tahoma", 10, FontStyle.Regular)
+            Me.GridView1.Columns("mlb").AppearanceCell.Font = New Font("Tahoma", 10, FontStyle.Bold)
+            Me.GridView1.Columns("mmb").AppearanceCell.Font = New Font("Tahoma", 10, FontStyle.Regular)
         ElseIf mSortOrder = SortOrderEnum.YEARS Then
             Me.GridView1.SortInfo.ClearSorting()
             Me.GridView1.Columns("years").SortIndex = 1
             Me.GridView1.Columns("mlb").SortIndex = 2
             Me.GridView1.Columns("mmb").SortIndex = 3
-            Me.GridView1.Columns("mlb").AppearanceHeader.Font = New Drawing.Font("Tahoma", 10, FontStyle.Bold)
-            Me.GridView1.Columns("mmb").AppearanceHeader.Font = New Drawing.Font("Tahoma", 10, FontStyle.Regular)
-            Me.GridView1.Columns("mlb").AppearanceCell.Font = New Drawing.Font("Tahoma", 10, FontStyle.Bold)
-            Me.GridView1.Columns("mmb").AppearanceCell.Font = New Drawing.Font("Tahoma", 10, FontStyle.Regular)
+            Me.GridView1.Columns("mlb").AppearanceHeader.Font = New Font("Tahoma", 10, FontStyle.Bold)
+            Me.GridView1.Columns("mmb").AppearanceHeader.Font = New Font("Tahoma", 10, FontStyle.Regular)
+            Me.GridView1.Columns("mlb").AppearanceCell.Font = New Font("Tahoma", 10, FontStyle.Bold)
+            Me.GridView1.Columns("mmb").AppearanceCell.Font = New Font("Tahoma", 10, FontStyle.Regular)
         End If
         ' CurrentAutoScaleDimensions over 96 gives the scale factor. At 144 DPI it is 1.5, so the
         ' 922-pixel width becomes 1383.
@@ -251,7 +251,7 @@ Partial Public Class MmbPicker
         Cursor.Current = System.Windows.Forms.Cursors.Default
 
     End Sub
-    Private Sub MmbPicker_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+    Private Sub MmbPicker_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         If Me.DialogResult = DialogResult.OK Then
 
         End If

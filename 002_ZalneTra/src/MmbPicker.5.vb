@@ -44,7 +44,7 @@ Partial Public Class MmbPicker
 
     'every time the colors are updated, check to see if the summary needs updating.
     '  no point in testing the possibility of cell colors changing unless the info is captured on the summary panel.
-    Private Delegate Sub updateSummaryEventHandler()
+    Public Delegate Sub updateSummaryEventHandler()
 
     'Datarow location from getMmbViewRow is zero based, whereas view rows are not.
     '  This explains the functions that show a plus 1 when setting focus 

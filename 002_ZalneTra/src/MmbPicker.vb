@@ -97,7 +97,8 @@ Partial Public Class MmbPicker
     ''' Decimal stores amounts exactly in base ten, so limits compared against premium or benefit
     ''' values do not pick up binary rounding error.
     ''' </summary>
-    Private THEMIN, THEMAX As Decimal
+    Private Const THEMIN As Decimal = 2.0833333333333333333333333333D
+    Private Const THEMAX As Decimal = 8.333333333333333333333333333D
     ''' <summary>
     ''' A Long field starts at 0, so code that reads it before any assignment sees 0.
     ''' </summary>
@@ -117,7 +118,7 @@ Partial Public Class MmbPicker
     ''' Reference fields start as Nothing, and any member access on them before assignment throws
     ''' NullReferenceException.
     ''' </summary>
-    Private po As MmbPicker.PickerOptions
+    Private po As New MmbPicker.PickerOptions
     Private mRe As MoORateEngine
     Private mQt As MoORateEngine.Enums.QuoteType
 

@@ -150,7 +150,7 @@ Partial Public Class Quote_Debug_Dump_Core_Rates
         SimpleButton2.Refresh()
 
         ' Get temp folder, always with trailing "\" 
-        Dim TempDir As String = Trim(Environ("TEMP"))
+        Dim TempDir As String = Trim(IO.Path.GetTempPath())
         If Not TempDir.EndsWith("\") Then
             TempDir += "\"
         End If

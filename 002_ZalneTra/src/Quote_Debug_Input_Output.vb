@@ -47,11 +47,11 @@ Public Class Quote_Debug_Input_Output
         ' trims only while a dot is present, so "100" is left alone. The length guard keeps a lone
         ' "0".
         If e.Column.Name = "GridColumn3" OrElse e.Column.Name = "GridColumn7" Then 'trim trailing zeros and dot from cFactor and sFactor
-            Do While Len(e.DisplayText) > 1 AndAlso e.DisplayText.Contains(".") AndAlso Right(e.DisplayText, 1) = "0"
-                e.DisplayText = Left(e.DisplayText, Len(e.DisplayText) - 1)
+            Do While Len(e.DisplayText) > 1 AndAlso e.DisplayText.Contains(".") AndAlso Strings.Right(e.DisplayText, 1) = "0"
+                e.DisplayText = Strings.Left(e.DisplayText, Len(e.DisplayText) - 1)
             Loop
-            If Len(e.DisplayText) > 1 AndAlso Right(e.DisplayText, 1) = "." Then
-                e.DisplayText = Left(e.DisplayText, Len(e.DisplayText) - 1)
+            If Len(e.DisplayText) > 1 AndAlso Strings.Right(e.DisplayText, 1) = "." Then
+                e.DisplayText = Strings.Left(e.DisplayText, Len(e.DisplayText) - 1)
             End If
         End If
         ' This runs after trimming, so a factor of "1.000" becomes "1" and is blanked. The check

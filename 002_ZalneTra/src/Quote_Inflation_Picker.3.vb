@@ -324,6 +324,7 @@ Partial Public Class Quote_Inflation_Picker
         ' gradient's outer colour.
         gfx.FillRectangle(New SolidBrush(c1), 0, 0, Width, Height)
         gfx.FillRectangle(pgb, ClientRectangle)
+        BackgroundImage = bm
 
     End Sub
 

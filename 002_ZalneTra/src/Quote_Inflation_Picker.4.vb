@@ -2,6 +2,49 @@ Partial Public Class Quote_Inflation_Picker
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
+    ''' The grid a view belongs to; its value is the view's Tag and the index of the per-grid arrays.
+    ''' </summary>
+    Private Enum GridType
+        ClientGrid = 0
+        SpouseGrid = 1
+    End Enum
+
+    ''' <summary>
+    ''' Takes the picks, scale, state and ages from the inputs, then fills and paints the tables.
+    ''' </summary>
+    Private Sub Quote_Inflation_Picker_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        DPIX = CurrentAutoScaleDimensions.Width / 96.0!
+        DPIY = CurrentAutoScaleDimensions.Height / 96.0!
+        mcPickedTerm = ci.InflationTerm
+        mcPickedOption = ci.InflationOption
+        msPickedTerm = si.InflationTerm
+        msPickedOption = si.InflationOption
+        stateLabel.Text = States.GetName(ci.State)
+        clientLabel.Text = "  Age:  " & ci.Age
+        spouseLabel.Text = "  Age:  " & si.Age
+        If ci.QuoteType <> MoORateEngine.Enums.QuoteType.Two Then
+            SpouseGridControl.Visible = False
+            spouseLabel.Visible = False
+        End If
+        CreateSummaryData()
+        CreatePremiumData()
+        setbackgroundimage(theBackgroundColor1, theBackgroundColor2)
+    End Sub
+
+    ''' <summary>
+    ''' Once the mouse is off a grid, drops that grid's hover outline and hint.
+    ''' </summary>
+    Private Sub MouseMoved(g As GridType)
+        If currentHitColumn(g) Is Nothing Then Exit Sub
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = If(g = GridType.ClientGrid, ClientGrid, SpouseGrid)
+        view.InvalidateRowCell(currentHitRow(g), currentHitColumn(g))
+        currentHitColumn(g) = Nothing
+        currentHitRow(g) = -1
+        oldMouseLocation(g) = New Point(-1, -1)
+        If view.GridControl.ToolTipController IsNot Nothing Then view.GridControl.ToolTipController.HideHint()
+    End Sub
+
+    ''' <summary>
     ''' Paints one cell of either premium grid by hand: the gradient comes from the row's colour
     ''' column for that term, the picked cell is recoloured, and then the text or a warning icon is
     ''' drawn with a hover outline.

@@ -26,7 +26,7 @@ Partial Public Class Quote_Inputs_Universal
     ' Sets the top for the first visible row. Secure and Secure_WISE start 10 units lower, at 31
     ' instead of 21, each times DPIY.
     Dim y As Int32 = 21 * DPIY
-    If (q(0).Product = Product.Secure Or q(0).Product = Product.Secure_WISE) Then
+    If (q(0).Product = Enums.Product.Secure Or q(0).Product = Enums.Product.Secure_WISE) Then
       y = 31 * DPIY
     End If
     Dim i As Int32
@@ -237,7 +237,7 @@ Partial Public Class Quote_Inputs_Universal
     ' begin at 53 times DPIY instead.
     Dim y As Int32 = 25 * DPIY
     ' #2106
-    If (q(0).Product = Product.Secure Or q(0).Product = Product.Secure_WISE) Then
+    If (q(0).Product = Enums.Product.Secure Or q(0).Product = Enums.Product.Secure_WISE) Then
       ElimLabel.Top = y
       ElimLabel.Visible = True
       y = 53 * DPIY
@@ -493,7 +493,7 @@ Partial Public Class Quote_Inputs_Universal
     Dim type As InflationType
     ' A full reset comes first, so each product only needs to enable its own subset. A product not
     ' matched below leaves every choice disabled.
-    For type = InflationType.None To InflationType.Rider
+    For type = InflationType.None To InflationType.NonBuyup
       Dim x As Int32
       For x = 0 To 1
         ui(15).Choices(type).Enabled(x) = False
@@ -507,14 +507,14 @@ Partial Public Class Quote_Inputs_Universal
       Next
     Next
     Dim iopt As InflationOption
-    For iopt = InflationOption.None To InflationOption.PercentSimpleCPI
+    For iopt = InflationOption.None To InflationOption.Percent500
       Dim x As Int32
       For x = 0 To 1
-        ui(UI_INFLATION_OPTION).Choices(iopt).Enabled(x) = False
+        ui(uiEnum.InflationOption).Choices(iopt).Enabled(x) = False
       Next
     Next
     Dim inflation As Inflation
-    For inflation = Inflation.None To Inflation.ImpactUnlimited
+    For inflation = Inflation.None To Inflation.N10Percent100
       Dim x As Int32
       For x = 0 To 1
         ui(14).Choices(inflation).Enabled(x) = False
@@ -523,44 +523,45 @@ Partial Public Class Quote_Inputs_Universal
 
     ' Panel choice and captions depend on case 0's product only. Case 1 is shown the same way.
     Select Case q(0).Product
-      Case Product.Universal
+      Case Enums.Product.Universal
         InflationGroupPanel.Text = "Inflation Protection"
         InflationGroupPanel.Visible = False
         InflationCustomPanel.Visible = True
         InflationTypePanel.Visible = True
-      Case Product.Custom
+      Case Enums.Product.Custom
         InflationCustomPanel.Text = "Inflation Term               Inflation Percent"
         InflationCustomPanel.Visible = True
         InflationGroupPanel.Visible = False
         InflationTypePanel.Visible = False
-      Case Product.Custom_WISE
+      Case Enums.Product.Custom_WISE
         InflationCustomPanel.Text = "Inflation Term               Inflation Percent"
         InflationCustomPanel.Visible = True
         InflationGroupPanel.Visible = False
         InflationTypePanel.Visible = False
-      Case Product.Secure, Product.Secure_WISE
+      Case Enums.Product.Secure, Enums.Product.Secure_WISE
         InflationGroupPanel.Text = "Inflation Protection (Compound, No Buy-Up)"
         InflationGroupPanel.Visible = True
         InflationCustomPanel.Visible = False
         InflationTypePanel.Visible = False
     End Select
 
-    ' Universal enables all inflation values, the buy-up to rider types, all terms, and options
-    ' from Percent100 up. Custom and Custom_WISE enable None through Percent7 with the same terms
-    ' and options. Secure enables six fixed values and Secure_WISE two. InflationType.None and
-    ' InflationOption.None stay disabled for every product.
+    ' Universal enables all inflation values, both buy-up types, all terms, and options from
+    ' Percent100 up. Custom and Custom_WISE enable None and the buy-up values with the same terms
+    ' and options. Secure enables six fixed values (None, lifetime 3, 4 and 5%, 20 years 3 and 5%)
+    ' and Secure_WISE two. InflationType.None and InflationOption.None stay disabled for every
+    ' product.
     Select Case q(0).Product
 
-      Case Product.Universal
+      Case Enums.Product.Universal
         Dim infl As Inflation
-        For infl = Inflation.None To Inflation.ImpactUnlimited
+        For infl = Inflation.None To Inflation.N10Percent100
           Dim x As Int32
           For x = 0 To 1
             ui(14).Choices(infl).Enabled(x) = True
           Next
         Next
         Dim infltype As InflationType
-        For infltype = InflationType.Buyup To InflationType.Rider
+        For infltype = InflationType.Buyup To InflationType.NonBuyup
           Dim x As Int32
           For x = 0 To 1
             ui(15).Choices(infltype).Enabled(x) = True
@@ -574,28 +575,28 @@ Partial Public Class Quote_Inputs_Universal
           Next
         Next
         Dim inflopt As InflationOption
-        For inflopt = InflationOption.Percent100 To InflationOption.PercentSimpleCPI
+        For inflopt = InflationOption.Percent100 To InflationOption.Percent500
           Dim x As Int32
           For x = 0 To 1
-            ui(UI_INFLATION_OPTION).Choices(inflopt).Enabled(x) = True
+            ui(uiEnum.InflationOption).Choices(inflopt).Enabled(x) = True
           Next
         Next
 
-      Case Product.Secure
+      Case Enums.Product.Secure
 
         Dim x As Int32
         For x = 0 To 1
           ui(14).Choices(Inflation.None).Enabled(x) = True
-          ui(14).Choices(Inflation.PercentSimpleCPI).Enabled(x) = True
-          ui(14).Choices(Inflation.PercentueCPI).Enabled(x) = True
-          ui(14).Choices(Inflation.PercentSimpleAnyCPI).Enabled(x) = True
-          ui(14).Choices(Inflation.PercentCompCPI).Enabled(x) = True
-          ui(14).Choices(Inflation.PercentCompAnyCPI).Enabled(x) = True
+          ui(14).Choices(Inflation.NLTPercent300).Enabled(x) = True
+          ui(14).Choices(Inflation.NLTPercent400).Enabled(x) = True
+          ui(14).Choices(Inflation.NLTPercent500).Enabled(x) = True
+          ui(14).Choices(Inflation.N20Percent300).Enabled(x) = True
+          ui(14).Choices(Inflation.N20Percent500).Enabled(x) = True
         Next
 
-      Case Product.Custom
+      Case Enums.Product.Custom
         Dim infl As Inflation
-        For infl = Inflation.None To Inflation.Percent7
+        For infl = Inflation.None To Inflation.B10Percent100
           Dim x As Int32
           For x = 0 To 1
             ui(14).Choices(infl).Enabled(x) = True
@@ -609,16 +610,16 @@ Partial Public Class Quote_Inputs_Universal
           Next
         Next
         Dim inflopt As InflationOption
-        For inflopt = InflationOption.Percent100 To InflationOption.PercentSimpleCPI
+        For inflopt = InflationOption.Percent100 To InflationOption.Percent500
           Dim x As Int32
           For x = 0 To 1
-            ui(UI_INFLATION_OPTION).Choices(inflopt).Enabled(x) = True
+            ui(uiEnum.InflationOption).Choices(inflopt).Enabled(x) = True
           Next
         Next
 
-      Case Product.Custom_WISE
+      Case Enums.Product.Custom_WISE
         Dim infl As Inflation
-        For infl = Inflation.None To Inflation.Percent7
+        For infl = Inflation.None To Inflation.B10Percent100
           Dim x As Int32
           For x = 0 To 1
             ui(14).Choices(infl).Enabled(x) = True
@@ -632,18 +633,18 @@ Partial Public Class Quote_Inputs_Universal
           Next
         Next
         Dim inflopt As InflationOption
-        For inflopt = InflationOption.Percent100 To InflationOption.PercentSimpleCPI
+        For inflopt = InflationOption.Percent100 To InflationOption.Percent500
           Dim x As Int32
           For x = 0 To 1
-            ui(UI_INFLATION_OPTION).Choices(inflopt).Enabled(x) = True
+            ui(uiEnum.InflationOption).Choices(inflopt).Enabled(x) = True
           Next
         Next
 
-      Case Product.Secure_WISE
+      Case Enums.Product.Secure_WISE
         Dim x As Int32
         For x = 0 To 1
-          ui(14).Choices(Inflation.PercentSimpleCPI).Enabled(x) = True
-          ui(14).Choices(Inflation.PercentCompCPI).Enabled(x) = True
+          ui(14).Choices(Inflation.NLTPercent300).Enabled(x) = True
+          ui(14).Choices(Inflation.N20Percent300).Enabled(x) = True
         Next
 
     End Select
@@ -678,7 +679,7 @@ Partial Public Class Quote_Inputs_Universal
       For u = ui(14).Choices.Min To ui(14).Choices.Max
         If ui(14).Choices(aInflationOrder(u)).Enabled(i) Then
           choice += 1
-          If q(i).Product = Product.Universal Then
+          If q(i).Product = Enums.Product.Universal Then
             combo.Properties.Items.Add(ui(14).Choices(aInflationOrder(u)).Fulltext)
           Else
             combo.Properties.Items.Add(ui(14).Choices(aInflationOrder(u)).Text)

@@ -44,7 +44,7 @@ Partial Public Class Quote_Inputs_Universal
         Select Case q(0).State
             ' Connecticut forces cash on before pCash is read, so the enabled flags, the panel
             ' test and the row visibility below all treat cash as offered there.
-            Case State.Connecticut
+            Case Enums.State.Connecticut
                 pCash = True
         End Select
 
@@ -97,12 +97,12 @@ Partial Public Class Quote_Inputs_Universal
         ' example, Custom in California reads "Residential Care Facility Reduction" and "Home Care
         ' Reduction", while WISE and other products use the plain names without "Reduction".
         Select Case q(0).Product
-            Case Product.Secure, Product.Custom
+            Case Enums.Product.Secure, Enums.Product.Custom
                 Select Case q(0).State
-                    Case State.California
+                    Case Enums.State.California
                         AlfLabel.Text = "Residential Care Facility Reduction"
                         HhcLabel.Text = "Home Care Reduction"
-                    Case State.New_Jersey
+                    Case Enums.State.New_Jersey
                         AlfLabel.Text = "Assisted Living Facility Reduction"
                         HhcLabel.Text = "Home Health Care / Adult Day Care"
                     Case Else
@@ -110,7 +110,7 @@ Partial Public Class Quote_Inputs_Universal
                         HhcLabel.Text = "Home Health Care Reduction"
                 End Select
 
-            Case Product.Secure_WISE, Product.Custom_WISE
+            Case Enums.Product.Secure_WISE, Enums.Product.Custom_WISE
                 AlfLabel.Text = "Assisted Living Facility"
                 HhcLabel.Text = "Home Health Care"
 
@@ -126,7 +126,7 @@ Partial Public Class Quote_Inputs_Universal
         ' s is put into the formula text, so Secure in California shows "Cash* = MMB x HC% x 30%"
         ' and Secure in any other state shows "Cash* = MMB x HHC% x 30%".
         s = "HHC%"
-        If q(0).State = State.California Then
+        If q(0).State = Enums.State.California Then
             s = "HC%"
         End If
         ' Secure shows a fixed 30% and Custom a fixed 40% as text, and both hide the cash
@@ -134,7 +134,7 @@ Partial Public Class Quote_Inputs_Universal
         ' Universal does the reverse. Any other product keeps the earlier settings.
         Select Case q(0).Product
 
-            Case Product.Secure, Product.Secure_WISE
+            Case Enums.Product.Secure, Enums.Product.Secure_WISE
                 CashLabelNew.Text = "30%"
                 CashLabelNew.Visible = True
                 CashLabelNew2.Text = "Cash* = MMB x " & s & " x 30%"
@@ -147,7 +147,7 @@ Partial Public Class Quote_Inputs_Universal
 
                 CashGridButton.Visible = False
 
-            Case Product.Custom, Product.Custom_WISE
+            Case Enums.Product.Custom, Enums.Product.Custom_WISE
                 CashLabelNew.Text = "40%"
                 CashLabelNew.Visible = True
                 CashLabelNew2.Text = "Cash* = MMB x " & s & " x 40%"
@@ -160,7 +160,7 @@ Partial Public Class Quote_Inputs_Universal
 
                 CashGridButton.Visible = False
 
-            Case Product.Universal
+            Case Enums.Product.Universal
 
                 CashLabelNew.Visible = False
                 CashLabelNew2.Visible = False
@@ -179,7 +179,7 @@ Partial Public Class Quote_Inputs_Universal
             ' This block runs after the product switch, so in Connecticut it wins for every
             ' product: the cash checkboxes, images and grid button are shown, the percentage label
             ' is hidden and the formula line stays visible.
-            Case State.Connecticut
+            Case Enums.State.Connecticut
                 CashLabelNew.Visible = False
                 CashLabelNew2.Visible = True
 
@@ -213,7 +213,7 @@ Partial Public Class Quote_Inputs_Universal
         ' Connecticut and New York drop spouse security whatever the caller passed, and this
         ' happens before the flag drives the enabling, unchecking, layout and visibility below.
         Select Case q(0).State
-            Case State.Connecticut, State.New_York
+            Case Enums.State.Connecticut, Enums.State.New_York
                 pSpouseSecurity = False
         End Select
 
@@ -299,7 +299,7 @@ Partial Public Class Quote_Inputs_Universal
         End If
         ' The 10-year row is moved only for Universal; for other products it keeps its previous
         ' Top, while its visibility below follows its flag alone.
-        If pSpouseSurvivorshipYears10 = True And q(0).Product = Product.Universal Then
+        If pSpouseSurvivorshipYears10 = True And q(0).Product = Enums.Product.Universal Then
             ys11 = ys11 - 2
             ys22 = ys22 - 2
             SpouseSurvivorshipYears10Label.Top = ys11
@@ -442,7 +442,7 @@ Partial Public Class Quote_Inputs_Universal
         Dim ys11 As Integer = 25 * DPIY  'starting y location
         Dim ys22 As Integer = 29 * DPIY
 
-        If q(0).State = State.California Then
+        If q(0).State = Enums.State.California Then
             pPsb = False
         End If
 
@@ -477,11 +477,11 @@ Partial Public Class Quote_Inputs_Universal
         ' DPIY 1 and only nonforfeiture and partnership on, they land at 25 and 42, with buttons
         ' at 29 and 46.
         Select Case q(0).Product
-            Case Product.Secure_WISE,
-                 Product.Custom_WISE,
-                 Product.Custom,
-                 Product.Secure,
-                 Product.Universal
+            Case Enums.Product.Secure_WISE,
+                 Enums.Product.Custom_WISE,
+                 Enums.Product.Custom,
+                 Enums.Product.Secure,
+                 Enums.Product.Universal
                 If pNonforfeitureSBP = True Then
                     NonforfeitureSBPGridButton.Top = ys22
                     NonforfeitureSBPLabel.Top = ys11
@@ -549,8 +549,8 @@ Partial Public Class Quote_Inputs_Universal
         ' In Connecticut, MMBx3LessClaims is never offered, and None is also dropped for Secure.
         Select Case q(0).State
 
-            Case State.Connecticut
-                If q(0).Product = Product.Secure Then
+            Case Enums.State.Connecticut
+                If q(0).Product = Enums.Product.Secure Then
                     pNone = False
                 End If
 

@@ -622,4 +622,193 @@ Partial Class Quote_Inputs_Universal
         Me.InflationTypeGridButton.Size = New System.Drawing.Size(19, 11)
     End Sub
 
+    ''' <summary>
+    ''' Sets up the inflation panel's grid buttons, the second insured's rate label, the buy-up note,
+    ''' the term images, the first insured's trackbar and the start of the second's, on the pattern of
+    ''' their twins.
+    ''' </summary>
+    Private Sub InitializeComponentPart13()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Quote_Inputs_Universal))
+        Dim SuperToolTip1 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip
+        Dim ToolTipTitleItem1 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem
+        Dim ToolTipItem1 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem
+        Dim TrackBarLabel1 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel2 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel3 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel4 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel5 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel6 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel7 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel8 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel9 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel10 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel11 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel12 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel13 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel14 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel15 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel16 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        Dim TrackBarLabel17 As DevExpress.XtraEditors.Repository.TrackBarLabel = New DevExpress.XtraEditors.Repository.TrackBarLabel()
+        SuperToolTip1.AllowHtmlText = DevExpress.Utils.DefaultBoolean.[True]
+        ToolTipTitleItem1.Appearance.Image = CType(resources.GetObject("resource.Image2"), System.Drawing.Image)
+        ToolTipTitleItem1.Appearance.Options.UseImage = True
+        ToolTipTitleItem1.Image = CType(resources.GetObject("ToolTipTitleItem12.Image"), System.Drawing.Image)
+        ToolTipTitleItem1.Text = "Show in the Premium Table"
+        ToolTipItem1.LeftIndent = 6
+        ToolTipItem1.Text = resources.GetString("ToolTipItem12.Text")
+        SuperToolTip1.Items.Add(ToolTipTitleItem1)
+        SuperToolTip1.Items.Add(ToolTipItem1)
+        Me.InflationTypeGridButton.SuperTip = SuperToolTip1
+        Me.InflationTypeGridButton.TabIndex = 240
+        Me.InflationTypeGridButton.TabStop = False
+        Me.InflationTypeGridButton.ToolTipController = Me.GridToolTipController
+        '
+        'InflationOptionGridButton
+        '
+        Me.InflationOptionGridButton.AllowFocus = False
+        Me.InflationOptionGridButton.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.InflationOptionGridButton.Appearance.Options.UseBackColor = True
+        Me.InflationOptionGridButton.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Office2003
+        Me.InflationOptionGridButton.ImageIndex = 0
+        Me.InflationOptionGridButton.ImageList = Me.ImageList1
+        Me.InflationOptionGridButton.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.InflationOptionGridButton.Location = New System.Drawing.Point(137, 7)
+        Me.InflationOptionGridButton.Name = "InflationOptionGridButton"
+        Me.InflationOptionGridButton.Size = New System.Drawing.Size(19, 11)
+        Me.InflationOptionGridButton.SuperTip = SuperToolTip1
+        Me.InflationOptionGridButton.TabIndex = 240
+        Me.InflationOptionGridButton.TabStop = False
+        Me.InflationOptionGridButton.ToolTipController = Me.GridToolTipController
+        '
+        'InflationTermGridButton
+        '
+        Me.InflationTermGridButton.AllowFocus = False
+        Me.InflationTermGridButton.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.InflationTermGridButton.Appearance.Options.UseBackColor = True
+        Me.InflationTermGridButton.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Office2003
+        Me.InflationTermGridButton.ImageIndex = 0
+        Me.InflationTermGridButton.ImageList = Me.ImageList1
+        Me.InflationTermGridButton.ImageLocation = DevExpress.XtraEditors.ImageLocation.MiddleCenter
+        Me.InflationTermGridButton.Location = New System.Drawing.Point(3, 7)
+        Me.InflationTermGridButton.Name = "InflationTermGridButton"
+        Me.InflationTermGridButton.Size = New System.Drawing.Size(19, 11)
+        Me.InflationTermGridButton.SuperTip = SuperToolTip1
+        Me.InflationTermGridButton.TabIndex = 240
+        Me.InflationTermGridButton.TabStop = False
+        Me.InflationTermGridButton.ToolTipController = Me.GridToolTipController
+        '
+        'sinflationOptionLabel
+        '
+        Me.sinflationOptionLabel.Appearance.BackColor = System.Drawing.Color.Moccasin
+        Me.sinflationOptionLabel.Appearance.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.sinflationOptionLabel.Appearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(198, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(114, Byte), Integer))
+        Me.sinflationOptionLabel.Appearance.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.sinflationOptionLabel.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.sinflationOptionLabel.Appearance.Image = CType(resources.GetObject("sinflationOptionLabel.Appearance.Image"), System.Drawing.Image)
+        Me.sinflationOptionLabel.Appearance.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.sinflationOptionLabel.Appearance.ImageIndex = 4
+        Me.sinflationOptionLabel.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.sinflationOptionLabel.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Bottom
+        Me.sinflationOptionLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.sinflationOptionLabel.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        Me.sinflationOptionLabel.ImageAlignToText = DevExpress.XtraEditors.ImageAlignToText.TopCenter
+        Me.sinflationOptionLabel.Location = New System.Drawing.Point(260, 56)
+        Me.sinflationOptionLabel.Name = "sinflationOptionLabel"
+        Me.sinflationOptionLabel.Padding = New System.Windows.Forms.Padding(3)
+        Me.sinflationOptionLabel.Size = New System.Drawing.Size(55, 45)
+        Me.sinflationOptionLabel.TabIndex = 253
+        Me.sinflationOptionLabel.Text = "9.00%"
+        '
+        'buyupLabel
+        '
+        Me.buyupLabel.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.buyupLabel.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.buyupLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
+        Me.buyupLabel.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
+        Me.buyupLabel.Location = New System.Drawing.Point(100, 140)
+        Me.buyupLabel.Name = "buyupLabel"
+        Me.buyupLabel.Size = New System.Drawing.Size(215, 19)
+        Me.buyupLabel.TabIndex = 254
+        Me.buyupLabel.Text = "* Rate closes the gap in the Buy-Up benefit"
+        Me.buyupLabel.Visible = False
+        '
+        'cInflationTermImage
+        '
+        Me.cInflationTermImage.EditValue = CType(resources.GetObject("cInflationTermImage.EditValue"), Object)
+        Me.cInflationTermImage.Location = New System.Drawing.Point(65, 25)
+        Me.cInflationTermImage.Name = "cInflationTermImage"
+        Me.cInflationTermImage.Properties.AllowFocused = False
+        Me.cInflationTermImage.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.cInflationTermImage.Properties.Appearance.Options.UseBackColor = True
+        Me.cInflationTermImage.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.cInflationTermImage.Properties.ShowMenu = False
+        Me.cInflationTermImage.Size = New System.Drawing.Size(16, 16)
+        Me.cInflationTermImage.TabIndex = 0
+        '
+        'sInflationTermImage
+        '
+        Me.sInflationTermImage.EditValue = CType(resources.GetObject("sInflationTermImage.EditValue"), Object)
+        Me.sInflationTermImage.Location = New System.Drawing.Point(82, 25)
+        Me.sInflationTermImage.Name = "sInflationTermImage"
+        Me.sInflationTermImage.Properties.AllowFocused = False
+        Me.sInflationTermImage.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.sInflationTermImage.Properties.Appearance.Options.UseBackColor = True
+        Me.sInflationTermImage.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.sInflationTermImage.Properties.ShowMenu = False
+        Me.sInflationTermImage.Size = New System.Drawing.Size(16, 16)
+        Me.sInflationTermImage.TabIndex = 0
+        '
+        'cInflationTrackbar
+        '
+        Me.cInflationTrackbar.EditValue = 8
+        Me.cInflationTrackbar.Location = New System.Drawing.Point(169, 43)
+        Me.cInflationTrackbar.Name = "cInflationTrackbar"
+        TrackBarLabel1.Label = "1.00%"
+        TrackBarLabel2.Label = "1.25%"
+        TrackBarLabel2.Value = 1
+        TrackBarLabel3.Label = "1.50%"
+        TrackBarLabel3.Value = 2
+        TrackBarLabel4.Label = "1.75%"
+        TrackBarLabel4.Value = 3
+        TrackBarLabel5.Label = "2.00%"
+        TrackBarLabel5.Value = 4
+        TrackBarLabel6.Label = "2.25%"
+        TrackBarLabel6.Value = 5
+        TrackBarLabel7.Label = "2.50%"
+        TrackBarLabel7.Value = 6
+        TrackBarLabel8.Label = "2.75%"
+        TrackBarLabel8.Value = 7
+        TrackBarLabel9.Label = "3.00%"
+        TrackBarLabel9.Value = 8
+        TrackBarLabel10.Label = "3.25%"
+        TrackBarLabel10.Value = 9
+        TrackBarLabel11.Label = "3.50%"
+        TrackBarLabel11.Value = 10
+        TrackBarLabel12.Label = "3.75%"
+        TrackBarLabel12.Value = 11
+        TrackBarLabel13.Label = "4.00%"
+        TrackBarLabel13.Value = 12
+        TrackBarLabel14.Label = "4.25%"
+        TrackBarLabel14.Value = 13
+        TrackBarLabel15.Label = "4.50%"
+        TrackBarLabel15.Value = 14
+        TrackBarLabel16.Label = "4.75%"
+        TrackBarLabel16.Value = 15
+        TrackBarLabel17.Label = "5.00%"
+        TrackBarLabel17.Value = 16
+        Me.cInflationTrackbar.Properties.Labels.AddRange(New DevExpress.XtraEditors.Repository.TrackBarLabel() {TrackBarLabel1, TrackBarLabel2, TrackBarLabel3, TrackBarLabel4, TrackBarLabel5, TrackBarLabel6, TrackBarLabel7, TrackBarLabel8, TrackBarLabel9, TrackBarLabel10, TrackBarLabel11, TrackBarLabel12, TrackBarLabel13, TrackBarLabel14, TrackBarLabel15, TrackBarLabel16, TrackBarLabel17})
+        Me.cInflationTrackbar.Properties.LargeChange = 4
+        Me.cInflationTrackbar.Properties.LookAndFeel.SkinName = "Custom"
+        Me.cInflationTrackbar.Properties.Maximum = 16
+        Me.cInflationTrackbar.Properties.Orientation = System.Windows.Forms.Orientation.Vertical
+        Me.cInflationTrackbar.Properties.Tag = "0"
+        Me.cInflationTrackbar.Properties.TickStyle = System.Windows.Forms.TickStyle.TopLeft
+        Me.cInflationTrackbar.Size = New System.Drawing.Size(34, 93)
+        Me.cInflationTrackbar.TabIndex = 250
+        Me.cInflationTrackbar.Value = 8
+        Me.sInflationTrackbar.EditValue = 8
+        Me.sInflationTrackbar.Location = New System.Drawing.Point(224, 43)
+        Me.sInflationTrackbar.Name = "sInflationTrackbar"
+    End Sub
+
 End Class

@@ -217,6 +217,41 @@ Partial Public Class Quote_Inputs_Universal
         BirthdayLast30Days
         Birthdate
     End Enum
+    ''' <summary>
+    ''' The same keys as uiEnum under the names of the option tabs, for indexing ui by tab.
+    ''' </summary>
+    Private Enum uiText
+        ClientTab = uiEnum.Client
+        Age1Tab = uiEnum.Age
+        MaximumBenefitsMmbTab = uiEnum.Mmb
+        MlbTab = uiEnum.Mlb
+        PartnersTab = uiEnum.Partners
+        AssociationDiscountTab = uiEnum.AssociationDiscount
+        CommonEmployerDiscountTab = uiEnum.CommonEmployerDiscount
+        ProducerDiscountTab = uiEnum.ProducerDiscount
+        SexTab = uiEnum.Sex
+        RateclassTab = uiEnum.Rateclass
+        ModeTab = uiEnum.Mode
+        Bene = uiEnum.BenefitPeriod
+        Elim = uiEnum.Elim
+        InflationTab = uiEnum.Inflation
+        InflationTypeTab = uiEnum.InflationType
+        InflationTermTab = uiEnum.InflationTerm
+        InflationOptionTab = uiEnum.InflationOption
+        HhcElimWaiverTab = uiEnum.HhcElimWaiver
+        NfoTab = uiEnum.Nfo
+        SpouseSurvivorshipTab = uiEnum.Survivorship
+        RopTab = uiEnum.Rop
+        LpoTab = uiEnum.Lpo
+        SpouseSecurityTab = uiEnum.Security
+        HhcProfTab = uiEnum.Hhc
+        HhcTab = uiEnum.HhcPercent
+        AlfTab = uiEnum.Alf
+        CashTab = uiEnum.Cash
+        SpouseSharedCareTab = uiEnum.SharedCare
+        PartnershipTab = uiEnum.Partnership
+        SpouseWaiverTab = uiEnum.JointWop
+    End Enum
 #End Region
 
 #Region "mmb mlb"

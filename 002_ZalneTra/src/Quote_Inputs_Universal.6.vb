@@ -158,8 +158,8 @@ Partial Public Class Quote_Inputs_Universal
                 ' All five branches set the same state panel and combo widths, scaled by DPIX: 248
                 ' times a DPIX of 1.25 gives 310.
                 StateGroupPanel.Width = 248 * DPIX
-                State.Width = 190 * DPIX
-                Product.Width = 190 * DPIX
+                Me.State.Width = 190 * DPIX
+                Me.Product.Width = 190 * DPIX
 
             Case MoORateEngine.Enums.Product.Custom
                 InflationPickerButtonCustom.Visible = True
@@ -224,8 +224,8 @@ Partial Public Class Quote_Inputs_Universal
                 cSpouseSurvivorshipYears10.Visible = False
                 sSpouseSurvivorshipYears10.Visible = False
                 StateGroupPanel.Width = 248 * DPIX
-                State.Width = 190 * DPIX
-                Product.Width = 190 * DPIX
+                Me.State.Width = 190 * DPIX
+                Me.Product.Width = 190 * DPIX
 
             Case MoORateEngine.Enums.Product.Universal
                 ' Universal is the only product that hides the target-premium button, and it
@@ -285,8 +285,8 @@ Partial Public Class Quote_Inputs_Universal
                 setModeAvailable(True, True, True, True)
                 setPolicyMaxAvailable()
                 StateGroupPanel.Width = 248 * DPIX
-                State.Width = 190 * DPIX
-                Product.Width = 190 * DPIX
+                Me.State.Width = 190 * DPIX
+                Me.Product.Width = 190 * DPIX
 
             Case MoORateEngine.Enums.Product.Secure_WISE
                 InflationPickerButtonSecure.Visible = False
@@ -348,8 +348,8 @@ Partial Public Class Quote_Inputs_Universal
                 cSpouseSurvivorshipYears10.Visible = False
                 sSpouseSurvivorshipYears10.Visible = False
                 StateGroupPanel.Width = 248 * DPIX
-                State.Width = 190 * DPIX
-                Product.Width = 190 * DPIX
+                Me.State.Width = 190 * DPIX
+                Me.Product.Width = 190 * DPIX
 
             ' Custom_WISE keeps Custom's amounts, warning panels and spouse options but drops
             ' discounts and return of premium as Secure_WISE does.
@@ -408,8 +408,8 @@ Partial Public Class Quote_Inputs_Universal
                 cSpouseSurvivorshipYears10.Visible = False
                 sSpouseSurvivorshipYears10.Visible = False
                 StateGroupPanel.Width = 248 * DPIX
-                State.Width = 190 * DPIX
-                Product.Width = 190 * DPIX
+                Me.State.Width = 190 * DPIX
+                Me.Product.Width = 190 * DPIX
 
         End Select
         ' Quote type and spouse checks run after the branch, so they see the options for the new

@@ -4,26 +4,26 @@ Partial Class Quote_Inputs_Universal
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     ''' <summary>
-    ''' Computes each insured's benefit maximums from the factors in userQuoteInputs and
-    ''' quoteOptions. It then writes the per-insured values and their sums into the labels: index 0
+    ''' Computes each insured's benefit maximums from the factors in o (the outputs) and
+    ''' q (the inputs). It then writes the per-insured values and their sums into the labels: index 0
     ''' feeds the c-prefixed controls, index 1 the s-prefixed ones, and t-prefixed labels get the
     ''' totals. It also rewrites hhcMaxLabel, so it must run after the product, quote type, state
-    ''' and HHC selections in quoteOptions are current. Both indexes are read every time, so both
+    ''' and HHC selections in q are current. Both indexes are read every time, so both
     ''' arrays need at least two entries even when one insured is quoted.
     ''' </summary>
     Private Sub UpdatePolicyMax()
         'Calculate the monthly dollar amount max bens based on the factors.
         'Then, write out the values.
 
-        Dim cTotPolicyMax As Decimal = userQuoteInputs(0).MaximumLifetimeBenefit.Factor
+        Dim cTotPolicyMax As Decimal = o(0).MaximumLifetimeBenefit.Factor
         ' The lifetime maximum is shown exactly as the factor holds it; unlike ALF and HHC it is
         ' not derived from the monthly benefit.
-        Dim sTotPolicyMax As Decimal = userQuoteInputs(1).MaximumLifetimeBenefit.Factor
+        Dim sTotPolicyMax As Decimal = o(1).MaximumLifetimeBenefit.Factor
 
         ' Cash maximums also come straight from the factor with no rounding, so any cents are only
         ' dropped by the display format later.
-        Dim cTotCashMax As Decimal = userQuoteInputs(0).MonthlyCashBenefit.Factor
-        Dim sTotCashMax As Decimal = userQuoteInputs(1).MonthlyCashBenefit.Factor
+        Dim cTotCashMax As Decimal = o(0).MonthlyCashBenefit.Factor
+        Dim sTotCashMax As Decimal = o(1).MonthlyCashBenefit.Factor
 
         Dim cAlfMax As Decimal
         Dim sAlfMax As Decimal
@@ -33,8 +33,8 @@ Partial Class Quote_Inputs_Universal
 
         ' The monthly benefit factor is the base that the ALF and HHC maximums below are
         ' multiplied from, and the divisor for benefit years.
-        Dim cMmb As Decimal = userQuoteInputs(0).MaximumMonthlyBenefit.Factor
-        Dim sMmb As Decimal = userQuoteInputs(1).MaximumMonthlyBenefit.Factor
+        Dim cMmb As Decimal = o(0).MaximumMonthlyBenefit.Factor
+        Dim sMmb As Decimal = o(1).MaximumMonthlyBenefit.Factor
 
         ' Years stay zero when the monthly benefit factor is not positive, and the display then
         ' shows 0.00.
@@ -44,12 +44,12 @@ Partial Class Quote_Inputs_Universal
         Dim tMaxDisplayFormat As String
 
         '12/15/2015 don't include reserve of ALF for this newly calc'd quote
-        cAlfMax = Math.Round(cMmb * getAlfFactor(quoteOptions(0).AlfOption), 0, MidpointRounding.AwayFromZero)
+        cAlfMax = Math.Round(cMmb * getAlfFactor(q(0).AlfOption), 0, MidpointRounding.AwayFromZero)
         ' The ALF maximum is the monthly benefit times the factor getAlfFactor returns for that
         ' insured's AlfOption, rounded to whole dollars with midpoints going away from zero. A
         ' product of 2000.5 becomes 2001, where the default banker's rounding would give 2000. The
-        ' line above does the same for the first insured with quoteOptions(0).
-        sAlfMax = Math.Round(sMmb * getAlfFactor(quoteOptions(1).AlfOption), 0, MidpointRounding.AwayFromZero)
+        ' line above does the same for the first insured with q(0).
+        sAlfMax = Math.Round(sMmb * getAlfFactor(q(1).AlfOption), 0, MidpointRounding.AwayFromZero)
 
         ' Both HHC values start at zero, but every branch below assigns both, so this is only a
         ' starting value.
@@ -62,16 +62,16 @@ Partial Class Quote_Inputs_Universal
 
         ' Only the Custom, Custom_WISE and Universal products split HHC into professional and
         ' basic; any other product takes the final Else with the generic label wording.
-        If (quoteOptions(0).Product = Product.Custom OrElse quoteOptions(0).Product = Product.Custom_WISE) Or quoteOptions(0).Product = Product.Universal Then
+        If (q(0).Product = Enums.Product.Custom OrElse q(0).Product = Enums.Product.Custom_WISE) Or q(0).Product = Enums.Product.Universal Then
             ' With QuoteType.Two, professional HHC applies only when both insureds chose it; if
             ' either did not, both fall to basic. With any other quote type, the first insured's
             ' choice alone decides.
-            If (quoteOptions(0).QuoteType = QuoteType.Two) Then
-                If quoteOptions(0).Hhc = Hhc.Professional AndAlso quoteOptions(1).Hhc = Hhc.Professional Then
+            If (q(0).QuoteType = QuoteType.Two) Then
+                If q(0).Hhc = Hhc.Professional AndAlso q(1).Hhc = Hhc.Professional Then
                     basicHhc = True
                 End If
             Else
-                If quoteOptions(0).Hhc = Hhc.Professional Then
+                If q(0).Hhc = Hhc.Professional Then
                     basicHhc = True
                 End If
             End If
@@ -79,15 +79,15 @@ Partial Class Quote_Inputs_Universal
             If basicHhc Then
                 ' Each insured's own Hhc selection is passed to getHhcFactor. With a quote type
                 ' other than Two, the second insured's factor therefore follows
-                ' quoteOptions(1).Hhc even though only quoteOptions(0) was tested.
-                cTotHhcMax = Math.Round(cMmb * getHhcFactor(quoteOptions(0).HhcOption, quoteOptions(0).Hhc), 0, MidpointRounding.AwayFromZero)
-                sTotHhcMax = Math.Round(sMmb * getHhcFactor(quoteOptions(1).HhcOption, quoteOptions(1).Hhc), 0, MidpointRounding.AwayFromZero)
+                ' q(1).Hhc even though only q(0) was tested.
+                cTotHhcMax = Math.Round(cMmb * getHhcFactor(q(0).HhcOption, q(0).Hhc), 0, MidpointRounding.AwayFromZero)
+                sTotHhcMax = Math.Round(sMmb * getHhcFactor(q(1).HhcOption, q(1).Hhc), 0, MidpointRounding.AwayFromZero)
                 ' The label wording depends only on the first insured's state: California and New
                 ' Jersey each get their own text, and every other state shares the default.
-                Select Case quoteOptions(0).State
-                    Case State.California
+                Select Case q(0).State
+                    Case Enums.State.California
                         hhcMaxLabel.Text = "Professional HC (Monthly)"
-                    Case State.New_Jersey
+                    Case Enums.State.New_Jersey
                         hhcMaxLabel.Text = "Prof. HHC/ADC (Monthly)"
                     Case Else
                         hhcMaxLabel.Text = "Professional HHC (Monthly)"
@@ -95,12 +95,12 @@ Partial Class Quote_Inputs_Universal
             Else
                 ' Hhc.Basic is passed for both insureds whatever each selected. In a two-insured
                 ' quote, one Professional choice is therefore computed as basic for both.
-                cTotHhcMax = Math.Round(cMmb * getHhcFactor(quoteOptions(0).HhcOption, Hhc.Basic), 0, MidpointRounding.AwayFromZero)
-                sTotHhcMax = Math.Round(sMmb * getHhcFactor(quoteOptions(1).HhcOption, Hhc.Basic), 0, MidpointRounding.AwayFromZero)
-                Select Case quoteOptions(0).State
-                    Case State.California
+                cTotHhcMax = Math.Round(cMmb * getHhcFactor(q(0).HhcOption, Hhc.Basic), 0, MidpointRounding.AwayFromZero)
+                sTotHhcMax = Math.Round(sMmb * getHhcFactor(q(1).HhcOption, Hhc.Basic), 0, MidpointRounding.AwayFromZero)
+                Select Case q(0).State
+                    Case Enums.State.California
                         hhcMaxLabel.Text = "Basic HC (Monthly)"
-                    Case State.New_Jersey
+                    Case Enums.State.New_Jersey
                         hhcMaxLabel.Text = "Basic HHC/ADC (Monthly)"
                     Case Else
                         hhcMaxLabel.Text = "Basic HHC (Monthly)"
@@ -109,12 +109,12 @@ Partial Class Quote_Inputs_Universal
         Else
             ' Products outside the three above use each insured's selected HHC level directly,
             ' with neutral label wording.
-            cTotHhcMax = Math.Round(cMmb * getHhcFactor(quoteOptions(0).HhcOption, quoteOptions(0).Hhc), 0, MidpointRounding.AwayFromZero)
-            sTotHhcMax = Math.Round(sMmb * getHhcFactor(quoteOptions(1).HhcOption, quoteOptions(1).Hhc), 0, MidpointRounding.AwayFromZero)
-            Select Case quoteOptions(0).State
-                Case State.California
+            cTotHhcMax = Math.Round(cMmb * getHhcFactor(q(0).HhcOption, q(0).Hhc), 0, MidpointRounding.AwayFromZero)
+            sTotHhcMax = Math.Round(sMmb * getHhcFactor(q(1).HhcOption, q(1).Hhc), 0, MidpointRounding.AwayFromZero)
+            Select Case q(0).State
+                Case Enums.State.California
                     hhcMaxLabel.Text = "HC Benefit (Monthly)"
-                Case State.New_Jersey
+                Case Enums.State.New_Jersey
                     hhcMaxLabel.Text = "HHC/ADC Benefit (Monthly)"
                 Case Else
                     hhcMaxLabel.Text = "HHC Benefit (Monthly)"
@@ -124,12 +124,12 @@ Partial Class Quote_Inputs_Universal
         ' Benefit years are the lifetime maximum divided by the monthly maximum, divided by 12:
         ' 180,000 / 5,000 / 12 = 3.00. The guard skips a zero or negative monthly factor, because
         ' Decimal division by zero would throw.
-        If userQuoteInputs(0).MaximumMonthlyBenefit.Factor > 0 Then
-            years = userQuoteInputs(0).MaximumLifetimeBenefit.Factor / userQuoteInputs(0).MaximumMonthlyBenefit.Factor / 12
+        If o(0).MaximumMonthlyBenefit.Factor > 0 Then
+            years = o(0).MaximumLifetimeBenefit.Factor / o(0).MaximumMonthlyBenefit.Factor / 12
         End If
 
-        If userQuoteInputs(1).MaximumMonthlyBenefit.Factor > 0 Then
-            sYears = userQuoteInputs(1).MaximumLifetimeBenefit.Factor / userQuoteInputs(1).MaximumMonthlyBenefit.Factor / 12
+        If o(1).MaximumMonthlyBenefit.Factor > 0 Then
+            sYears = o(1).MaximumLifetimeBenefit.Factor / o(1).MaximumMonthlyBenefit.Factor / 12
         End If
 
         ' "0.00" always shows two decimals, so 3.333 displays as 3.33, and a one-month result of
@@ -178,12 +178,12 @@ Partial Class Quote_Inputs_Universal
     End Function
 
     ''' <summary>
-    ''' Highlights the MMB row for both insureds, marking the CS.Couple side and then the CS.Spouse
+    ''' Highlights the MMB row for both insureds, marking the Client side and then the Spouse
     ''' side.
     ''' </summary>
     Private Sub markMmbBoth()
-        markMmbAll(CS.Couple)
-        markMmbAll(CS.Spouse)
+        markMmbAll(Client)
+        markMmbAll(Spouse)
     End Sub
     ''' <summary>
     ''' Passes straight to markMmb; it follows the Both/All/single layering of the other field
@@ -193,13 +193,13 @@ Partial Class Quote_Inputs_Universal
         markMmb(insured)
     End Sub
     ''' <summary>
-    ''' Turns the shared row label and one insured's editor yellow. CS.Couple marks the c-prefixed
+    ''' Turns the shared row label and one insured's editor yellow. Client marks the c-prefixed
     ''' editor and any other value marks the s-prefixed one. Nothing is reset here, so clearMmb must
     ''' run first if earlier highlights should go.
     ''' </summary>
     Private Sub markMmb(ByVal insured As Integer)
         MaximumBenefitsMmbLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             Me.cMmb.BackColor = Color.Yellow
         Else
             Me.sMmb.BackColor = Color.Yellow
@@ -219,19 +219,19 @@ Partial Class Quote_Inputs_Universal
     ''' Highlights the lifetime benefit row for both insureds, in the same way as the MMB group.
     ''' </summary>
     Private Sub markmlbBoth()
-        markMlbAll(CS.Couple)
-        markMlbAll(CS.Spouse)
+        markMlbAll(Client)
+        markMlbAll(Spouse)
     End Sub
     Private Sub markMlbAll(ByVal insured As Integer)
         markMlb(insured)
     End Sub
     ''' <summary>
-    ''' CS.Couple selects cMlb; any other insured value selects sMlb, and the shared row label is
+    ''' Client selects cMlb; any other insured value selects sMlb, and the shared row label is
     ''' marked either way.
     ''' </summary>
     Private Sub markMlb(ByVal insured As Integer)
         MaximumBenefitsMlbLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             Me.cMlb.BackColor = Color.Yellow
         Else
             Me.sMlb.BackColor = Color.Yellow
@@ -243,7 +243,7 @@ Partial Class Quote_Inputs_Universal
     ''' </summary>
     Private Sub markYears(ByVal insured As Integer)
         YearsLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             Me.cYears.BackColor = Color.Yellow
         Else
             Me.sYears.BackColor = Color.Yellow
@@ -272,8 +272,8 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markAgeBoth()
         ' Highlights the age row for the c side and then the s side.
-        markAgeAll(CS.Couple)
-        markAgeAll(CS.Spouse)
+        markAgeAll(Client)
+        markAgeAll(Spouse)
     End Sub
     Private Sub markAgeAll(ByVal insured As Integer)
         markAge(insured)
@@ -285,7 +285,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markAge(ByVal insured As Integer)
         AgeLabel.BackColor = Color.Yellow
         AgeRatedLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             Me.cAgeContainerEdit.BackColor = Color.Yellow
         Else
             Me.sAgeContainerEdit.BackColor = Color.Yellow
@@ -318,13 +318,13 @@ Partial Class Quote_Inputs_Universal
     End Sub
     ''' <summary>
     ''' BringToFront moves the label and the chosen control to the top of their parent's z-order, so
-    ''' overlapping sibling controls do not hide the yellow. CS.Couple marks the c-prefixed option;
+    ''' overlapping sibling controls do not hide the yellow. Client marks the c-prefixed option;
     ''' any other value marks the s-prefixed one.
     ''' </summary>
     Private Sub markPartnersBothInsured(ByVal insured As Integer)
         PartnersBothInsuredLabel.BringToFront()
         PartnersBothInsuredLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cPartnersBothInsured.BringToFront()
             cPartnersBothInsured.BackColor = Color.Yellow
         Else
@@ -333,24 +333,24 @@ Partial Class Quote_Inputs_Universal
         End If
     End Sub
     ''' <summary>
-    ''' Only the CS.Couple side has a control to mark here; for any other insured value only the row
+    ''' Only the Client side has a control to mark here; for any other insured value only the row
     ''' label is highlighted.
     ''' </summary>
     Private Sub markPartnersOneInsured(ByVal insured As Integer)
         PartnersOneInsuredLabel.BringToFront()
         PartnersOneInsuredLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cPartnersOneInsured.BringToFront()
             cPartnersOneInsured.BackColor = Color.Yellow
         End If
     End Sub
     ''' <summary>
-    ''' Works like the one-insured row: a value other than CS.Couple highlights the label alone.
+    ''' Works like the one-insured row: a value other than Client highlights the label alone.
     ''' </summary>
     Private Sub markPartnersNone(ByVal insured As Integer)
         PartnersNoneLabel.BringToFront()
         PartnersNoneLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cPartnersNone.BringToFront()
             cPartnersNone.BackColor = Color.Yellow
         End If
@@ -363,8 +363,8 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markAssociationDiscountBoth()
         ' Marks the association discount for the c side and then the s side.
-        markAssociationDiscountAll(CS.Couple)
-        markAssociationDiscountAll(CS.Spouse)
+        markAssociationDiscountAll(Client)
+        markAssociationDiscountAll(Spouse)
     End Sub
     Private Sub markAssociationDiscountAll(ByVal insured As Integer)
         markAssociationDiscount(insured)
@@ -376,7 +376,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markAssociationDiscount(ByVal insured As Integer)
         AssociationDiscountLabel.BringToFront()
         AssociationDiscountLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cAssociationDiscount.BringToFront()
             cAssociationDiscount.BackColor = Color.Yellow
         Else
@@ -401,20 +401,20 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markCommonEmployerDiscountBoth()
         ' Marks the common employer discount for both insureds in turn.
-        markCommonEmployerDiscountAll(CS.Couple)
-        markCommonEmployerDiscountAll(CS.Spouse)
+        markCommonEmployerDiscountAll(Client)
+        markCommonEmployerDiscountAll(Spouse)
     End Sub
     Private Sub markCommonEmployerDiscountAll(ByVal insured As Integer)
         markCommonEmployerDiscount(insured)
     End Sub
     ''' <summary>
-    ''' CS.Couple selects the c-prefixed control and any other value the s-prefixed one; the row
+    ''' Client selects the c-prefixed control and any other value the s-prefixed one; the row
     ''' label is raised and colored every time.
     ''' </summary>
     Private Sub markCommonEmployerDiscount(ByVal insured As Integer)
         CommonEmployerDiscountLabel.BringToFront()
         CommonEmployerDiscountLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cCommonEmployerDiscount.BringToFront()
             cCommonEmployerDiscount.BackColor = Color.Yellow
         Else
@@ -438,20 +438,20 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markProducerDiscountBoth()
         ' Marks the producer discount for both insureds in turn.
-        markProducerDiscountAll(CS.Couple)
-        markProducerDiscountAll(CS.Spouse)
+        markProducerDiscountAll(Client)
+        markProducerDiscountAll(Spouse)
     End Sub
     Private Sub markProducerDiscountAll(ByVal insured As Integer)
         markProducerDiscount(insured)
     End Sub
     ''' <summary>
     ''' Same pattern as the other discounts: the label is always marked, plus one side chosen by
-    ''' comparing with CS.Couple.
+    ''' comparing with Client.
     ''' </summary>
     Private Sub markProducerDiscount(ByVal insured As Integer)
         ProducerDiscountLabel.BringToFront()
         ProducerDiscountLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cProducerDiscount.BringToFront()
             cProducerDiscount.BackColor = Color.Yellow
         Else
@@ -475,8 +475,8 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markSexBoth()
         ' Flags both sex options on both sides, four controls plus two labels in all.
-        markSexAll(CS.Couple)
-        markSexAll(CS.Spouse)
+        markSexAll(Client)
+        markSexAll(Spouse)
     End Sub
     ''' <summary>
     ''' Marks both the male and female options, so the whole choice is highlighted rather than a
@@ -492,7 +492,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markSexMale(ByVal insured As Integer)
         SexMaleLabel.BringToFront()
         SexMaleLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cSexMale.BringToFront()
             cSexMale.BackColor = Color.Yellow
         Else
@@ -503,7 +503,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markSexFemale(ByVal insured As Integer)
         SexFemaleLabel.BringToFront()
         SexFemaleLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cSexFemale.BringToFront()
             cSexFemale.BackColor = Color.Yellow
         Else
@@ -530,8 +530,8 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markRateclassBoth()
         ' Flags every rate class option for both insureds.
-        markRateclassAll(CS.Couple)
-        markRateclassAll(CS.Spouse)
+        markRateclassAll(Client)
+        markRateclassAll(Spouse)
     End Sub
     ''' <summary>
     ''' Marks all four rate class options for one insured, so the whole choice is highlighted
@@ -545,12 +545,12 @@ Partial Class Quote_Inputs_Universal
     End Sub
     ''' <summary>
     ''' Each rate class method raises its row label and the matching c or s control, chosen by
-    ''' comparing with CS.Couple.
+    ''' comparing with Client.
     ''' </summary>
     Private Sub markRateclassClassPreferred(ByVal insured As Integer)
         RateclassClassPreferredLabel.BringToFront()
         RateclassClassPreferredLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cRateclassPreferred.BringToFront()
             cRateclassPreferred.BackColor = Color.Yellow
         Else
@@ -561,7 +561,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markRateclassClassSelect(ByVal insured As Integer)
         RateclassClassSelectLabel.BringToFront()
         RateclassClassSelectLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cRateclassSelect.BringToFront()
             cRateclassSelect.BackColor = Color.Yellow
         Else
@@ -572,7 +572,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markRateclassClassI(ByVal insured As Integer)
         RateclassClassILabel.BringToFront()
         RateclassClassILabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cRateclassClassI.BringToFront()
             cRateclassClassI.BackColor = Color.Yellow
         Else
@@ -583,7 +583,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markRateclassClassII(ByVal insured As Integer)
         RateclassClassIILabel.BringToFront()
         RateclassClassIILabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cRateclassClassII.BringToFront()
             cRateclassClassII.BackColor = Color.Yellow
         Else
@@ -617,8 +617,8 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markModeBoth()
         ' Flags every payment mode option for both insureds.
-        markModeAll(CS.Couple)
-        markModeAll(CS.Spouse)
+        markModeAll(Client)
+        markModeAll(Spouse)
     End Sub
     ''' <summary>
     ''' Marks annual, semi-annual, quarterly and monthly together for one insured.
@@ -631,12 +631,12 @@ Partial Class Quote_Inputs_Universal
     End Sub
     ''' <summary>
     ''' Each mode method raises and colors its row label plus one side's option, chosen by comparing
-    ''' with CS.Couple.
+    ''' with Client.
     ''' </summary>
     Private Sub markModeAnnual(ByVal insured As Integer)
         ModeAnnualLabel.BringToFront()
         ModeAnnualLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cModeAnnual.BringToFront()
             cModeAnnual.BackColor = Color.Yellow
         Else
@@ -647,7 +647,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markModeSemiAnnual(ByVal insured As Integer)
         ModeSemiAnnualLabel.BringToFront()
         ModeSemiAnnualLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cModeSemiAnnual.BringToFront()
             cModeSemiAnnual.BackColor = Color.Yellow
         Else
@@ -658,7 +658,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markModeQuarterly(ByVal insured As Integer)
         ModeQuarterlyLabel.BringToFront()
         ModeQuarterlyLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cModeQuarterly.BringToFront()
             cModeQuarterly.BackColor = Color.Yellow
         Else
@@ -669,7 +669,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markModeMonthly(ByVal insured As Integer)
         ModeMonthlyLabel.BringToFront()
         ModeMonthlyLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cModeMonthly.BringToFront()
             cModeMonthly.BackColor = Color.Yellow
         Else
@@ -702,8 +702,8 @@ Partial Class Quote_Inputs_Universal
     '---------------------------------------------------------------------------------------------------
     Private Sub markBenefitBoth()
         ' Flags the whole benefit period choice for both insureds.
-        markBenefitAll(CS.Couple)
-        markBenefitAll(CS.Spouse)
+        markBenefitAll(Client)
+        markBenefitAll(Spouse)
     End Sub
     ''' <summary>
     ''' Marks the use-MLB option and each benefit-years option for one insured, so every choice in
@@ -719,12 +719,12 @@ Partial Class Quote_Inputs_Universal
     End Sub
     ''' <summary>
     ''' Marks the use-MLB row label and the c or s benefit period control, chosen by comparing with
-    ''' CS.Couple.
+    ''' Client.
     ''' </summary>
     Private Sub markBenefitUseMLB(ByVal insured As Integer)
         BenefitUseMLBLabel.BringToFront()
         BenefitUseMLBLabel.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cBenefitPeriodUseMLB.BringToFront()
             cBenefitPeriodUseMLB.BackColor = Color.Yellow
         Else
@@ -739,7 +739,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markBenefitYears2(ByVal insured As Integer)
         BenefitYears2Label.BringToFront()
         BenefitYears2Label.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cBenefitPeriodYears2.BringToFront()
             cBenefitPeriodYears2.BackColor = Color.Yellow
         Else
@@ -750,7 +750,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markBenefitYears3(ByVal insured As Integer)
         BenefitYears3Label.BringToFront()
         BenefitYears3Label.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cBenefitPeriodYears3.BringToFront()
             cBenefitPeriodYears3.BackColor = Color.Yellow
         Else
@@ -761,7 +761,7 @@ Partial Class Quote_Inputs_Universal
     Private Sub markBenefitYears4(ByVal insured As Integer)
         BenefitYears4Label.BringToFront()
         BenefitYears4Label.BackColor = Color.Yellow
-        If (insured = CS.Couple) Then
+        If (insured = Client) Then
             cBenefitPeriodYears4.BringToFront()
             cBenefitPeriodYears4.BackColor = Color.Yellow
         Else

@@ -5,14 +5,11 @@ Partial Public Class Quote_Inputs_Universal
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     '-----------------------Commonly used constants-------------------
-    Private Const MMBINC As Int32 = 100
     '----------------------------------------------
 
     '-------------------------Universal Quote Inputs------------------------------
 
     '-----------------------Client Spouse Data------------------------------------
-    Private Const Client As Int32 = 0
-    Private Const Spouse As Int32 = 1
 
     ''' <summary>
     ''' Rebuilds the premium table from the given client and spouse inputs, then binds it, fits the
@@ -110,7 +107,7 @@ Partial Public Class Quote_Inputs_Universal
 
         ' For the Client input the loop runs at most once. The client/spouse split comes from the
         ' row loop at full depth, not from iterating choices.
-        If whichinput = ui.Client Then
+        If whichinput = uiEnum.Client Then
             finish = 0
         End If
 
@@ -124,7 +121,7 @@ Partial Public Class Quote_Inputs_Universal
 
                 ' For the Client input each side gets its own enum (client gets Client, spouse
                 ' gets Spouse). Every other input gets the same choice index i1 on both sides.
-                If whichinput = ui.Client Then
+                If whichinput = uiEnum.Client Then
                     setNthInput(Client, whichinput, Client)
                     setNthInput(Spouse, whichinput, Spouse)
                 Else
@@ -200,7 +197,7 @@ Partial Public Class Quote_Inputs_Universal
                     gq(Client).Copy(p(Client))
                     gq(Spouse).Copy(p(Spouse))
 
-                    If whichinput = ui.Client Then
+                    If whichinput = uiEnum.Client Then
                         setNthInput(Client, whichinput, Client)
                         setNthInput(Spouse, whichinput, Spouse)
                     Else
@@ -337,7 +334,7 @@ Partial Public Class Quote_Inputs_Universal
     ''' AutoScrollPosition reads back as negative offsets but must be set with positive ones. Taking
     ''' the absolute values lets a value that was read be passed straight back.
     ''' </summary>
-    Private Sub SetAutoScrollPosition(ByVal sender As System.Windows.Forms.ScrollableControl, ByVal p As System.Drawing.Point)
+    Private Sub SetAutoScrollPosition(ByVal sender As System.Windows.Forms.ScrollableControl, ByVal p As System.Drawing.Point) Handles Me.DelPanelAutoScrollPos
         p.X = Math.Abs(p.X)
         p.Y = Math.Abs(p.Y)
         sender.AutoScrollPosition = p
@@ -581,7 +578,7 @@ Partial Public Class Quote_Inputs_Universal
             b1col = fcol
             t1col = tcol
             b = New SolidBrush(Color.White)
-        ElseIf sCurrentGridPoint.X = e.ColumnIndex And sCurrentGridPoint.Y = e.RowIndex And qt = MoORateEngine.Enums.QuoteType.Two And ui(ui.Client).InGrid Then
+        ElseIf sCurrentGridPoint.X = e.ColumnIndex And sCurrentGridPoint.Y = e.RowIndex And qt = MoORateEngine.Enums.QuoteType.Two And ui(uiEnum.Client).InGrid Then
             b1col = bcol
             t1col = stcol
             b = New SolidBrush(Color.White)

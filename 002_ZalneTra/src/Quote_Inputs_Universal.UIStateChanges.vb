@@ -3,6 +3,16 @@ Imports MoORateEngine
 Partial Public Class Quote_Inputs_Universal
     Inherits DevExpress.XtraEditors.XtraUserControl
 
+    ' The insured (Client, Spouse) and the ui keys (uiEnum) under the names used here.
+    Private Const IPrimary As Integer = Client, ISpouse As Integer = Spouse
+    Private Const IAge As Integer = uiEnum.Age, IBirthdate As Integer = uiEnum.Birthdate, IBirthdayLast30Days As Integer = uiEnum.BirthdayLast30Days, IPartners As Integer = uiEnum.Partners
+    Private Const ISex As Integer = uiEnum.Sex, IRateclass As Integer = uiEnum.Rateclass, IMode As Integer = uiEnum.Mode, IMmb As Integer = uiEnum.Mmb
+    Private Const IMlb As Integer = uiEnum.Mlb, IBenefitPeriod As Integer = uiEnum.BenefitPeriod, IElim As Integer = uiEnum.Elim, IInflation As Integer = uiEnum.Inflation
+    Private Const IInflationTerm As Integer = uiEnum.InflationTerm, IHhcElimWaiver As Integer = uiEnum.HhcElimWaiver, INfo As Integer = uiEnum.Nfo, ISurvivorship As Integer = uiEnum.Survivorship
+    Private Const IRop As Integer = uiEnum.Rop, ILpo As Integer = uiEnum.Lpo, ISecurity As Integer = uiEnum.Security, IPsb As Integer = uiEnum.Hhc
+    Private Const IHhc As Integer = uiEnum.HhcPercent, IAlf As Integer = uiEnum.Alf, ICash As Integer = uiEnum.Cash, ISharedCare As Integer = uiEnum.SharedCare
+    Private Const IWaiver As Integer = uiEnum.JointWop, IAssociationDiscount As Integer = uiEnum.AssociationDiscount, ICommonEmployerDiscount As Integer = uiEnum.CommonEmployerDiscount, IProducerDiscount As Integer = uiEnum.ProducerDiscount
+
     Private Sub ShowHideSpouseImages(ByVal hide As Boolean)
 
         sPartnersImage.Visible = hide

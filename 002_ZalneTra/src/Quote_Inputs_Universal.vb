@@ -354,7 +354,34 @@ Partial Public Class Quote_Inputs_Universal
 #End Region
 
 #Region "Mouse Move"
+    ''' <summary>
+    ''' The premium table cell the pointer was last over, (-1, -1) when none.
+    ''' </summary>
+    Private gridHintCell As New Point(-1, -1)
 
+    ''' <summary>
+    ''' Shows the refusal text of the premium table cell under the pointer as a hint, as the pickers
+    ''' do for their grids. The hint is rebuilt only when the pointer reaches another cell, and a
+    ''' cell whose rows all priced shows none.
+    ''' </summary>
+    Private Sub PivotGridControl1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PivotGridControl1.MouseMove
+        Dim hitInfo As PivotGridHitInfo = PivotGridControl1.CalcHitInfo(e.Location)
+        Dim cell As New Point(-1, -1)
+        If hitInfo.HitTest = PivotGridHitTest.Cell Then cell = New Point(hitInfo.CellInfo.ColumnIndex, hitInfo.CellInfo.RowIndex)
+        If cell = gridHintCell Then Exit Sub
+        gridHintCell = cell
+        PivotGridControl1.ToolTipController.HideHint()
+        If cell.X < 0 Then Exit Sub
+
+        Dim rows As PivotDrillDownDataSource = hitInfo.CellInfo.CreateDrillDownDataSource()
+        For r As Integer = 0 To rows.RowCount - 1
+            Dim code As MoORateEngine.Err = CType(rows(r)("ErrorCode"), MoORateEngine.Err)
+            If code <> MoORateEngine.Err.None Then
+                PivotGridControl1.ToolTipController.ShowHint(re.getErrorMessage(code), ToolTipLocation.BottomCenter, PivotGridControl1.PointToScreen(e.Location))
+                Exit For
+            End If
+        Next
+    End Sub
 #End Region
 
 

@@ -123,7 +123,7 @@ Partial Public Class Quote_Inputs_Universal
         theModelName = ""
 
         '''' custom version
-        If q(0).Product = Product.Custom OrElse q(0).Product = Product.Custom_WISE Then
+        If q(0).Product = Enums.Product.Custom OrElse q(0).Product = Enums.Product.Custom_WISE Then
             ' Only the product of q(0) decides the step shown. Custom products step in $50,
             ' matching the 50 rounding in mmbDigitsOnly, and every other product shows $1.
             theEnd = "$50"
@@ -209,7 +209,7 @@ Partial Public Class Quote_Inputs_Universal
                 ' This test reads the product of q(cs), while the MLB_MMB and BenefitYears5 cases
                 ' below read q(0). The max-picker button of the person in error turns yellow when
                 ' the MMB is over 5000, or when a Custom product's MLB is over 180000.
-                If q(cs).Mmb > 5000 OrElse ((q(cs).Product = Product.Custom OrElse q(cs).Product = Product.Custom_WISE) AndAlso q(cs).Mlb > 180000) Then
+                If q(cs).Mmb > 5000 OrElse ((q(cs).Product = Enums.Product.Custom OrElse q(cs).Product = Enums.Product.Custom_WISE) AndAlso q(cs).Mlb > 180000) Then
 
                     If cs = 0 Then
                         cMaxPickerButton.Appearance.BackColor = System.Drawing.Color.Yellow
@@ -347,7 +347,7 @@ Partial Public Class Quote_Inputs_Universal
 
                 ' For Custom products it also flags the max-picker button of the person in error,
                 ' in addition to the MMB, MLB and years fields already marked above.
-                If q(0).Product = Product.Custom Or q(0).Product = Product.Custom_WISE Then
+                If q(0).Product = Enums.Product.Custom Or q(0).Product = Enums.Product.Custom_WISE Then
                     markMmb(cs)
                     markMlb(cs)
                     markYears(cs)
@@ -378,7 +378,7 @@ Partial Public Class Quote_Inputs_Universal
                 markBenefitYears6(cs)
 
                 '''' for Custom
-                If (q(0).Product = Product.Custom Or q(0).Product = Product.Custom_WISE) Then
+                If (q(0).Product = Enums.Product.Custom Or q(0).Product = Enums.Product.Custom_WISE) Then
                     '''' mark MMB
                     markMmb(cs)
                     markMlb(cs)
@@ -425,9 +425,9 @@ Partial Public Class Quote_Inputs_Universal
                 '''' this gets all products
                 markSpouseShared(cs)
                 Select Case q(cs).Product
-                    Case Product.Secure, Product.Secure_WISE
+                    Case Enums.Product.Secure, Enums.Product.Secure_WISE
                         markBenefitYears2(cs)
-                    Case Product.Custom, Product.Custom_WISE
+                    Case Enums.Product.Custom, Enums.Product.Custom_WISE
                         markMmb(cs)
                         markMlb(cs)
                         markYears(cs)
@@ -692,7 +692,7 @@ Partial Public Class Quote_Inputs_Universal
     ''' Wisconsin and the build is not the generic one. The flag lives on the main form.
     ''' </summary>
     Private Sub ProductLabel_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProductLabel.DoubleClick
-        If q(0).State <> State.Wisconsin Then
+        If q(0).State <> Enums.State.Wisconsin Then
             Exit Sub
         End If
         If Quote_Strings.isForGeneric() Then
@@ -765,13 +765,13 @@ Partial Public Class Quote_Inputs_Universal
             ' A WISE product falls back to its non-WISE counterpart unless the state is Wisconsin
             ' and WISE is enabled. For example, Secure_WISE with the state set to Iowa becomes
             ' Secure. OrElse means the main form's flag is read only for Wisconsin.
-            Case Product.Custom_WISE
-                If q(0).State <> State.Wisconsin OrElse Not MainformRef.getEnableProductWISE Then
-                    p = Product.Custom
+            Case Enums.Product.Custom_WISE
+                If q(0).State <> Enums.State.Wisconsin OrElse Not MainformRef.getEnableProductWISE Then
+                    p = Enums.Product.Custom
                 End If
-            Case Product.Secure_WISE
-                If q(0).State <> State.Wisconsin OrElse Not MainformRef.getEnableProductWISE Then
-                    p = Product.Secure
+            Case Enums.Product.Secure_WISE
+                If q(0).State <> Enums.State.Wisconsin OrElse Not MainformRef.getEnableProductWISE Then
+                    p = Enums.Product.Secure
                 End If
         End Select
 
@@ -855,7 +855,7 @@ Partial Public Class Quote_Inputs_Universal
 
         '''' custom version
         Try
-            If q(0).Product = Product.Custom OrElse q(0).Product = Product.Custom_WISE Then
+            If q(0).Product = Enums.Product.Custom OrElse q(0).Product = Enums.Product.Custom_WISE Then
 
                 Dim j As Integer
 
@@ -891,7 +891,7 @@ Partial Public Class Quote_Inputs_Universal
 
         '''' custom or universal version
         Try
-            If q(0).Product = Product.Custom OrElse q(0).Product = Product.Custom_WISE OrElse q(0).Product = Product.Universal Then
+            If q(0).Product = Enums.Product.Custom OrElse q(0).Product = Enums.Product.Custom_WISE OrElse q(0).Product = Enums.Product.Universal Then
 
 
                 Dim j As Integer

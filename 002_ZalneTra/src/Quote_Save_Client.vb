@@ -284,7 +284,7 @@ Public Class Quote_Save_Client
             ' the names "ADAMS", "BAKER" and "CLARK" compare as "AD", "BA" and "CL", so "CLARK" is
             ' the first that is not less and gets focus.
             If Len(test) > Len(srch) Then
-                test = Left(test, Len(srch))
+                test = Strings.Left(test, Len(srch))
             End If
             If test >= srch Then
                 result = True
@@ -385,8 +385,8 @@ Public Class Quote_Save_Client
     ''' "Jr". The folder names built here therefore never end in a dot.
     ''' </summary>
     Private Function removeTrailingPeriod(ByVal s As String) As String
-        While Len(s) > 0 AndAlso Right(s, 1) = "."
-            s = Left(s, Len(s) - 1)
+        While Len(s) > 0 AndAlso Strings.Right(s, 1) = "."
+            s = Strings.Left(s, Len(s) - 1)
         End While
         Return s
     End Function
@@ -596,7 +596,7 @@ Public Class Quote_Save_Client
             Return False
         End If
         If fn.Length = 4 AndAlso (fn.StartsWith("COM") Or fn.StartsWith("LPT")) Then
-            If Right(fn, 1) >= "0" And Right(fn, 1) <= "9" Then
+            If Strings.Right(fn, 1) >= "0" And Strings.Right(fn, 1) <= "9" Then
                 Return False
             End If
         End If

@@ -461,13 +461,11 @@ namespace DevExpress.XtraBars
 
         internal override ToolStripItem CreateStripItem(bool inMenu)
         {
-            var label = new ToolStripStatusLabel
+            return new ToolStripStatusLabel
             {
                 Spring = AutoSize == BarStaticItemSize.Spring,
                 TextAlign = TextAlignment == StringAlignment.Center ? ContentAlignment.MiddleCenter : TextAlignment == StringAlignment.Far ? ContentAlignment.MiddleRight : ContentAlignment.MiddleLeft,
             };
-            if (Width > 0) label.Width = Width;
-            return label;
         }
     }
 
@@ -537,6 +535,14 @@ namespace DevExpress.XtraBars
             }
             if (anchor?.Owner != null) dropDown.Show(anchor.Owner, new Point(anchor.Bounds.Left, anchor.Bounds.Bottom));
             else dropDown.Show(Cursor.Position);
+        }
+
+        protected override void Dispose(bool disposing)
+        {
+            var d = dropDown;
+            dropDown = null;
+            if (disposing) d?.Dispose();
+            base.Dispose(disposing);
         }
     }
 }

@@ -9,14 +9,14 @@ using DevExpress.Utils;
 namespace DevExpress.XtraEditors.Controls
 {
     /// <summary>Glyph is the button that the program's handlers read as Kind -1.</summary>
-    public enum ButtonPredefines { Glyph = -1, Close, Right, Left, Up, Down, OK, Plus, Minus, Undo, Redo, Delete, Ellipsis, Combo, DropDown, Search, Clear }
-    public enum TextEditStyles { Standard, DisableTextEditor, HideTextEditor }
-    public enum BorderStyles { Default, NoBorder, Simple, Flat, HotFlat, UltraFlat, Style3D, Office2003 }
-    public enum PopupBorderStyles { Default, Simple, Flat, Style3D, NoBorder }
+    public enum ButtonPredefines { Glyph = -1, Right, Ellipsis, Combo }
+    public enum TextEditStyles { Standard, DisableTextEditor }
+    public enum BorderStyles { Default, NoBorder, Simple, Flat, UltraFlat, Style3D, Office2003 }
+    public enum PopupBorderStyles { Default, NoBorder }
     public enum CheckStyles { Standard, Radio, UserDefined }
-    public enum ShowDropDown { Never, SingleClick, DoubleClick }
+    public enum ShowDropDown { Never, SingleClick }
     public enum ProgressViewStyle { Solid, Broken }
-    public enum FilterButtonShowMode { Default, Button, SmartTag }
+    public enum FilterButtonShowMode { Default, Button }
 
     public class EditorButton
     {

@@ -2,7 +2,7 @@
 // an editor's input mask settings.
 namespace DevExpress.XtraEditors.Mask
 {
-    public enum MaskType { None, Numeric, DateTime, RegEx, Simple, Regular }
+    public enum MaskType { None, RegEx }
 
     public class MaskProperties
     {

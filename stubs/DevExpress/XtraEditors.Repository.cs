@@ -51,7 +51,8 @@ namespace DevExpress.XtraEditors.Repository
         public int MaxLength { get => maxLength; set { maxLength = value; OnChanged(); } }
         public MaskProperties Mask { get; } = new MaskProperties();
         public string NullText { get; set; } = "";
-        public string NullValuePrompt { get; set; } = "";
+        string nullValuePrompt = "";
+        public string NullValuePrompt { get => nullValuePrompt; set { nullValuePrompt = value ?? ""; OnChanged(); } }
         public bool NullValuePromptShowForEmptyValue { get; set; }
         public int EditValueChangedDelay { get; set; }
     }

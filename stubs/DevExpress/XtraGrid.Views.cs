@@ -139,7 +139,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public int TopRowIndex
         {
             get => surface == null ? 0 : Math.Max(0, surface.FirstDisplayedScrollingRowIndex);
-            set { if (surface != null && surface.RowCount > 0) surface.FirstDisplayedScrollingRowIndex = Math.Max(0, Math.Min(value, surface.RowCount - 1)); }
+            set { if (surface != null && surface.RowCount > 0 && surface.Height > 0) surface.FirstDisplayedScrollingRowIndex = Math.Max(0, Math.Min(value, surface.RowCount - 1)); }
         }
 
         public DataRow GetDataRow(int rowHandle) => IsDataRow(rowHandle) ? (list[rowHandle] as DataRowView)?.Row : null;
@@ -520,7 +520,6 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         public GridHitTest HitTest { get; internal set; }
         public int RowHandle { get; internal set; } = int.MinValue;
         public GridColumn Column { get; internal set; }
-        public bool InRowCell => HitTest == GridHitTest.RowCell;
     }
 
     /// <summary>A grid view's layout, kept where the program looks for it; it holds nothing.</summary>

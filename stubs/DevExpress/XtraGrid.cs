@@ -76,10 +76,6 @@ namespace DevExpress.XtraGrid
 
         public void ExportToXls(string path) => MainView.ExportToXls(path);
         public void ExportToXls(string path, object options) => MainView.ExportToXls(path);
-        public void ExportToXlsx(string path) => MainView.ExportToXls(path);
-
-        /// <summary>Writes the main view's columns and rows onto a worksheet (for print links).</summary>
-        internal void FillSheet(IXLWorksheet sheet) => (MainView as GridView)?.FillSheet(sheet);
     }
 
     /// <summary>The views a grid owns.</summary>
@@ -142,7 +138,7 @@ namespace DevExpress.XtraGrid
             }
             if (source is DataTable dt) return dt.DefaultView;
             if (source == null) return null;
-            try { return ListBindingHelper.GetList(source, member) as IList; } catch (ArgumentException) { return null; }
+            return ListBindingHelper.GetList(source, member) as IList;
         }
 
         public static string Text(object value, FormatInfo format) =>

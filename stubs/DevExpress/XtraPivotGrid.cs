@@ -110,9 +110,6 @@ namespace DevExpress.XtraPivotGrid
             }
         }
 
-        /// <summary>Rows of the data source that lie under a cell.</summary>
-        internal List<DataRow> RowsOf(int column, int row) => Layout.RowsOf(column, row);
-
         public void ExportToXlsx(string path) =>
             XtraGrid.GridExport.Write(path, "Sheet1", sheet =>
             {
@@ -122,6 +119,7 @@ namespace DevExpress.XtraPivotGrid
                     for (int k = 0; k < l.ColumnFields.Count; k++)
                         sheet.Cell(k + 1, l.RowFields.Count + c + 1).Value = l.ColumnFields[k].ValueText(l.ColumnTuples[c][k]);
                 for (int k = 0; k < l.RowFields.Count; k++) sheet.Cell(top, k + 1).Value = l.RowFields[k].Caption;
+                if (l.ColumnFields.Count == 0 && l.DataField != null) sheet.Cell(top, l.RowFields.Count + 1).Value = l.DataField.Caption;
                 for (int r = 0; r < l.RowTuples.Count; r++)
                 {
                     for (int k = 0; k < l.RowFields.Count; k++) sheet.Cell(top + r + 1, k + 1).Value = l.RowFields[k].ValueText(l.RowTuples[r][k]);
@@ -215,7 +213,7 @@ namespace DevExpress.XtraPivotGrid
             if (field != null)
             {
                 if (Math.Abs(p.X - downAt.X) + Math.Abs(p.Y - downAt.Y) > 4) { MoveField(field, p); return; }
-                if (e.Button == MouseButtons.Right || p.X > l.Headers[field].Right - 16) ShowFilterMenu(field, e.Location);
+                if (e.Button == MouseButtons.Right || l.Headers.TryGetValue(field, out var h) && p.X > h.Right - 16) ShowFilterMenu(field, e.Location);
                 return;
             }
             var cell = l.CellAt(p);
@@ -223,6 +221,13 @@ namespace DevExpress.XtraPivotGrid
             Cells.FocusedCell = cell;
             Invalidate();
             CellClick?.Invoke(this, new PivotCellEventArgs(this, cell.X, cell.Y));
+        }
+
+        /// <summary>What lies at a point of the control: a cell, or nothing.</summary>
+        public PivotGridHitInfo CalcHitInfo(Point hitPoint)
+        {
+            var cell = Layout.CellAt(Content(hitPoint));
+            return new PivotGridHitInfo(cell.X < 0 ? null : new PivotCellEventArgs(this, cell.X, cell.Y));
         }
 
         void MoveField(PivotGridField field, Point p)
@@ -370,21 +375,19 @@ namespace DevExpress.XtraPivotGrid
         public int RowIndex { get; }
         public PivotGridField DataField => owner.Layout.DataField;
         public object Value => owner.Layout.Value(ColumnIndex, RowIndex);
-        public string DisplayText { get; set; }
         public PivotGridField[] GetColumnFields() => owner.Layout.ColumnFields.ToArray();
         public PivotGridField[] GetRowFields() => owner.Layout.RowFields.ToArray();
 
-        /// <summary>The value of a row or column field for this cell.</summary>
-        public object GetFieldValue(PivotGridField field)
-        {
-            var l = owner.Layout;
-            int k = l.RowFields.IndexOf(field);
-            if (k >= 0) return l.RowTuples[RowIndex][k];
-            k = l.ColumnFields.IndexOf(field);
-            return k >= 0 ? l.ColumnTuples[ColumnIndex][k] : null;
-        }
+        public PivotDrillDownDataSource CreateDrillDownDataSource() => new PivotDrillDownDataSource(owner.Layout.RowsOf(ColumnIndex, RowIndex));
+    }
 
-        public PivotDrillDownDataSource CreateDrillDownDataSource() => new PivotDrillDownDataSource(owner.RowsOf(ColumnIndex, RowIndex));
+    public enum PivotGridHitTest { None, Cell }
+
+    public class PivotGridHitInfo
+    {
+        internal PivotGridHitInfo(PivotCellEventArgs cell) { CellInfo = cell; }
+        public PivotCellEventArgs CellInfo { get; }
+        public PivotGridHitTest HitTest => CellInfo == null ? PivotGridHitTest.None : PivotGridHitTest.Cell;
     }
 
     public class PivotCellEventArgs : PivotCellBaseEventArgs
@@ -404,6 +407,7 @@ namespace DevExpress.XtraPivotGrid
         public Graphics Graphics { get; }
         public GraphicsCache GraphicsCache { get; }
         public AppearanceObject Appearance { get; }
+        public string DisplayText { get; set; }
         public bool Handled { get; set; }
     }
 

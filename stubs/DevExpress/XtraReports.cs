@@ -73,7 +73,7 @@ namespace DevExpress.XtraReports.UI
         protected override void InsertItem(int index, XRControl item) { item.Parent = owner; base.InsertItem(index, item); }
     }
 
-    public class XRControl : IDisposable
+    public class XRControl : IEnumerable
     {
         Font font;
 
@@ -104,6 +104,8 @@ namespace DevExpress.XtraReports.UI
         public SizeF SizeF { get => Bounds.Size; set => Bounds.Size = value; }
         public float HeightF { get => Bounds.Height; set => Bounds.Height = value; }
         public int Height { get => (int)Math.Round(HeightF); set => HeightF = value; }
+        public int Width { get => (int)Math.Round(Bounds.Width); set => Bounds.Width = value; }
+        public IEnumerator GetEnumerator() => Controls.GetEnumerator();
 
         internal RectangleF Bounds;
 
@@ -139,8 +141,6 @@ namespace DevExpress.XtraReports.UI
             bricks.Add(brick);
             return brick.Rect.Bottom;
         }
-
-        public void Dispose() { }
     }
 
     public class XRLabel : XRControl { }
@@ -236,13 +236,14 @@ namespace DevExpress.XtraReports.UI
         public event PrintEventHandler BeforePrint;
 
         public BandCollection Bands { get; }
+        public string Name { get; set; }
         public object DataSource { get; set; }
         public string DataMember { get; set; } = "";
         public string DataSourceSchema { get; set; }
         public string FilterString { get; set; } = "";
         public Margins Margins { get; set; } = new Margins(100, 100, 100, 100);
         public string Version { get; set; }
-        public Font Font { get; set; } = new Font("Times New Roman", 9.75f);
+        public Font Font { get; set; } = new Font("Arial", 9.75f);
         public ScriptLanguage ScriptLanguage { get; set; }
         public Watermark Watermark { get; } = new Watermark();
         public PrintingSystem PrintingSystem => printingSystem ?? (printingSystem = new PrintingSystem { Watermark = Watermark });
@@ -287,10 +288,8 @@ namespace DevExpress.XtraReports.UI
             string member = binding.DataMember ?? "";
             int dot = member.LastIndexOf('.');
             string table = dot < 0 ? "" : member.Substring(0, dot), column = member.Substring(dot + 1);
-            DataRow row;
-            if (binding.DataSource is DataTable source) row = source.Rows.Cast<DataRow>().FirstOrDefault();
-            else if (table == "" || table == DataMember || table == Table?.TableName) row = current < rows.Count ? rows[current] : null;
-            else row = (DataSource as DataSet)?.Tables[table]?.Rows.Cast<DataRow>().FirstOrDefault();
+            var row = table == "" || table == DataMember || table == Table?.TableName ? (current < rows.Count ? rows[current] : null)
+                : (DataSource as DataSet)?.Tables[table]?.Rows.Cast<DataRow>().FirstOrDefault();
             return row != null && row.Table.Columns.Contains(column) ? row[column] : null;
         }
 
@@ -417,12 +416,14 @@ namespace DevExpress.XtraReports.UI
             if (sub == null && y + height > bottom && !fresh) NewPage();
             foreach (var b in bricks) { b.Rect.Y += y; if (b is LineBrick l) { l.From.Y += y; l.To.Y += y; } page.Bricks.Add(b); }
             if (sub == null) { y += height; fresh = false; return; }
+            var start = page;
             float top = y;
             y += sub.Bounds.Y;
             sub.ReportSource.PrintBody(this, x + sub.Bounds.X);
             // The band's height below the subreport pads the page; what does not fit ends it.
-            float pad = band.HeightF - sub.Bounds.Bottom;
-            y = y + pad > bottom ? bottom : Math.Max(y + Math.Max(pad, 0), top + height);
+            float end = y + Math.Max(band.HeightF - sub.Bounds.Bottom, 0);
+            if (page == start) end = Math.Max(end, top + height);
+            y = Math.Min(end, bottom);
             fresh = false;
         }
     }
