@@ -5,8 +5,8 @@
 Public Class Quote
     Public Id As Guid
     Public Description As String
-    Public CreateDate As Date
-    Public ModifyDate As Date
+    Public CreateDate As Date = Now
+    Public ModifyDate As Date = CreateDate
     Public ProductVersion As String
     Public ClientInputs As New MoORateEngine.Inputs
     Public SpouseInputs As New MoORateEngine.Inputs

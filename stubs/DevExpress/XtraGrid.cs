@@ -107,6 +107,11 @@ namespace DevExpress.XtraGrid
             return ByUser(() => base.ProcessDialogKey(keyData));
         }
         protected override bool ProcessDataGridViewKey(KeyEventArgs e) => ByUser(() => base.ProcessDataGridViewKey(e));
+        // Mono's DataGridView keeps rows it removed as selected and then fails to dispose.
+        protected override void Dispose(bool disposing)
+        {
+            try { base.Dispose(disposing); } catch (InvalidOperationException) { }
+        }
 
         public GridSurface()
         {
