@@ -28,7 +28,7 @@ Public Class quoteToPrint
 
         Me.c1_input = c1_input
         Me.c2_input = c2_input
-        quoteName = quotename
+        Me.quoteName = quotename
         quoteBoth = True
         ' quoteBoth stays True only with a second input and a Partners value other than OneInsured
         ' or None.
