@@ -471,7 +471,8 @@ Partial Public Class Mainform
 
         UserAppDataPath = Application.UserAppDataPath
         Dim aVersion As String = Application.ProductVersion
-        If UserAppDataPath.EndsWith("\" & aVersion) Then
+        ' The version folder follows the platform's separator ("/" under Mono).
+        If UserAppDataPath.EndsWith(IO.Path.DirectorySeparatorChar & aVersion) Then
             UserAppDataPath = UserAppDataPath.Remove(UserAppDataPath.Length - aVersion.Length - 1, aVersion.Length + 1)
         End If
         UserAppDataFilename = IO.Path.Combine(UserAppDataPath, "ElbeVia Solutions.xml")

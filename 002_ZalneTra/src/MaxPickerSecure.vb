@@ -953,7 +953,8 @@ Public Class MaxPickerSecure
     ''' <remarks></remarks>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Arrow keys are caught here before a focused child sees them, and returning True marks
-        ' them handled. Esc raises Cancel; Enter and every other key reach Case Else and are passed on.
+        ' them handled. Esc raises Cancel; Enter and every other key reach Case Else and are passed
+        ' on.
         Select Case keyData
             'Arrow keys move us in the relevant direction (respecting boundaries).
             Case Keys.Right

@@ -94,8 +94,8 @@ Partial Public Class MmbPicker
     Private DPIX, DPIY As Single
 
     ''' <summary>
-    ''' Decimal stores amounts exactly in base ten, so limits compared against premium or benefit
-    ''' values do not pick up binary rounding error.
+    ''' The years range (Limit / MMB / 12) that the rate engine accepts, ~2.08 to ~8.33; Decimal keeps
+    ''' the comparison free of binary rounding error.
     ''' </summary>
     Private Const THEMIN As Decimal = 2.0833333333333333333333333333D
     Private Const THEMAX As Decimal = 8.333333333333333333333333333D
@@ -115,8 +115,8 @@ Partial Public Class MmbPicker
     ''' </summary>
     Private cBenefitPeriodChosen, sBenefitPeriodChosen As MoORateEngine.Enums.BenefitPeriod
     ''' <summary>
-    ''' Reference fields start as Nothing, and any member access on them before assignment throws
-    ''' NullReferenceException.
+    ''' po is created with the form; mRe stays Nothing until re is set, and any member access on it
+    ''' before then throws NullReferenceException.
     ''' </summary>
     Private po As New MmbPicker.PickerOptions
     Private mRe As MoORateEngine

@@ -39,6 +39,8 @@ Public Class FullNameParser
         While Regex.Match(fullName, "\.").Success
             fullName = Regex.Replace(fullName, "\.", " ")
         End While
+        ' A dot at the end (as in "Smith Jr.") leaves a space there.
+        fullName = Trim(fullName)
         ' Input that was blank or only dots and spaces gives empty parts and stays Valid.
         If fullName.Length = 0 Then
             pn.Given = ""

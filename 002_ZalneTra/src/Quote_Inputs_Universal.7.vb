@@ -255,16 +255,15 @@ Partial Class Quote_Inputs_Universal
 
     ''' <summary>
     ''' Clicking the state label opens a modal picker limited by re.StatesEnabled through
-    ''' HideStates. ShowDialog blocks until the picker closes, and o.StatePicked is then applied to
-    ''' the applicant through setState(0, ...). This handler itself neither raises init nor calls
+    ''' HideStates. ShowDialog blocks until the picker closes, and a picked state (OK) is then
+    ''' applied to the applicant through setState(0, ...). This handler itself neither raises init nor calls
     ''' recalc.
     ''' </summary>
     Private Sub StateLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StateLabel.Click
 
         Dim o As New States
         o.HideStates(re.StatesEnabled)
-        o.ShowDialog()
-        setState(0, o.StatePicked)
+        If o.ShowDialog() = DialogResult.OK Then setState(0, o.StatePicked)
         o = Nothing
     End Sub
     ''' <summary>

@@ -101,13 +101,13 @@ Module Quote_Utilities
     End Sub
 
     ''' <summary>
-    ''' Strips the trailing version folder: with a 7-character version, a path ending in a backslash
+    ''' Strips the trailing version folder: with a 7-character version, a path ending in a separator
     ''' plus that version loses its last 8 characters; any other path is returned unchanged.
     ''' </summary>
     Friend Function getUserAppDataPathWithoutVersion() As String
         Dim sString As String = Application.UserAppDataPath
         Dim sVersion As String = Application.ProductVersion
-        If (sString.EndsWith("\" & sVersion)) Then sString = sString.Remove(sString.Length - sVersion.Length - 1, sVersion.Length + 1)
+        If (sString.EndsWith(Path.DirectorySeparatorChar & sVersion)) Then sString = sString.Remove(sString.Length - sVersion.Length - 1, sVersion.Length + 1)
         Return sString
     End Function
 

@@ -535,6 +535,8 @@ namespace DevExpress.XtraBars
             }
             if (anchor?.Owner != null) dropDown.Show(anchor.Owner, new Point(anchor.Bounds.Left, anchor.Bounds.Bottom));
             else dropDown.Show(Cursor.Position);
+            // The host keeps the place the designer gave the panel; in the drop-down it starts at the corner.
+            Location = Point.Empty;
         }
 
         protected override void Dispose(bool disposing)

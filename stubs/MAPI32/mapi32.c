@@ -74,7 +74,8 @@ ULONG MAPISendMail(uintptr_t lhSession, uintptr_t ulUIParam, MapiMessage *m, ULO
     if (d && *d) snprintf(dir, sizeof dir, "%s", d);
     else snprintf(dir, sizeof dir, "%s/ZalneTraMail", getenv("HOME") ? getenv("HOME") : ".");
     mkdir(dir, 0777);
-    snprintf(path, sizeof path, "%s/mail-%ld-%d.eml", dir, (long)time(NULL), (int)getpid());
+    static int sent;
+    snprintf(path, sizeof path, "%s/mail-%ld-%d-%d.eml", dir, (long)time(NULL), (int)getpid(), ++sent);
     FILE *out = fopen(path, "wb");
     if (!out) return MAPI_E_FAILURE;
 
