@@ -868,9 +868,10 @@ Partial Public Class Mainform
 ''' Skipped entirely while a new version has been found. Otherwise it applies the pending window
 ''' state, dock width and auto-hide once, and calls ShowOK on the about box on the first activation
 ''' only. Because DoAboutBox is Static, that flag lasts for the life of this form instance.
+''' Shown runs it too: Mono raises no Activated where no window manager activates the window.
 ''' </summary>
 <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub Mainform_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub Mainform_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         Static DoAboutBox As Boolean
         If FoundNewVersion Then Exit Sub
 
