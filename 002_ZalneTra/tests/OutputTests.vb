@@ -2,7 +2,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Output to the outside: the e-mail goes through Simple MAPI to the mail client (its stand-in
-''' writes the message as an .eml file).
+''' writes the message as an .eml file); the debug dump shows the rate tables of the quote's state.
 ''' </summary>
 Public Class OutputTests
 
@@ -23,6 +23,17 @@ Public Class OutputTests
         Assert.Contains(Convert.ToBase64String(File.ReadAllBytes(pdf)), eml.Replace(vbCrLf, "").Replace(vbLf, ""))
         File.Delete(pdf)
         Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub Debug_dump_shows_the_six_rate_tables_of_the_state()
+        Using f As New Quote_Debug_Dump_Core_Rates With {.State = State.New_York, .Product = Product.Secure}
+            f.Show()
+            For Each g In {f.BaseGridControl, f.InflationGridControl, f.MiscGridControl, f.NfoGridControl, f.RopGridControl, f.LpoGridControl}
+                Assert.True(CType(g.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount > 0, g.Name)
+            Next
+            Assert.StartsWith("NY", CStr(CType(f.BaseGridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetDataRow(0)("Id")))
+        End Using
     End Sub
 
 End Class
