@@ -59,6 +59,16 @@ namespace DevExpress.XtraTreeList
             surface.CellMouseClick += (s, e) => { if (e.RowIndex >= 0 && e.RowIndex == surface.RowBeforeMouseDown && ModifierKeys == Keys.None) surface.BeginEdit(true); };
             surface.ColumnHeaderMouseClick += (s, e) => SortBy((TreeListColumn)surface.Columns[e.ColumnIndex].Tag);
             surface.DoubleClick += (s, e) => OnDoubleClick(e);
+            // Mono's cells take "&" for a mnemonic and drop it ("Doe, John & Jane"): such a text is drawn as it is.
+            surface.CellPainting += (s, e) =>
+            {
+                if (e.RowIndex < 0 || e.ColumnIndex < 0 || !(e.FormattedValue is string t) || t.IndexOf('&') < 0) return;
+                e.Paint(e.CellBounds, DataGridViewPaintParts.All & ~DataGridViewPaintParts.ContentForeground);
+                var selected = (e.State & DataGridViewElementStates.Selected) != 0;
+                TextRenderer.DrawText(e.Graphics, t, e.CellStyle.Font, e.CellBounds, selected ? e.CellStyle.SelectionForeColor : e.CellStyle.ForeColor,
+                    TextFormatFlags.VerticalCenter | TextFormatFlags.NoPrefix | TextFormatFlags.EndEllipsis);
+                e.Handled = true;
+            };
         }
 
         /// <summary>Puts back the list's focus and selection after the surface moved them by itself.</summary>
