@@ -1,2 +1,0 @@
-// Stand-in for DevExpress (see README.md): filled in by the stand-in issues.
-namespace DevExpress { }
