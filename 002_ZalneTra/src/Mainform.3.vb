@@ -469,12 +469,7 @@ Partial Public Class Mainform
             DefaultLocForQuotes = ""
         End If
 
-        UserAppDataPath = Application.UserAppDataPath
-        Dim aVersion As String = Application.ProductVersion
-        ' The version folder follows the platform's separator ("/" under Mono).
-        If UserAppDataPath.EndsWith(IO.Path.DirectorySeparatorChar & aVersion) Then
-            UserAppDataPath = UserAppDataPath.Remove(UserAppDataPath.Length - aVersion.Length - 1, aVersion.Length + 1)
-        End If
+        UserAppDataPath = getUserAppDataPathWithoutVersion()
         UserAppDataFilename = IO.Path.Combine(UserAppDataPath, "ElbeVia Solutions.xml")
         Dim ser As XmlSerializer
         ser = New XmlSerializer(GetType(QuoteSoftwareSettings))
