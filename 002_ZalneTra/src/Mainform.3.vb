@@ -115,7 +115,7 @@ Partial Public Class Mainform
     ''' failure propagates.
     ''' </summary>
     Private Sub ShowAboutBox(ByVal showProgressBar As Boolean)
-        If aboutboxform Is Nothing Then aboutboxform = New Aboutbox
+        If aboutboxform Is Nothing OrElse aboutboxform.IsDisposed Then aboutboxform = New Aboutbox
         If showProgressBar Then
             aboutboxform.ShowStatus = True
             aboutboxform.TopMost = True
