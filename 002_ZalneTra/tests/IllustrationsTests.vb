@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 ''' <summary>
 ''' The illustrations: every selected quote priced again and laid out, page kind by page kind, in
@@ -48,6 +49,8 @@ Public Class IllustrationsTests
         Assert.Equal(17, rpt.Pages.Count)
         Dim text = PdfText(rpt)
         Assert.Contains("Ann Agent", text)
+        ' The disclaimer's last sentence on every page: the PDF's fonts are as wide as the layout's.
+        Assert.Equal(rpt.Pages.Count, Regex.Matches(text, "Premium rates are subject to increase\. A medical exam may be required for coverage\.").Count)
         Using re As New MoORateEngine
             For Each i In {one.c1_input, one.c2_input, two.c1_input}
                 Dim copy As New Inputs
