@@ -196,16 +196,14 @@ Partial Public Class Mainform
     ''' <summary>
     ''' Reads phone and licence from DefaultLocationForQuotes, then the agent's FileAs folder, then
     ''' AgentInfoXML.xml. For example, "C:\Quotes" plus "Agent1" gives
-    ''' "C:\Quotes\Agent1\AgentInfoXML.xml". Both values are cleared first, so a missing or
-    ''' unreadable file leaves them Nothing. The text boxes change only on a successful read and
-    ''' otherwise keep their previous text.
+    ''' "C:\Quotes\Agent1\AgentInfoXML.xml". Both values are cleared when the file exists, so an
+    ''' unreadable file leaves them Nothing; with no file (a new agent) they keep what was typed.
+    ''' The text boxes change only on a successful read and otherwise keep their previous text.
     ''' </summary>
     Private Sub OpenAgentPhonenumber()
         Dim AgentPhonenumberAndLicense As AgentInfo
         Dim fn As String
         fn = ""
-        cd.AgentInfo.PhoneNumber = Nothing
-        cd.AgentInfo.LicenseNumber = Nothing
         Try
 
             fn = ApplicationDefaultSettings.DefaultLocationForQuotes
@@ -219,6 +217,8 @@ Partial Public Class Mainform
             Dim txtReader As TextReader
             Dim xs As XmlSerializer
             If File.Exists(fn) Then
+                cd.AgentInfo.PhoneNumber = Nothing
+                cd.AgentInfo.LicenseNumber = Nothing
                 Try
 
                     xs = New XmlSerializer(GetType(AgentInfo))

@@ -6,7 +6,7 @@ Imports DevExpress.XtraBars.Docking
 Imports DevExpress.XtraTreeList
 
 ''' <summary>
-''' The main window's jobs that need no modal dialog, through its own menus, buttons and boxes.
+''' The main window's jobs, through its own menus, buttons and boxes and the dialogs they open.
 ''' </summary>
 Public Class MainWindowJobsTests
 
@@ -80,6 +80,41 @@ Public Class MainWindowJobsTests
             Directory.Delete(agentDir, True)
             File.Delete(Path.Combine(Quote_Utilities.getUserAppDataPathWithoutVersion(), "ElbeVia Solutions.xml"))
             File.Delete(Path.Combine(Quote_Utilities.getUserAppDataPathWithoutVersion(), "CompanyGroupNamesMRU.xml"))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_first_save_of_a_new_agent_makes_his_folder_with_the_phone_and_licence_typed()
+        Dim family = "Tst" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim agentDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "ElbeVia Solutions", family & ", Zoe")
+        Dim agentBoxShown = False
+        Try
+            Using f As New Mainform, t As New Timer With {.Interval = 100}
+                f.Show()
+                f.AgentPhonenumberTextbox.Text = "555-0101"
+                f.AgentLicenseNumberTextbox.Text = "L-42"
+                ' Fills in the Save Client dialog, on its new-agent page, once the program has opened it.
+                AddHandler t.Tick, Sub()
+                                       Dim d = Application.OpenForms.OfType(Of Quote_Save_Client)().FirstOrDefault()
+                                       If d Is Nothing Then Return
+                                       t.Stop()
+                                       d.AgentTabControl.SelectedTabPage = d.CreateNewAgent
+                                       agentBoxShown = d.aFullName.Visible
+                                       d.aFullName.Text = "Zoe " & family
+                                       d.cFullName.Text = "John Doe"
+                                       d.DialogResult = DialogResult.OK
+                                   End Sub
+                t.Start()
+                ClickItem(f, "Save Client...")
+            End Using
+            Assert.True(agentBoxShown)
+            Assert.True(File.Exists(Path.Combine(agentDir, "Doe, John", "Doe, John.MCSQUOTE")))
+            Dim agentXml = File.ReadAllText(Path.Combine(agentDir, "AgentInfoXML.xml"))
+            Assert.Contains("<PhoneNumber>555-0101</PhoneNumber>", agentXml)
+            Assert.Contains("<LicenseNumber>L-42</LicenseNumber>", agentXml)
+        Finally
+            If Directory.Exists(agentDir) Then Directory.Delete(agentDir, True)
+            File.Delete(Path.Combine(Quote_Utilities.getUserAppDataPathWithoutVersion(), "ElbeVia Solutions.xml"))
         End Try
     End Sub
 

@@ -4,6 +4,7 @@ using System;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 using DevExpress.LookAndFeel;
 using DevExpress.Utils;
@@ -33,7 +34,7 @@ namespace DevExpress.XtraTab
 
     public class XtraTabPage : TabPage
     {
-        int hiddenIndex = -1;
+        internal int hiddenIndex = -1;
         XtraTabControl hiddenFrom;
 
         public XtraTabPage()
@@ -43,7 +44,8 @@ namespace DevExpress.XtraTab
 
         public PageAppearance Appearance { get; } = new PageAppearance();
 
-        /// <summary>Whether the page stands among its control's tabs; a hidden page is taken out and put back in its place.</summary>
+        /// <summary>Whether the page stands among its control's tabs. A hidden page is taken out and put back in its
+        /// place; it keeps its number, so the pages after it keep theirs (see SelectedTabPageIndex).</summary>
         public bool PageVisible
         {
             get => hiddenFrom == null;
@@ -51,13 +53,19 @@ namespace DevExpress.XtraTab
             {
                 if (value && hiddenFrom != null)
                 {
-                    hiddenFrom.TabPages.Insert(Math.Min(hiddenIndex, hiddenFrom.TabPages.Count), this);
+                    hiddenFrom.hidden.Remove(this);
+                    hiddenFrom.TabPages.Insert(hiddenFrom.ShownIndex(hiddenIndex), this);
                     hiddenFrom = null;
                 }
                 else if (!value && hiddenFrom == null && Parent is XtraTabControl tc)
                 {
-                    hiddenIndex = tc.TabPages.IndexOf(this);
+                    int shown = tc.TabPages.IndexOf(this);
+                    // A selected page hands the selection to its neighbour first, which shows it and raises
+                    // SelectedPageChanged; Mono leaves the page that moves into a removed selected page's place hidden.
+                    if (tc.SelectedTab == this && tc.TabCount > 1) tc.SelectedIndex = shown + 1 < tc.TabCount ? shown + 1 : shown - 1;
+                    hiddenIndex = tc.PageIndex(shown);
                     hiddenFrom = tc;
+                    tc.hidden.Add(this);
                     tc.TabPages.Remove(this);
                 }
             }
@@ -67,6 +75,7 @@ namespace DevExpress.XtraTab
     public class XtraTabControl : TabControl, ISupportInitialize
     {
         XtraTabPage previous;
+        internal readonly List<XtraTabPage> hidden = new List<XtraTabPage>();
         object images;
         bool initializing;
 
@@ -98,11 +107,22 @@ namespace DevExpress.XtraTab
             set => SelectedTab = value;
         }
 
+        /// <summary>The selected page's number among all pages, hidden ones counted.</summary>
         public int SelectedTabPageIndex
         {
-            get => SelectedIndex;
-            set => SelectedIndex = value;
+            get => SelectedIndex < 0 ? -1 : PageIndex(SelectedIndex);
+            set => SelectedIndex = ShownIndex(value);
         }
+
+        /// <summary>The number among all pages of the page shown at this place among the tabs.</summary>
+        internal int PageIndex(int shown)
+        {
+            foreach (var i in hidden.Select(p => p.hiddenIndex).OrderBy(i => i)) if (i <= shown) shown++;
+            return shown;
+        }
+
+        /// <summary>The place among the tabs of the page with this number among all pages.</summary>
+        internal int ShownIndex(int index) => index - hidden.Count(p => p.hiddenIndex < index);
 
         /// <summary>The images the pages' ImageIndex picks from: an ImageList or an ImageCollection.</summary>
         public object Images
