@@ -477,9 +477,9 @@ Partial Public Class Quote_Inputs_Universal
     End Sub
 
     ''' <summary>
-    ''' The dropdown may open only right after the glyph button sets mmbAllowPopup. The flag is
+    ''' The dropdown may open only right after the combo button sets mmbAllowPopup. The flag is
     ''' cleared at once, so any later attempt to open it, from the keyboard or the mouse, is
-    ''' cancelled until the glyph is pressed again.
+    ''' cancelled until the combo button is pressed again.
     ''' </summary>
     Private Sub mmb_QueryPopUp(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles _
        cMmb.QueryPopUp, sMmb.QueryPopUp
@@ -659,10 +659,10 @@ Partial Public Class Quote_Inputs_Universal
                 Exit Sub
             End If
         End If
-        ' The glyph button opens the dropdown list, and setting mmbAllowPopup first lets
+        ' The combo button opens the dropdown list, and setting mmbAllowPopup first lets
         ' QueryPopUp accept the request. Every other button opens the full amount picker sorted by
         ' amount.
-        If DirectCast(e.Button, DevExpress.XtraEditors.Controls.EditorButton).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph Then
+        If DirectCast(e.Button, DevExpress.XtraEditors.Controls.EditorButton).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Combo Then
             mmbAllowPopup = True
 
             Select Case CInt(DirectCast(sender, DevExpress.XtraEditors.PopupContainerEdit).Tag)
