@@ -107,7 +107,7 @@ namespace DevExpress.Utils
         /// <summary>A string format that follows TextOptions.</summary>
         public StringFormat GetStringFormat()
         {
-            var sf = new StringFormat { Trimming = StringTrimming.EllipsisCharacter };
+            var sf = new StringFormat(StringFormatFlags.MeasureTrailingSpaces) { Trimming = StringTrimming.EllipsisCharacter };
             sf.Alignment = Align(TextOptions.HAlignment == HorzAlignment.Center ? 1 : TextOptions.HAlignment == HorzAlignment.Far ? 2 : 0);
             sf.LineAlignment = Align(TextOptions.VAlignment == VertAlignment.Top ? 0 : TextOptions.VAlignment == VertAlignment.Bottom ? 2 : 1);
             if (TextOptions.WordWrap != WordWrap.Wrap) sf.FormatFlags |= StringFormatFlags.NoWrap;
