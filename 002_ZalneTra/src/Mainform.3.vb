@@ -167,7 +167,7 @@ Partial Public Class Mainform
         tlQuotes.Columns(2).OptionsColumn.AllowEdit = False
         tlQuotes.Columns(2).OptionsColumn.AllowFocus = False
         tlQuotes.Columns(2).Format.FormatType = DevExpress.Utils.FormatType.DateTime
-        tlQuotes.Columns(2).Format.FormatString = "MM/dd/yy  hh:mm"
+        tlQuotes.Columns(2).Format.FormatString = "MM/dd/yy  HH:mm"
         ' BestFitColumns sizes every column first. The fixed Description width set after it
         ' overrides the fitted width for that column only.
         tlQuotes.BestFitColumns()
@@ -482,8 +482,11 @@ Partial Public Class Mainform
                 ' file exists, so read it in - if possible
                 Try
                     Dim SerializationReader As TextReader = New StreamReader(UserAppDataFilename)
-                    ApplicationDefaultSettings = DirectCast(ser.Deserialize(SerializationReader), QuoteSoftwareSettings)
-                    SerializationReader.Close()
+                    Try
+                        ApplicationDefaultSettings = DirectCast(ser.Deserialize(SerializationReader), QuoteSoftwareSettings)
+                    Finally
+                        SerializationReader.Close()
+                    End Try
                     SerializationReader = Nothing ' explicitly close - just be safe
                 Catch ex As Exception
                     ' deserialization failed, so generate defaults
