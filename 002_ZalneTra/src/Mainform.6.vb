@@ -808,9 +808,11 @@ Partial Public Class Mainform
         ' check for unsaved changes
         Select Case SaveChanges("select a different Agent")
             Case DialogResult.Cancel
+                qfa.Dispose()
                 Exit Sub
             Case DialogResult.Yes
                 If SaveClientDialog() = DialogResult.Cancel Then
+                    qfa.Dispose()
                     Exit Sub
                 End If
             Case Else
@@ -852,6 +854,7 @@ Partial Public Class Mainform
         End If
 
         ' destroy the modal dialog
+        qfa.Dispose()
         qfa = Nothing
 
     End Sub
