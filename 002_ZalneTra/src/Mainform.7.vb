@@ -71,7 +71,7 @@ Partial Public Class Mainform
     ''' <summary>
     ''' The progress form is hidden and pending messages are processed before printing, so the form
     ''' is not left showing while the report prints. Any exception thrown by Print is caught, and
-    ''' nothing is reported to the user.
+    ''' its message is shown to the user.
     ''' </summary>
     Private Sub PrintIt(ByVal rpt As report_all_quotes)
         qpb.Hide()
@@ -80,7 +80,7 @@ Partial Public Class Mainform
             Try
                 DirectCast(rpt, DevExpress.XtraReports.IReport).Print()
             Catch ex As Exception
-
+                MsgBox("The report could not be printed." & vbNewLine & vbNewLine & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
             End Try
         End If
     End Sub
@@ -230,11 +230,11 @@ Partial Public Class Mainform
             clientname = System.IO.Path.Combine(clientname, getPdfFilename(cd.FileAs, thetime))
 
             Try
-                ' If the export throws, the exception is caught and ignored, and the file check
-                ' below then skips starting the mail client.
+                ' If the export throws, the exception is caught and shown to the user, and the file
+                ' check below then skips starting the mail client.
                 rpt.ExportToPdf(clientname)
             Catch ex As Exception
-
+                MsgBox("The PDF file for the email could not be created." & vbNewLine & vbNewLine & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
             End Try
             qpb.Hide()
             Application.DoEvents()
@@ -244,7 +244,7 @@ Partial Public Class Mainform
                     StartDefaultMail("", "", emailsubject, "", clientname)
                 End If
             Catch ex As Exception
-
+                MsgBox("The default email program could not be started." & vbNewLine & vbNewLine & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
             End Try
         End If
     End Sub
@@ -279,11 +279,11 @@ Partial Public Class Mainform
                     SavePDFInitialDirectory = System.IO.Path.GetDirectoryName(SavePdfDialog.FileName)
                 End If
                 Try
-                    ' If ExportToPdf throws, the exception is caught and ignored, so the user is
-                    ' not told that the save failed.
+                    ' If ExportToPdf throws, the exception is caught and the user is told that the
+                    ' save failed.
                     rpt.ExportToPdf(SavePdfDialog.FileName)
                 Catch ex As Exception
-
+                    MsgBox("The PDF file could not be saved." & vbNewLine & vbNewLine & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
                 End Try
             End If
         End If
