@@ -97,7 +97,8 @@ Partial Public Class Mainform
                 IO.Directory.Delete(path, True)
             End If
         Catch ex As Exception
-
+            MsgBox("The client could not be deleted." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
+            Exit Sub
         End Try
 
         Quote_Inputs_Universal.ChangedSinceLoaded = False
@@ -155,7 +156,8 @@ Partial Public Class Mainform
                 IO.Directory.Delete(path, True)
             End If
         Catch ex As Exception
-
+            MsgBox("The agent could not be deleted." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
+            Exit Sub
         End Try
 
         AgentLicenseNumberTextbox.Text = Nothing
@@ -698,6 +700,7 @@ Partial Public Class Mainform
                 AutoUpdateNextStep(AutoUpdateStatusEnum.mReadyToInstall)
 
             Catch ex As Exception
+                aus.AutoUpdateDownloadLastError = ex.Message
                 AutoUpdateNextStep(AutoUpdateStatusEnum.lDownloadError)
 
             End Try
