@@ -164,7 +164,7 @@ Partial Public Class Mainform
             proc.UseShellExecute = True
             System.Diagnostics.Process.Start(proc)
         Catch ex As Exception
-
+            MsgBox("The software update could not be started." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ElbeVia® Solutions")
         Finally
             proc = Nothing
         End Try
@@ -197,10 +197,9 @@ Partial Public Class Mainform
         Try
             If System.IO.File.Exists(filename) = True Then
                 Try
-                    Dim oTextReader As System.IO.TextReader = New System.IO.StreamReader(filename)
-                    WhatToDoAccordingToXML = CType(oSerializer.Deserialize(oTextReader), AutoUpdateOperation)
-                    oTextReader.Close()
-                    oTextReader = Nothing
+                    Using oTextReader As System.IO.TextReader = New System.IO.StreamReader(filename)
+                        WhatToDoAccordingToXML = CType(oSerializer.Deserialize(oTextReader), AutoUpdateOperation)
+                    End Using
                 Catch ex As Exception
 
                 End Try
