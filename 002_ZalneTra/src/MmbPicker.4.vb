@@ -313,9 +313,13 @@ Continue1:
             ' Key columns always get the header gradient. Their text stays black because only
             ' premium columns can match above.
             If e.Column.Name = "mmbColumn" OrElse e.Column.Name = "mlbColumn" OrElse e.Column.Name = "yearsColumn" Then
-                e.Cache.FillRectangle(New Drawing2D.LinearGradientBrush(rct, Me.theHeaderColor1, Me.theHeaderColor2, Drawing2D.LinearGradientMode.Vertical), rct)
+                Using gb As New Drawing2D.LinearGradientBrush(rct, Me.theHeaderColor1, Me.theHeaderColor2, Drawing2D.LinearGradientMode.Vertical)
+                    e.Cache.FillRectangle(gb, rct)
+                End Using
             Else
-                e.Cache.FillRectangle(New Drawing2D.LinearGradientBrush(rct, ForeColor, BackColor, Drawing2D.LinearGradientMode.Vertical), rct)
+                Using gb As New Drawing2D.LinearGradientBrush(rct, ForeColor, BackColor, Drawing2D.LinearGradientMode.Vertical)
+                    e.Cache.FillRectangle(gb, rct)
+                End Using
             End If
 
             ' A zero premium is shown as the 16x16 warning image, centered in the widened
@@ -334,6 +338,7 @@ Continue1:
             Else
                 e.Cache.DrawString(e.DisplayText, e.Appearance.Font, ForeBrush, e.Bounds, e.Appearance.GetStringFormat())
             End If
+            ForeBrush.Dispose()
             ' Where mlb differs from the row above or below, in the grid's current row order, a
             ' 2-pixel band in the border color is drawn on that edge. The comparison is by string.
             ' The handle checks keep the first and last rows from reading past the ends.
@@ -342,19 +347,25 @@ Continue1:
 
 
                     Dim r As New Rectangle(rct.Left, rct.Top - 1 * Me.DPIY, rct.Width, 2 * Me.DPIY)
-                    e.Cache.DrawRectangle(New Pen(Me.theBorderColor), r)
+                    Using p As New Pen(Me.theBorderColor)
+                        e.Cache.DrawRectangle(p, r)
+                    End Using
 
                 End If
                 If e.RowHandle < Me.GridView1.RowCount - 1 AndAlso CStr(Me.GridView1.GetDataRow(e.RowHandle + 1).Item("mlb")) <> CStr(Me.GridView1.GetDataRow(e.RowHandle).Item("mlb")) Then
                     Dim r As New Rectangle(rct.Left, rct.Bottom - 1 * Me.DPIY, rct.Width, 2 * Me.DPIY)
-                    e.Cache.DrawRectangle(New Pen(Me.theBorderColor), r)
+                    Using p As New Pen(Me.theBorderColor)
+                        e.Cache.DrawRectangle(p, r)
+                    End Using
                 End If
             End If
 
             ' The orange outline is drawn last so it sits over the fill, the text and any
             ' separator.
             If e.Column Is Me.currMmbColumn1 And e.RowHandle = Me.currMmbRowHandle1 Then
-                e.Cache.DrawRectangle(New Pen(Color.Orange), rct)
+                Using p As New Pen(Color.Orange)
+                    e.Cache.DrawRectangle(p, rct)
+                End Using
             End If
             ' Handled stops the grid from painting over this drawing.
             e.Handled = True
