@@ -371,9 +371,13 @@ Partial Public Class MmbPicker
             If e.RowHandle = 2 Then
                 ' Inflating by 2 scaled pixels per side lets the fill cover the grid lines. At
                 ' DPIX 1.25, CType(2.5, Integer) rounds half to even, giving 2.
-                e.Graphics.FillRectangle(New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor2, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical), Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+                Using bgBrush As New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor2, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical)
+                    e.Graphics.FillRectangle(bgBrush, Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+                End Using
             Else
-                e.Graphics.FillRectangle(New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor1, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical), Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+                Using bgBrush As New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor1, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical)
+                    e.Graphics.FillRectangle(bgBrush, Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+                End Using
             End If
 
             Dim clnt As String = GridView2.GetDataRow(e.RowHandle).Item("client").ToString
@@ -393,9 +397,13 @@ Partial Public Class MmbPicker
         End If
 
         If e.RowHandle = 2 Then
-            e.Graphics.FillRectangle(New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor2, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical), Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+            Using bgBrush As New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor2, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical)
+                e.Graphics.FillRectangle(bgBrush, Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+            End Using
         Else
-            e.Graphics.FillRectangle(New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor1, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical), Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+            Using bgBrush As New System.Drawing.Drawing2D.LinearGradientBrush(Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)), theHeaderColor1, theHeaderColor1, Drawing2D.LinearGradientMode.Vertical)
+                e.Graphics.FillRectangle(bgBrush, Rectangle.Inflate(e.Bounds, CType(2 * DPIX, Integer), CType(2 * DPIY, Integer)))
+            End Using
         End If
 
         newbnd = Rectangle.Inflate(e.Bounds, CType(-1 * DPIX, Integer), CType(-1 * DPIY, Integer))
@@ -417,6 +425,7 @@ Partial Public Class MmbPicker
             ' the original cell bounds.
             e.Cache.DrawString(e.DisplayText, e.Appearance.Font, foregroundbrush, e.Bounds, e.Appearance.GetStringFormat)
         End If
+        foregroundbrush.Dispose()
         e.Handled = True
 
 
@@ -429,8 +438,9 @@ Partial Public Class MmbPicker
     ''' </summary>
     Private Sub launchExcelWithGridData()
         Dim path As String = System.IO.Path.GetTempFileName()
-        ' GetTempFileName creates an empty file with its own name, so appending ".xls" gives a
-        ' different path that ExportToXls writes.
+        ' GetTempFileName creates an empty file with its own name, deleted here, so appending
+        ' ".xls" gives a different path that ExportToXls writes.
+        System.IO.File.Delete(path)
         path &= ".xls"
         Dim p As System.Diagnostics.ProcessStartInfo
         Try
