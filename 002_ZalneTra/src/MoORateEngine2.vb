@@ -660,6 +660,7 @@ Partial Public Class MoORateEngine
         If i.Product = Enums.Product.Universal Then ' Product universal.
             If i.Age < 30 Or i.Age > FINAL_AGE Then Return Err.ApplicationAgeUniversal
             If i.BenefitPeriod = Enums.BenefitPeriod.UseMLB Then
+                If i.Mmb = 0 Then Return Err.MMB_1500_10000
                 ' Uses the same duration formula as getDurationFactor. At an MMB of 3000, a limit
                 ' of 60000 gives 600 days and fails; the allowed span is 720 to 3000 days.
                 If Math.Ceiling((i.Mlb * 30) / i.Mmb) < 720 Then Return Err.MLB_MMB_YEARS2

@@ -51,6 +51,11 @@ Public Class RateEngineTests
             i.State = State.New_York
             i.Mmb = 3000
             Assert.Equal(MoORateEngine.Err.New_York_MMB_3100, re.Calculate(i).ErrorMessage.Code)
+            ' A Universal policy limit with no monthly benefit is refused before it is divided by.
+            i.Product = Product.Universal
+            i.BenefitPeriod = BenefitPeriod.UseMLB
+            i.Mmb = 0
+            Assert.Equal(MoORateEngine.Err.MMB_1500_10000, re.Verify(i))
         End Using
     End Sub
 
