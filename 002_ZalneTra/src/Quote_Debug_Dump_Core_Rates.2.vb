@@ -230,11 +230,12 @@ Partial Public Class Quote_Debug_Dump_Core_Rates
                 & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
         End Try
 
+        Dim ExcelProcess As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             StepProgress("Starting Excel For Formatting ...")
             ' A new Excel instance is started through COM; it is not made visible here, and it is
-            ' closed with Quit only if every step up to that point succeeds.
-            Dim ExcelProcess As New Microsoft.Office.Interop.Excel.Application
+            ' closed with Quit whether or not the steps below succeed.
+            ExcelProcess = New Microsoft.Office.Interop.Excel.Application
 
             StepProgress("Opening Excel Workbook ...")
             Dim excelwb As Microsoft.Office.Interop.Excel.Workbook = ExcelProcess.Workbooks.Open(TempDir)
@@ -325,6 +326,12 @@ Partial Public Class Quote_Debug_Dump_Core_Rates
                   & vbNewLine _
                   & vbNewLine _
                   & ex.Message, MsgBoxStyle.Critical, "ElbeVia® Solutions")
+        Finally
+            If ExcelProcess IsNot Nothing Then
+                ExcelProcess.DisplayAlerts = False
+                ExcelProcess.Quit()
+                ExcelProcess = Nothing
+            End If
         End Try
 
         StepProgress("Starting Excel ...")

@@ -11,6 +11,7 @@ namespace Microsoft.Office.Interop.Excel
     public class Application
     {
         public Workbooks Workbooks { get; } = new Workbooks();
+        public bool DisplayAlerts { get; set; } = true;
 
         public void Quit()
         {
