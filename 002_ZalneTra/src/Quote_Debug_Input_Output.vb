@@ -75,7 +75,8 @@ Public Class Quote_Debug_Input_Output
         ' Raw table values are compared as strings, not display text, so a blanked cell still
         ' turns yellow when its underlying value changed. This relies on both tables having the
         ' same rows in the same order.
-        If CStr(CurrentData.Rows(e.RowHandle).Item(e.Column.ColumnHandle)) <> CStr(PreviousData.Rows(e.RowHandle).Item(e.Column.ColumnHandle)) Then
+        Dim rowIndex As Integer = GridView2.GetDataSourceRowIndex(e.RowHandle)
+        If CStr(CurrentData.Rows(rowIndex).Item(e.Column.ColumnHandle)) <> CStr(PreviousData.Rows(rowIndex).Item(e.Column.ColumnHandle)) Then
             e.Appearance.BackColor = ColorChanged
         End If
     End Sub
@@ -139,6 +140,7 @@ Public Class Quote_Debug_Input_Output
 
     Private Sub launchExcelWithGridData()
         Dim filename As String = System.IO.Path.GetTempFileName
+        System.IO.File.Delete(filename)
         ' Appending ".xls" gives a path whose extension lets the shell open the export with the
         ' program registered for that type.
         filename = filename + ".xls"

@@ -143,6 +143,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
 
         public DataRow GetDataRow(int rowHandle) => IsDataRow(rowHandle) ? (list[rowHandle] as DataRowView)?.Row : null;
+        public int GetDataSourceRowIndex(int rowHandle) => GetDataRow(rowHandle) is DataRow row ? row.Table.Rows.IndexOf(row) : -1;
         public int GetVisibleIndex(int rowHandle) => IsDataRow(rowHandle) ? rowHandle : -1;
         bool IsDataRow(int rowHandle) => rowHandle >= 0 && rowHandle < RowCount;
 
