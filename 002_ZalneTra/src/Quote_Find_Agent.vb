@@ -151,6 +151,7 @@ Public Class Quote_Find_Agent
                 ChildNode = AgentNameTreeList.AppendNode(New Object() {foundDir.Name, foundDir.LastWriteTime}, ParentCheckNode)
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
         Cursor.Current = myCursor
     End Sub
@@ -160,6 +161,7 @@ Public Class Quote_Find_Agent
         ' The old agent's clients are cleared first, so a null or blank node leaves the client
         ' list empty.
         ClientNameTreeList.Nodes.Clear()
+        pFileAs = ""
 
         'allow for someone to click the + or - icon
         If e.Node Is Nothing Then
