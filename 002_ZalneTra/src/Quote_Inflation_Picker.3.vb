@@ -322,9 +322,17 @@ Partial Public Class Quote_Inflation_Picker
 
         ' The whole bitmap is painted c1 first, so the corners outside the ellipse match the
         ' gradient's outer colour.
-        gfx.FillRectangle(New SolidBrush(c1), 0, 0, Width, Height)
+        Using sb As New SolidBrush(c1)
+            gfx.FillRectangle(sb, 0, 0, Width, Height)
+        End Using
         gfx.FillRectangle(pgb, ClientRectangle)
+        gfx.Dispose()
+        pgb.Dispose()
+        gp.Dispose()
+
+        Dim old As Image = BackgroundImage
         BackgroundImage = bm
+        If old IsNot Nothing Then old.Dispose()
 
     End Sub
 
@@ -379,7 +387,7 @@ Partial Public Class Quote_Inflation_Picker
         Dim i As Integer
         c = Me.getTopPixelColorOfImage
         i = 40
-        Return Color.FromArgb(c.R - i, c.G - i, c.B - i)
+        Return Color.FromArgb(Math.Max(0, c.R - i), Math.Max(0, c.G - i), Math.Max(0, c.B - i))
     End Function
 
     ''' <summary>
@@ -390,7 +398,7 @@ Partial Public Class Quote_Inflation_Picker
         Dim i As Integer
         c = Me.getBottomPixelColorOfImage
         i = 40
-        Return Color.FromArgb(c.R - i, c.G - i, c.B - i)
+        Return Color.FromArgb(Math.Max(0, c.R - i), Math.Max(0, c.G - i), Math.Max(0, c.B - i))
     End Function
 
 #End Region
