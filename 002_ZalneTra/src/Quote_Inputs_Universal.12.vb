@@ -89,7 +89,7 @@ Partial Public Class Quote_Inputs_Universal
         cMaxPickerButton.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
         sMaxPickerButton.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
 
-        sMaxPickerButton.Appearance.BackColor = Color.Transparent
+        cMaxPickerButton.Appearance.BackColor = Color.Transparent
         sMaxPickerButton.Appearance.BackColor = Color.Transparent
         ' Runs last so the grid buttons end up above anything the clear calls above changed.
         BringGridButtonsToFront()
@@ -147,6 +147,8 @@ Partial Public Class Quote_Inputs_Universal
     ''' </summary>
     Friend Sub setProductAvailable(v As MoORateEngine.Enums.Product)
         Dim i As Integer
+        ' MainformRef is filled from ParentForm only when it is still Nothing.
+        If IsNothing(MainformRef) Then MainformRef = ParentForm
         For i = 0 To 1
             ' Universal is enabled only when the UniversalProductEnabled setting exists and
             ' converts with CBool. A missing key, or a value CBool cannot convert (caught below),
@@ -176,9 +178,6 @@ Partial Public Class Quote_Inputs_Universal
                 ui(29).Choices(4).Enabled(i) = False                '####Custom WISE
             End If
         Next
-        ' MainformRef is filled from ParentForm only when it is still Nothing. The
-        ' getEnableProductWISE call above runs before this line.
-        If IsNothing(MainformRef) Then MainformRef = ParentForm
         Dim ProductAvailableCount As Integer = -1
         Dim j As Integer
         ' The combo order is Custom, Custom WISE, Secure, Secure WISE, Universal, which differs
