@@ -250,6 +250,7 @@ Partial Public Class Quote_Inputs_Universal
             checkTarget()
             recalc()
         End If
+        targetpremium.Dispose()
         targetpremium = Nothing
     End Sub
 
@@ -354,7 +355,7 @@ Partial Public Class Quote_Inputs_Universal
         End If
         ' When the count runs out, the amount boxes are always left visible, whatever the target
         ' state. The indicator is shown again only when a target is active.
-        If targetTimerCounter <= 0 Then
+        If targetTimerCounter <= 0 AndAlso Not TargetTimer.Enabled Then
             If tpd.targetPremiumOption <> TargetPremiumData.TargetPremiumOptionEnum.Disabled Then
                 targetIndicatorButton.Visible = True
             End If
@@ -575,7 +576,8 @@ Partial Public Class Quote_Inputs_Universal
             Dim itemText As String = listbox.GetItemText(e.Index)
             e.Cache.FillRectangle(backgroundBrush, e.Bounds)
             If (e.State And DrawItemState.Selected) <> 0 Then ControlPaint.DrawBorder(e.Graphics, e.Bounds, Color.Black, ButtonBorderStyle.Dotted)
-            e.Cache.DrawString(itemText, e.Appearance.Font, New System.Drawing.SolidBrush(Color.Black), e.Bounds, e.Appearance.GetStringFormat)
+            e.Cache.DrawString(itemText, e.Appearance.Font, System.Drawing.Brushes.Black, e.Bounds, e.Appearance.GetStringFormat)
+            backgroundBrush.Dispose()
             e.Handled = True
         Catch ex As Exception
         End Try
@@ -705,8 +707,10 @@ Partial Public Class Quote_Inputs_Universal
                 End If
         End Select
         ' Rewrites the box in the currency form. For example, "3000" becomes "$ 3,000".
-        v = mmbDigitsOnly(mmb.EditValue.ToString)
-        DirectCast(sender, DevExpress.XtraEditors.PopupContainerEdit).Text = Format(v, "$ #,##0")
+        If Not mmb.EditValue Is Nothing Then
+            v = mmbDigitsOnly(mmb.EditValue.ToString)
+            DirectCast(sender, DevExpress.XtraEditors.PopupContainerEdit).Text = Format(v, "$ #,##0")
+        End If
     End Sub
 
     ''' <summary>
@@ -735,8 +739,10 @@ Partial Public Class Quote_Inputs_Universal
         End Select
         ' Rewrites the box in the currency form when focus leaves it, so the text always shows "$
         ' #,##0".
-        v = mmbDigitsOnly(mmb.EditValue.ToString)
-        DirectCast(sender, DevExpress.XtraEditors.PopupContainerEdit).Text = Format(v, "$ #,##0")
+        If Not mmb.EditValue Is Nothing Then
+            v = mmbDigitsOnly(mmb.EditValue.ToString)
+            DirectCast(sender, DevExpress.XtraEditors.PopupContainerEdit).Text = Format(v, "$ #,##0")
+        End If
     End Sub
 
 End Class
