@@ -51,8 +51,10 @@ Partial Public Class Quote_Inputs_Universal
         End Select
 
         ' Rewrites the edited box in display form, so "250000" becomes "$ 250,000".
-        Dim v As Integer = mlbDigitsOnly(ctrl.EditValue.ToString)
-        ctrl.Text = Format(v, "$ #,##0")
+        If ctrl.EditValue IsNot Nothing Then
+            Dim v As Integer = mlbDigitsOnly(ctrl.EditValue.ToString)
+            ctrl.Text = Format(v, "$ #,##0")
+        End If
     End Sub
 
     ''' <summary>
@@ -152,16 +154,17 @@ Partial Public Class Quote_Inputs_Universal
 
             ' The fill, the optional border and the text are all drawn here. Setting e.Handled
             ' tells the list not to paint the row again itself.
-            Dim listBoxBrush As New SolidBrush(e.Appearance.BackColor)
-            itemText = listBoxControl1.GetItemText(e.Index)
-            e.Cache.FillRectangle(listBoxBrush, e.Bounds)
+            Using listBoxBrush As New SolidBrush(e.Appearance.BackColor)
+                itemText = listBoxControl1.GetItemText(e.Index)
+                e.Cache.FillRectangle(listBoxBrush, e.Bounds)
+            End Using
             ' A selected row gets a dotted black border instead of the default highlight, so its
             ' green or yellow shading stays visible.
             If (e.State And DrawItemState.Selected) <> 0 Then
                 ControlPaint.DrawBorder(e.Graphics, e.Bounds, Color.Black, ButtonBorderStyle.Dotted)
             End If
             ' Text is always drawn in black, whatever ForeColor was set above.
-            e.Cache.DrawString(itemText, e.Appearance.Font, New SolidBrush(Color.Black), e.Bounds, e.Appearance.GetStringFormat())
+            e.Cache.DrawString(itemText, e.Appearance.Font, Brushes.Black, e.Bounds, e.Appearance.GetStringFormat())
 
             e.Handled = True
         Catch x As Exception
@@ -272,8 +275,10 @@ Partial Public Class Quote_Inputs_Universal
                 End If
 
         End Select
-        Dim v As Integer = mlbDigitsOnly(ctrl.EditValue.ToString)
-        ctrl.Text = Format(v, "$ #,##0")
+        If ctrl.EditValue IsNot Nothing Then
+            Dim v As Integer = mlbDigitsOnly(ctrl.EditValue.ToString)
+            ctrl.Text = Format(v, "$ #,##0")
+        End If
     End Sub
 
     ''' <summary>
