@@ -311,15 +311,15 @@ Partial Public Class Quote_Inputs_Universal
 
         Dim p As System.Drawing.Point
         ' The popup normally sits 15 px right of and 28 px below the cursor. When it would
-        ' overflow cMmbListbox's width or height, it is flipped left and/or above. The point is
-        ' mapped through screen coordinates into cMmbContainer's client space.
-        p = cMmbContainer.PointToClient(cMmbListbox.PointToScreen(New System.Drawing.Point(e.X + 15, e.Y + 28)))
-        If p.X + YearsPopup.Width > cMmbListbox.Width AndAlso p.Y + YearsPopup.Height > cMmbListbox.Height Then
-            p = cMmbContainer.PointToClient(cMmbListbox.PointToScreen(New System.Drawing.Point(e.X - YearsPopup.Width, e.Y - YearsPopup.Height - 20)))
-        ElseIf p.X + YearsPopup.Width > cMmbListbox.Width Then
-            p = cMmbContainer.PointToClient(cMmbListbox.PointToScreen(New System.Drawing.Point(e.X - YearsPopup.Width, e.Y + 28)))
-        ElseIf p.Y + YearsPopup.Height > cMmbListbox.Height Then
-            p = cMmbContainer.PointToClient(cMmbListbox.PointToScreen(New System.Drawing.Point(e.X + 15, e.Y - YearsPopup.Height - 20)))
+        ' overflow the hovered list's width or height, it is flipped left and/or above. The point is
+        ' mapped through screen coordinates into the popup parent's client space.
+        p = YearsPopup.Parent.PointToClient(c.PointToScreen(New System.Drawing.Point(e.X + 15, e.Y + 28)))
+        If p.X + YearsPopup.Width > c.Width AndAlso p.Y + YearsPopup.Height > c.Height Then
+            p = YearsPopup.Parent.PointToClient(c.PointToScreen(New System.Drawing.Point(e.X - YearsPopup.Width, e.Y - YearsPopup.Height - 20)))
+        ElseIf p.X + YearsPopup.Width > c.Width Then
+            p = YearsPopup.Parent.PointToClient(c.PointToScreen(New System.Drawing.Point(e.X - YearsPopup.Width, e.Y + 28)))
+        ElseIf p.Y + YearsPopup.Height > c.Height Then
+            p = YearsPopup.Parent.PointToClient(c.PointToScreen(New System.Drawing.Point(e.X + 15, e.Y - YearsPopup.Height - 20)))
         End If
 
         YearsPopup.Location = p
@@ -427,7 +427,7 @@ hide:
                         If qt = MoORateEngine.Enums.QuoteType.Two Then
                             setInflation(1, q(1).getInflation(q(1).InflationType, p.sPickedTerm, p.sPickedOption))
                         Else
-                            setInflation(0, q(0).getInflation(q(0).InflationType, p.cPickedTerm, p.cPickedOption))
+                            setInflation(1, q(1).getInflation(q(1).InflationType, p.cPickedTerm, p.cPickedOption))
                         End If
                     Case Else
                         setInflationTerm(0, p.cPickedTerm)
