@@ -435,7 +435,7 @@ Partial Class Quote_Inputs_Universal
         Me.cRateclassPreferred.Properties.RadioGroupIndex = 1
         Me.cRateclassPreferred.Size = New System.Drawing.Size(19, 19)
         Me.cRateclassPreferred.TabIndex = 9
-        Me.sRateclassClassII.Location = New System.Drawing.Point(Me.Maxage, 70)
+        Me.sRateclassClassII.Location = New System.Drawing.Point(79, 70)
         Me.sRateclassClassII.Name = "sRateclassClassII"
         Me.sRateclassClassII.Properties.AutoHeight = False
         Me.sRateclassClassII.Properties.Caption = ""
@@ -453,7 +453,7 @@ Partial Class Quote_Inputs_Universal
         Me.RateclassClassIILabel.Size = New System.Drawing.Size(61, 19)
         Me.RateclassClassIILabel.TabIndex = 235
         Me.RateclassClassIILabel.Text = "Class II"
-        Me.sRateclassClassI.Location = New System.Drawing.Point(Me.Maxage, 55)
+        Me.sRateclassClassI.Location = New System.Drawing.Point(79, 55)
         Me.sRateclassClassI.Name = "sRateclassClassI"
         Me.sRateclassClassI.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.sRateclassClassI.Properties.Appearance.Options.UseBackColor = True
@@ -473,7 +473,7 @@ Partial Class Quote_Inputs_Universal
         Me.RateclassClassILabel.Size = New System.Drawing.Size(61, 19)
         Me.RateclassClassILabel.TabIndex = 232
         Me.RateclassClassILabel.Text = "Class I"
-        Me.sRateclassSelect.Location = New System.Drawing.Point(Me.Maxage, 40)
+        Me.sRateclassSelect.Location = New System.Drawing.Point(79, 40)
         Me.sRateclassSelect.Name = "sRateclassSelect"
         Me.sRateclassSelect.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.sRateclassSelect.Properties.Appearance.Options.UseBackColor = True
@@ -494,7 +494,7 @@ Partial Class Quote_Inputs_Universal
         Me.RateclassClassSelectLabel.TabIndex = 229
         Me.RateclassClassSelectLabel.Text = "Select"
         Me.sRateclassPreferred.EditValue = True
-        Me.sRateclassPreferred.Location = New System.Drawing.Point(Me.Maxage, 25)
+        Me.sRateclassPreferred.Location = New System.Drawing.Point(79, 25)
         Me.sRateclassPreferred.Name = "sRateclassPreferred"
         Me.sRateclassPreferred.Properties.Appearance.BackColor = System.Drawing.Color.Yellow
         Me.sRateclassPreferred.Properties.Appearance.Options.UseBackColor = True
