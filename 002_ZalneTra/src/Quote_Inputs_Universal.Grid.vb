@@ -586,8 +586,10 @@ Partial Public Class Quote_Inputs_Universal
             b = New SolidBrush(Color.Black)
         End If
 
-        e.GraphicsCache.FillRectangle(New Drawing2D.LinearGradientBrush(e.Bounds, b1col, t1col, Drawing2D.LinearGradientMode.Vertical), e.Bounds)
-        e.GraphicsCache.FillRectangle(New Drawing2D.LinearGradientBrush(e.Bounds, b1col, t1col, Drawing2D.LinearGradientMode.Vertical), newbounds)
+        Using gb As New Drawing2D.LinearGradientBrush(e.Bounds, b1col, t1col, Drawing2D.LinearGradientMode.Vertical)
+            e.GraphicsCache.FillRectangle(gb, e.Bounds)
+            e.GraphicsCache.FillRectangle(gb, newbounds)
+        End Using
 
         ' A premium shown as "0.00" is replaced by the warning image, 16 by 16 and centered. A
         ' 120×30 cell at (0,0) puts it at (52,7).
@@ -605,6 +607,8 @@ Partial Public Class Quote_Inputs_Universal
             e.GraphicsCache.DrawString(e.DisplayText, e.Appearance.Font, b, newbounds, e.Appearance.GetStringFormat())
 
         End If
+
+        b.Dispose()
 
         ' Suppresses the grid's default painting of the cell.
         e.Handled = True
