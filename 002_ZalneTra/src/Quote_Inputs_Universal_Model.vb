@@ -20,8 +20,8 @@ Partial Public Class Quote_Inputs_Universal
 
     ''' <summary>
     ''' Writes the pivot grid to a temporary .xlsx file and opens that file with whatever
-    ''' application the shell has registered for the extension. Any failure in either step is caught
-    ''' and ignored, so the user gets no message when nothing opens.
+    ''' application the shell has registered for the extension. A failure in either step is caught
+    ''' and reported to the user in a message box.
     ''' </summary>
     Private Sub launchExcelWithGridData()
         Dim fName As String
@@ -36,11 +36,11 @@ Partial Public Class Quote_Inputs_Universal
 
         '''' to xlsx
         Try
-            ' If the export throws, the launch below is still tried. With no file at that path,
-            ' Process.Start throws and that error is swallowed too.
+            ' If the export throws, the user is told and the launch below is skipped.
             PivotGridControl1.ExportToXlsx(fName)
         Catch ex As Exception
-
+            MsgBox("The grid could not be exported." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
+            Exit Sub
         End Try
 
 
@@ -54,7 +54,7 @@ Partial Public Class Quote_Inputs_Universal
             Process.Start(oProcessInfo)
 
         Catch ex As Exception
-
+            MsgBox("The exported file could not be opened." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
         Finally
             oProcessInfo = Nothing
         End Try
