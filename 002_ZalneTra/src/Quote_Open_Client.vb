@@ -114,14 +114,20 @@ Public Class Quote_Open_Client
             Dim DirArray() As IO.DirectoryInfo = ClientDirectoryInfo.GetDirectories()
 
             For Each DirObject As IO.DirectoryInfo In DirArray
-                Dim FileCol() As IO.FileInfo = DirObject.GetFiles("*.MCSQUOTE")
+                Dim FileCol() As IO.FileInfo
+                Try
+                    FileCol = DirObject.GetFiles("*.MCSQUOTE")
+                Catch exFiles As Exception
+                    FileCol = New IO.FileInfo() {}
+                End Try
 
                 ' Modified shows the folder's own write time when it holds no *.MCSQUOTE files.
-                ' Otherwise this loop leaves the write time of the last such file in the order
-                ' GetFiles returned them.
+                ' Otherwise this loop leaves the latest write time among those files.
                 Dim MostRecentTime As DateTime = DirObject.LastWriteTime
                 For Each FileObject As IO.FileInfo In FileCol
-                    MostRecentTime = FileObject.LastWriteTime
+                    If FileObject Is FileCol(0) OrElse FileObject.LastWriteTime > MostRecentTime Then
+                        MostRecentTime = FileObject.LastWriteTime
+                    End If
                 Next
 
                 ' Node1 stays Nothing, so every client is a top-level node. The array fills the
@@ -343,6 +349,9 @@ Public Class Quote_Open_Client
     Private Sub ClientNameTreeList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientNameTreeList.DoubleClick
         ' A double-click on a client accepts the dialog with the same OK result as the OK button;
         ' the caller then reads AgentFileAs and FileAs.
+        If ClientNameTreeList.FocusedNode Is Nothing Then
+            Exit Sub
+        End If
         Me.DialogResult = DialogResult.OK
         Me.Close()
     End Sub
