@@ -209,6 +209,7 @@ Public Class Quote_Print_Dialog
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             pApplicationDefaultSettings.RemoveDarkReportBanners = dlg.chkRemoveDarkReportBanners.Checked
         End If
+        dlg.Dispose()
         dlg = Nothing
     End Sub
 
