@@ -78,8 +78,8 @@ Public Class Quote_Save_Client
 
         ' Setting these texts raises the edit handlers, which copy them back into the fields and
         ' recompute; the last ParseNames then refreshes the path from the final state.
-        cFullName.Text = pClientFullname
         sFullName.Text = pSpouseFullname
+        cFullName.Text = pClientFullname
         ParseNames()
     End Sub
 
