@@ -73,7 +73,7 @@ Module Quote_Utilities
     ''' Copies the resource to disk; the name is prefixed with "ZalneTra." because manifest resource
     ''' names carry that namespace. VB array bounds are inclusive, so the buffer holds 32769 bytes:
     ''' a 70000-byte resource is read as 32769, 32769 and 4462 bytes, then a zero read ends the
-    ''' loop. A missing resource gives Nothing, the next Read throws, and the error is swallowed.
+    ''' loop. A missing resource gives Nothing, the next Read throws, and the error goes to the caller.
     ''' </summary>
     Friend Sub CreateFileResource(ByVal resourcename As String, ByVal filename As String)
         Dim iBytesWritten As Integer
@@ -92,8 +92,9 @@ Module Quote_Utilities
             Loop
             instream.Close()
             outinfo.Close()
-        Catch ex As Exception
         Finally
+            If instream IsNot Nothing Then instream.Close()
+            If outinfo IsNot Nothing Then outinfo.Close()
             instream = Nothing
             outinfo = Nothing
             ass = Nothing
