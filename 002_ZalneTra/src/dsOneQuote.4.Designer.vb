@@ -558,6 +558,7 @@ Partial Public Class dsOneQuote
             Me.columnclient_2_spouse_shared.DefaultValue = "No"
             Me.columnclient_2_spouse_security.DefaultValue = "No"
             Me.columnclient_2_spouse_waiver.DefaultValue = "No"
+            Me.columnclient_2_spouse_survivorship.DefaultValue = "No"
             Me.columnclient_2_rate_guarantee.DefaultValue = "No"
             Me.columnclient_2_restoration.DefaultValue = "No"
             Me.columnclient_2_return_of_premium.DefaultValue = "No"
