@@ -149,11 +149,12 @@ Partial Module generateIllustrations
             Loop
             ' balanceMMB holds the remainder of the window's lower MLB end, not of an MMB. If the
             ' input MLB is off the 25000 grid but the window start is on it, the window moves half
-            ' a step down. For example, Mlb 162500 moves a 100000 start to 87500. The shift is
+            ' a step down, unless that would put the start below the minimum MLB. For example,
+            ' Mlb 162500 moves a 100000 start to 87500. The shift is
             ' skipped when input.Mlb equals MoORateEngine.Enums.Mlb.Other.
             Math.DivRem(CLng(input.Mlb), CLng(incrementMLB), balanceMLB)
             Math.DivRem(CLng(currentpointMLB), CLng(incrementMLB), balanceMMB)
-            If balanceMLB <> 0 And balanceMMB = 0 And input.Mlb <> MoORateEngine.Enums.Mlb.Other Then
+            If balanceMLB <> 0 And balanceMMB = 0 And input.Mlb <> MoORateEngine.Enums.Mlb.Other And currentpointMLB - incrementMLB / 2 >= startMLB Then
                 currentpointMLB -= incrementMLB / 2
                 currentpointMLB2 -= incrementMLB / 2
             End If
