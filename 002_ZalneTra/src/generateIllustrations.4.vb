@@ -287,7 +287,12 @@ Partial Module generateIllustrations
                 ' Takes the last three characters of the quoted Inflation enum name as a number,
                 ' divides by 100 and adds "%". For example, a name ending in "250" gives "2.5%".
                 ' The enum name must end in three digits for the implicit conversion to succeed.
-                nrow("inflation") = (Right(Input.Inflation.ToString(), 3) / 100) & "%"
+                ' When the quoted Inflation is None the cell is left blank.
+                If Input.Inflation = MoORateEngine.Enums.Inflation.None Then
+                    nrow("inflation") = ""
+                Else
+                    nrow("inflation") = (Right(Input.Inflation.ToString(), 3) / 100) & "%"
+                End If
                 Input.Copy(newInput)
                 ' Here only an exact zero total becomes N/A. The other builders test the formatted
                 ' "0.00" text instead.
