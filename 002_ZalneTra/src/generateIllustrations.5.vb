@@ -735,8 +735,8 @@ Partial Module generateIllustrations
                 End If
 
                 newRow("rate_class_b_header") = "Rate Classification: " & getrateclass(input.Rateclass)
-                input.Copy(input2)
             End If
+            input.Copy(input2)
 
             ' Sort key for the report. An added offset such as 7 falls between 5 and 10.
             newRow("theorder") = yrs
