@@ -679,6 +679,7 @@ Partial Module generateIllustrations
     ''' </summary>
     Public Function getinflationpercent(ByVal inf As Enums.Inflation) As Decimal
         'This function gets inflation percent
+        If inf = Enums.Inflation.None Then Return 0D
         If (CDec(Right(inf.ToString, 3))) > 0 Then
             Return CDec(Right(inf.ToString, 3))/10000
         End If
