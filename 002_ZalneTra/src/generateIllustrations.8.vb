@@ -129,10 +129,9 @@ Partial Module generateIllustrations
         backup = Nothing
     End Function
     Public Function getgroupfactor(input As MoORateEngine.Inputs) As Decimal
-        ' This returns 0.05 when either association or common employer is Percent5. With common
-        ' employer alone, the same 5% can therefore count in both the group and the commonemployer
-        ' shares.
-        If input.AssociationDiscount = Enums.AssociationDiscount.Percent5 Or input.CommonEmployerDiscount = Enums.CommonEmployerDiscount.Percent5 Then
+        ' This returns 0.05 when association is Percent5. The common employer discount has its own
+        ' factor in getcommonemployerdiscountfactor.
+        If input.AssociationDiscount = Enums.AssociationDiscount.Percent5 Then
             Return 0.05D
         Else
             Return 0
@@ -193,11 +192,11 @@ Partial Module generateIllustrations
         Dim neg As Decimal
         If d < 0 Then
             neg = -1
-            d = CDec(CDbl(d) * -1.0)
+            d = d * -1D
         Else
             neg = 1
         End If
-        d = CDec(Int((CDbl(d) * 100.0) + 0.5) / 100.0)
+        d = Int((d * 100D) + 0.5D) / 100D
         Return (d * neg)
     End Function
 End Module
