@@ -363,10 +363,12 @@ Partial Module generateIllustrations
             report = "INFPRO" And _
             input.Product = Enums.Product.Custom Then
             ' Connecticut Custom projections are rebuilt with the same five-entry windows as the
-            ' ALTINF branch instead of the eight term-based entries. input still carries the term
-            ' and option set by the Custom INFPRO branch above, while the added offsets come from
+            ' ALTINF branch instead of the eight term-based entries. input's term and option are
+            ' first set back to the starting ones from input_copy, and the added offsets come from
             ' input_copy.
             InfColl.Clear()
+            input.InflationTerm = input_copy.InflationTerm
+            input.InflationOption = input_copy.InflationOption
 
             ' A chosen inflation gets the five-entry window around it; with none chosen, a fixed
             ' lifetime list follows.
