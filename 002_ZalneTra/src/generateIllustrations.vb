@@ -58,7 +58,7 @@ Partial Module generateIllustrations
 
             If qt.showWatermark Then
                 report.Watermark.Text = "NOT APPROVED FOR USE"
-            Else
+            ElseIf nQuote = 0 Then
                 report.Watermark.Text = ""
             End If
 
@@ -79,7 +79,7 @@ Partial Module generateIllustrations
             report.Bands.Add(newGroupBand1)
             Dim newGroupBand4 As GroupFooterBand = New GroupFooterBand()
             newGroupBand4.Name = "groupfooter" & nQuote
-            newGroupBand1.Level = nQuote
+            newGroupBand4.Level = nQuote
             ' Every quote's footer after the first starts on a new page.
             newGroupBand4.PageBreak = PageBreak.BeforeBandExceptFirstEntry
             report.Bands.Add(newGroupBand4)
@@ -190,7 +190,7 @@ Partial Module generateIllustrations
             createData_MainReport(ds, qt, tq)
             createReport_Main(intIllustration, ds, qt, Nothing)
 
-            intIllustration.Watermark.Text = "NOT APPROVED FOR USE"
+            intIllustration.Watermark.Text = If(qt.showWatermark, "NOT APPROVED FOR USE", "")
             intIllustration.CreateDocument()
 
             reportList.Add(intIllustration)
