@@ -21,6 +21,13 @@ Public Class report_alternate_inflation
     Private Sub Detail_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
 
 
+        Me.premium1.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium2.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium3.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium4.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium5.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.premium6.Borders = DevExpress.XtraPrinting.BorderSide.None
+
         ' CInt throws on DBNull or non-numeric text. For example, a value of 3 outlines premium3,
         ' the column at x=436 under headerElim3.
         Select Case CInt(GetCurrentColumnValue("same_as_quote"))
