@@ -148,6 +148,7 @@ Partial Public Class Mainform
                 End If
             End If
         Catch ex As Exception
+            If txtReader IsNot Nothing Then txtReader.Close()
             MsgBox("An error occurred while opening.  " & _
            "Please make sure you have permission to read from the " & _
            "folder/file """ & filename & _
@@ -235,6 +236,7 @@ Partial Public Class Mainform
                     AgentLicenseNumberTextbox.Text = AgentPhonenumberAndLicense.LicenseNumber
 
                 Catch ex As Exception
+                    If txtReader IsNot Nothing Then txtReader.Close()
                 End Try
 
 
@@ -329,6 +331,7 @@ Partial Public Class Mainform
                     txtReader = Nothing
                     xs = Nothing
                 Catch ex As Exception
+                    If txtReader IsNot Nothing Then txtReader.Close()
                 End Try
 
             End If
@@ -410,6 +413,7 @@ Partial Public Class Mainform
             cd = Nothing
 
         Catch ex As Exception
+            If txtReader IsNot Nothing Then txtReader.Close()
         End Try
         Return s
     End Function
