@@ -433,8 +433,7 @@ Partial Public Class MmbPicker
 
     ''' <summary>
     ''' Exports GridView1 to a temporary .xls path and opens it with the file's associated
-    ''' application. Errors from the export and the launch are caught and dropped, so nothing is
-    ''' reported to the user.
+    ''' application. Errors from the export and the launch are caught and reported to the user.
     ''' </summary>
     Private Sub launchExcelWithGridData()
         Dim path As String = System.IO.Path.GetTempFileName()
@@ -446,6 +445,8 @@ Partial Public Class MmbPicker
         Try
             GridView1.ExportToXls(path)
         Catch ex As Exception
+            MsgBox("The grid could not be exported." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
+            Exit Sub
         End Try
         Try
             p = New System.Diagnostics.ProcessStartInfo
@@ -455,7 +456,7 @@ Partial Public Class MmbPicker
             p.UseShellExecute = True
             System.Diagnostics.Process.Start(p)
         Catch ex As Exception
-
+            MsgBox("The exported file could not be opened." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
         Finally
             p = Nothing
         End Try

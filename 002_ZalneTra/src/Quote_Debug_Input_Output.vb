@@ -152,16 +152,18 @@ Public Class Quote_Debug_Input_Output
             exOptions.TextExportMode = DevExpress.XtraPrinting.TextExportMode.Value
             DebugInputOutputGrid.ExportToXls(filename, exOptions)
         Catch ex As Exception
+            MsgBox("The grid could not be exported." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
+            Exit Sub
         End Try
 
         Dim startInfo As System.Diagnostics.ProcessStartInfo
         Try
             startInfo = New System.Diagnostics.ProcessStartInfo
-            ' The launch runs even if the export threw.
             startInfo.FileName = filename
             startInfo.UseShellExecute = True
             System.Diagnostics.Process.Start(startInfo)
         Catch ex As Exception
+            MsgBox("The exported file could not be opened." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
         Finally
             startInfo = Nothing
         End Try

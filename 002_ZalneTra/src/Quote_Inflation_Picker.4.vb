@@ -533,11 +533,12 @@ Partial Public Class Quote_Inflation_Picker
         Dim tempFileName As String = System.IO.Path.GetTempFileName
         tempFileName = tempFileName & ".xls"
 
-        ' A failed export is swallowed and the launch is still attempted.
+        ' A failed export is reported and the launch is skipped.
         Try
             sender.ExportToXls(tempFileName)
         Catch ex As Exception
-
+            MsgBox("The grid could not be exported." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
+            Exit Sub
         End Try
 
         Try
@@ -547,6 +548,7 @@ Partial Public Class Quote_Inflation_Picker
             psi.UseShellExecute = True
             System.Diagnostics.Process.Start(psi)
         Catch ex As Exception
+            MsgBox("The exported file could not be opened." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "ElbeVia® Solutions")
         End Try
 
     End Sub
