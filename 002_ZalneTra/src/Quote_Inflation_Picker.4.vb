@@ -528,9 +528,10 @@ Partial Public Class Quote_Inflation_Picker
     ''' whatever program is associated with that extension starts.
     ''' </summary>
     Private Sub launchExcelWithGridData(sender As DevExpress.XtraGrid.GridControl)
-        ' GetTempFileName creates an empty file, but the export goes to a different path, the same
-        ' name plus .xls.
+        ' GetTempFileName creates an empty file, deleted here, and the export goes to a different
+        ' path, the same name plus .xls.
         Dim tempFileName As String = System.IO.Path.GetTempFileName
+        System.IO.File.Delete(tempFileName)
         tempFileName = tempFileName & ".xls"
 
         ' A failed export is reported and the launch is skipped.

@@ -27,10 +27,10 @@ Partial Public Class Quote_Inputs_Universal
         Dim fName As String
         Dim oProcessInfo As ProcessStartInfo
 
-        ' Path.GetTempFileName creates an empty .tmp file on disk. Appending ".xlsx" gives a
-        ' second path next to it, so the export never overwrites that .tmp file, and neither file
-        ' is deleted here.
+        ' Path.GetTempFileName creates an empty .tmp file on disk, which is deleted here.
+        ' Appending ".xlsx" gives a second path next to it for the export.
         fName = Path.GetTempFileName
+        File.Delete(fName)
         fName = fName & ".xlsx"
 
 
