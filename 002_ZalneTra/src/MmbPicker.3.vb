@@ -507,10 +507,17 @@ Partial Public Class MmbPicker
         Dim p As New Drawing.Drawing2D.GraphicsPath()
         p.AddEllipse(Me.ClientRectangle)
         Dim c As New Drawing.Drawing2D.PathGradientBrush(p) With {.SurroundColors = New Drawing.Color() {c1}, .CenterColor = c2}
-        g.FillRectangle(New Drawing.SolidBrush(c1), 0, 0, Me.Width, Me.Height)
+        Using b As New Drawing.SolidBrush(c1)
+            g.FillRectangle(b, 0, 0, Me.Width, Me.Height)
+        End Using
         g.FillRectangle(c, Me.ClientRectangle)
+        g.Dispose()
+        c.Dispose()
+        p.Dispose()
 
+        Dim old As Image = Me.BackgroundImage
         Me.BackgroundImage = myImage
+        If old IsNot Nothing Then old.Dispose()
 
     End Sub
 
