@@ -61,7 +61,7 @@ Partial Class Quote_Inputs_Universal
         Me.sBenefitPeriodYears6.Properties.CheckStyle = CType(-1, DevExpress.XtraEditors.Controls.CheckStyles)
         Me.sBenefitPeriodYears6.Properties.RadioGroupIndex = 2
         Me.sBenefitPeriodYears6.Size = New System.Drawing.Size(19, 19)
-        Me.sBenefitPeriodYears6.TabIndex = Maxage
+        Me.sBenefitPeriodYears6.TabIndex = 79
         Me.sBenefitPeriodYears6.TabStop = False
         Me.sBenefitPeriodYears4.Location = New System.Drawing.Point(87, 58)
         Me.sBenefitPeriodYears4.Name = "sBenefitPeriodYears4"

@@ -414,7 +414,7 @@ Partial Class Quote_Inputs_Universal
         Me.tSavedLabel.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.tSavedLabel.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.tSavedLabel.Appearance.ForeColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(120, Byte), Integer), CType(CType(120, Byte), Integer))
-        Me.tSavedLabel.Location = New System.Drawing.Point(37, Maxage)
+        Me.tSavedLabel.Location = New System.Drawing.Point(37, 79)
         Me.tSavedLabel.Name = "tSavedLabel"
         Me.tSavedLabel.Size = New System.Drawing.Size(263, 13)
         Me.tSavedLabel.TabIndex = 217

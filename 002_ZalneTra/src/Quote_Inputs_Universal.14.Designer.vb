@@ -492,7 +492,7 @@ Partial Class Quote_Inputs_Universal
         'sSexFemale
         '
         Me.sSexFemale.EditValue = True
-        Me.sSexFemale.Location = New System.Drawing.Point(Me.Maxage, 40)
+        Me.sSexFemale.Location = New System.Drawing.Point(79, 40)
         Me.sSexFemale.Name = "sSexFemale"
         Me.sSexFemale.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.sSexFemale.Properties.Appearance.Options.UseBackColor = True
@@ -517,7 +517,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sSexMale
         '
-        Me.sSexMale.Location = New System.Drawing.Point(Me.Maxage, 25)
+        Me.sSexMale.Location = New System.Drawing.Point(79, 25)
         Me.sSexMale.Name = "sSexMale"
         Me.sSexMale.Properties.Appearance.BackColor = System.Drawing.Color.Yellow
         Me.sSexMale.Properties.Appearance.Options.UseBackColor = True
