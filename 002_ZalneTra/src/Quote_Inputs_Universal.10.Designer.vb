@@ -125,7 +125,7 @@ Partial Class Quote_Inputs_Universal
         'sElimDays0
         '
         Me.sElimDays0.EditValue = True
-        Me.sElimDays0.Location = New System.Drawing.Point(MMBINC, 25)
+        Me.sElimDays0.Location = New System.Drawing.Point(100, 25)
         Me.sElimDays0.Margin = New System.Windows.Forms.Padding(0)
         Me.sElimDays0.Name = "sElimDays0"
         Me.sElimDays0.Properties.Appearance.BackColor = System.Drawing.Color.Yellow
@@ -151,7 +151,7 @@ Partial Class Quote_Inputs_Universal
         '
         'cElimDays365
         '
-        Me.cElimDays365.Location = New System.Drawing.Point(83, MMBINC)
+        Me.cElimDays365.Location = New System.Drawing.Point(83, 100)
         Me.cElimDays365.Margin = New System.Windows.Forms.Padding(0)
         Me.cElimDays365.Name = "cElimDays365"
         Me.cElimDays365.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -199,7 +199,7 @@ Partial Class Quote_Inputs_Universal
         Me.cElimDays90.Properties.CheckStyle = CType(-1, DevExpress.XtraEditors.Controls.CheckStyles)
         Me.cElimDays90.Properties.RadioGroupIndex = 1
         Me.cElimDays90.Size = New System.Drawing.Size(19, 19)
-        Me.cElimDays90.TabIndex = MMBCOUNT
+        Me.cElimDays90.TabIndex = 86
         Me.cElimDays90.TabStop = False
         '
         'cElimDays60
@@ -232,7 +232,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sElimDays365
         '
-        Me.sElimDays365.Location = New System.Drawing.Point(MMBINC, MMBINC)
+        Me.sElimDays365.Location = New System.Drawing.Point(100, 100)
         Me.sElimDays365.Margin = New System.Windows.Forms.Padding(0)
         Me.sElimDays365.Name = "sElimDays365"
         Me.sElimDays365.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -251,7 +251,7 @@ Partial Class Quote_Inputs_Universal
         Me.ElimDays365Label.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ElimDays365Label.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.ElimDays365Label.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
-        Me.ElimDays365Label.Location = New System.Drawing.Point(1, MMBINC)
+        Me.ElimDays365Label.Location = New System.Drawing.Point(1, 100)
         Me.ElimDays365Label.Name = "ElimDays365Label"
         Me.ElimDays365Label.Size = New System.Drawing.Size(82, 19)
         Me.ElimDays365Label.TabIndex = 253
@@ -259,7 +259,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sElimDays180
         '
-        Me.sElimDays180.Location = New System.Drawing.Point(MMBINC, 85)
+        Me.sElimDays180.Location = New System.Drawing.Point(100, 85)
         Me.sElimDays180.Margin = New System.Windows.Forms.Padding(0)
         Me.sElimDays180.Name = "sElimDays180"
         Me.sElimDays180.Properties.AutoHeight = False
@@ -284,7 +284,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sElimDays90
         '
-        Me.sElimDays90.Location = New System.Drawing.Point(MMBINC, 70)
+        Me.sElimDays90.Location = New System.Drawing.Point(100, 70)
         Me.sElimDays90.Margin = New System.Windows.Forms.Padding(0)
         Me.sElimDays90.Name = "sElimDays90"
         Me.sElimDays90.Properties.AutoHeight = False
@@ -309,7 +309,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sElimDays60
         '
-        Me.sElimDays60.Location = New System.Drawing.Point(MMBINC, 55)
+        Me.sElimDays60.Location = New System.Drawing.Point(100, 55)
         Me.sElimDays60.Margin = New System.Windows.Forms.Padding(0)
         Me.sElimDays60.Name = "sElimDays60"
         Me.sElimDays60.Properties.AutoHeight = False
@@ -334,7 +334,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sElimDays30
         '
-        Me.sElimDays30.Location = New System.Drawing.Point(MMBINC, 40)
+        Me.sElimDays30.Location = New System.Drawing.Point(100, 40)
         Me.sElimDays30.Margin = New System.Windows.Forms.Padding(0)
         Me.sElimDays30.Name = "sElimDays30"
         Me.sElimDays30.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -413,7 +413,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sHhcElimWaiver
         '
-        Me.sHhcElimWaiver.Location = New System.Drawing.Point(MMBINC, 140)
+        Me.sHhcElimWaiver.Location = New System.Drawing.Point(100, 140)
         Me.sHhcElimWaiver.Name = "sHhcElimWaiver"
         Me.sHhcElimWaiver.Properties.Appearance.BackColor = System.Drawing.Color.Yellow
         Me.sHhcElimWaiver.Properties.Appearance.Options.UseBackColor = True
@@ -451,7 +451,7 @@ Partial Class Quote_Inputs_Universal
         '
         Me.sZeroDayAlways.EditValue = True
         Me.sZeroDayAlways.Enabled = False
-        Me.sZeroDayAlways.Location = New System.Drawing.Point(MMBINC, 140)
+        Me.sZeroDayAlways.Location = New System.Drawing.Point(100, 140)
         Me.sZeroDayAlways.Name = "sZeroDayAlways"
         Me.sZeroDayAlways.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.sZeroDayAlways.Properties.Appearance.Options.UseBackColor = True

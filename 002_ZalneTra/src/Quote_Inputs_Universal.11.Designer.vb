@@ -194,7 +194,7 @@ Partial Class Quote_Inputs_Universal
         Me.MaximumBenefitsMmbLabel.TabIndex = 252
         Me.MaximumBenefitsMmbLabel.Text = "Monthly Benefit"
         Me.cMmbImage.EditValue = CType(resources.GetObject("cMmbImage.EditValue"), Object)
-        Me.cMmbImage.Location = New System.Drawing.Point(MMBINC, 40)
+        Me.cMmbImage.Location = New System.Drawing.Point(100, 40)
         Me.cMmbImage.Name = "cMmbImage"
         Me.cMmbImage.Properties.AllowFocused = False
         Me.cMmbImage.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -205,7 +205,7 @@ Partial Class Quote_Inputs_Universal
         Me.cMmbImage.TabIndex = 0
         Me.cMmbImage.Tag = "0"
         Me.sMmbImage.EditValue = CType(resources.GetObject("sMmbImage.EditValue"), Object)
-        Me.sMmbImage.Location = New System.Drawing.Point(MMBINC, 65)
+        Me.sMmbImage.Location = New System.Drawing.Point(100, 65)
         Me.sMmbImage.Name = "sMmbImage"
         Me.sMmbImage.Properties.AllowFocused = False
         Me.sMmbImage.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -226,7 +226,7 @@ Partial Class Quote_Inputs_Universal
         Me.tMmbLabel.TabIndex = 259
         Me.tMmbLabel.Text = "$88,888"
         Me.tMmbImage.EditValue = CType(resources.GetObject("tMmbImage.EditValue"), Object)
-        Me.tMmbImage.Location = New System.Drawing.Point(MMBINC, 93)
+        Me.tMmbImage.Location = New System.Drawing.Point(100, 93)
         Me.tMmbImage.Name = "tMmbImage"
         Me.tMmbImage.Properties.AllowFocused = False
         Me.tMmbImage.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
@@ -253,7 +253,7 @@ Partial Class Quote_Inputs_Universal
         Me.PolicyMaximumsPanel.Location = New System.Drawing.Point(648, 22)
         Me.PolicyMaximumsPanel.LookAndFeel.SkinName = "Black"
         Me.PolicyMaximumsPanel.Name = "PolicyMaximumsPanel"
-        Me.PolicyMaximumsPanel.Size = New System.Drawing.Size(MMBINC, 135)
+        Me.PolicyMaximumsPanel.Size = New System.Drawing.Size(100, 135)
         Me.PolicyMaximumsPanel.TabIndex = 278
         Me.cPolicyMaxLabel.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cPolicyMaxLabel.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -273,7 +273,7 @@ Partial Class Quote_Inputs_Universal
         Me.PolicyMaxDivider.Appearance.Options.UseBorderColor = True
         Me.PolicyMaxDivider.Appearance.Options.UseForeColor = True
         Me.PolicyMaxDivider.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Simple
-        Me.PolicyMaxDivider.Location = New System.Drawing.Point(3, MLBCOUNT)
+        Me.PolicyMaxDivider.Location = New System.Drawing.Point(3, 91)
         Me.PolicyMaxDivider.Name = "PolicyMaxDivider"
         Me.PolicyMaxDivider.Size = New System.Drawing.Size(94, 3)
         Me.PolicyMaxDivider.TabIndex = 274
@@ -282,7 +282,7 @@ Partial Class Quote_Inputs_Universal
         Me.PanelControl5.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelControl5.Location = New System.Drawing.Point(0, 0)
         Me.PanelControl5.Name = "PanelControl5"
-        Me.PanelControl5.Size = New System.Drawing.Size(MMBINC, 25)
+        Me.PanelControl5.Size = New System.Drawing.Size(100, 25)
         Me.PanelControl5.TabIndex = 280
         Me.PolicyMaxLabel.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.PolicyMaxLabel.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -291,7 +291,7 @@ Partial Class Quote_Inputs_Universal
         Me.PolicyMaxLabel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.PolicyMaxLabel.Location = New System.Drawing.Point(0, 0)
         Me.PolicyMaxLabel.Name = "PolicyMaxLabel"
-        Me.PolicyMaxLabel.Size = New System.Drawing.Size(MMBINC, 25)
+        Me.PolicyMaxLabel.Size = New System.Drawing.Size(100, 25)
         Me.PolicyMaxLabel.TabIndex = 277
         Me.PolicyMaxLabel.Text = "Policy Limit"
         Me.sPolicyMaxLabel.Appearance.BackColor = System.Drawing.Color.Transparent

@@ -117,7 +117,7 @@ Partial Class Quote_Inputs_Universal
         Me.State.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.State.Properties.AppearanceDropDown.Options.UseFont = True
         Me.State.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.State.Properties.DropDownRows = MMBINC
+        Me.State.Properties.DropDownRows = 100
         Me.State.Properties.HighlightedItemStyle = DevExpress.XtraEditors.HighlightStyle.Skinned
         Me.State.Properties.Items.AddRange(New Object() {""})
         Me.State.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor

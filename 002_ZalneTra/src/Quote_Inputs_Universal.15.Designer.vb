@@ -261,7 +261,7 @@ Partial Class Quote_Inputs_Universal
         Me.cInflationTermYears10.Properties.CheckStyle = CType(-1, DevExpress.XtraEditors.Controls.CheckStyles)
         Me.cInflationTermYears10.Properties.RadioGroupIndex = 1
         Me.cInflationTermYears10.Size = New System.Drawing.Size(19, 19)
-        Me.cInflationTermYears10.TabIndex = MMBCOUNT
+        Me.cInflationTermYears10.TabIndex = 86
         Me.cInflationTermYears10.TabStop = False
         '
         'inflationTermYears10Label

@@ -317,7 +317,7 @@ Partial Class Quote_Inputs_Universal
         Me.tTargetPanel.Controls.Add(Me.tTargetLabel)
         Me.tTargetPanel.Location = New System.Drawing.Point(8, 54)
         Me.tTargetPanel.Name = "tTargetPanel"
-        Me.tTargetPanel.Size = New System.Drawing.Size(MMBINC, 20)
+        Me.tTargetPanel.Size = New System.Drawing.Size(100, 20)
         Me.tTargetPanel.TabIndex = 281
         '
         'tTargetImage
@@ -352,7 +352,7 @@ Partial Class Quote_Inputs_Universal
         Me.sTargetPanel.Controls.Add(Me.sTargetLabel)
         Me.sTargetPanel.Location = New System.Drawing.Point(8, 28)
         Me.sTargetPanel.Name = "sTargetPanel"
-        Me.sTargetPanel.Size = New System.Drawing.Size(MMBINC, 20)
+        Me.sTargetPanel.Size = New System.Drawing.Size(100, 20)
         Me.sTargetPanel.TabIndex = 281
         '
         'sTargetImage
@@ -387,7 +387,7 @@ Partial Class Quote_Inputs_Universal
         Me.cTargetPanel.Controls.Add(Me.cTargetLabel)
         Me.cTargetPanel.Location = New System.Drawing.Point(8, 4)
         Me.cTargetPanel.Name = "cTargetPanel"
-        Me.cTargetPanel.Size = New System.Drawing.Size(MMBINC, 20)
+        Me.cTargetPanel.Size = New System.Drawing.Size(100, 20)
         Me.cTargetPanel.TabIndex = 281
         '
         'cTargetImage

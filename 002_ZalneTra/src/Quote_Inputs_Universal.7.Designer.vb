@@ -92,7 +92,7 @@ Partial Class Quote_Inputs_Universal
         Me.LpoLifetimeLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.LpoLifetimeLabel.Location = New System.Drawing.Point(2, 28)
         Me.LpoLifetimeLabel.Name = "LpoLifetimeLabel"
-        Me.LpoLifetimeLabel.Size = New System.Drawing.Size(MMBCOUNT, 19)
+        Me.LpoLifetimeLabel.Size = New System.Drawing.Size(86, 19)
         Me.LpoLifetimeLabel.TabIndex = 261
         Me.LpoLifetimeLabel.Text = "Lifetime"
         '
@@ -171,7 +171,7 @@ Partial Class Quote_Inputs_Universal
         Me.LpoSinglePayLabel.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.LpoSinglePayLabel.Location = New System.Drawing.Point(2, 88)
         Me.LpoSinglePayLabel.Name = "LpoSinglePayLabel"
-        Me.LpoSinglePayLabel.Size = New System.Drawing.Size(MMBCOUNT, 19)
+        Me.LpoSinglePayLabel.Size = New System.Drawing.Size(86, 19)
         Me.LpoSinglePayLabel.TabIndex = 265
         Me.LpoSinglePayLabel.Text = "Single Pay"
         '
@@ -196,7 +196,7 @@ Partial Class Quote_Inputs_Universal
         Me.LpoPay65Label.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.LpoPay65Label.Location = New System.Drawing.Point(2, 73)
         Me.LpoPay65Label.Name = "LpoPay65Label"
-        Me.LpoPay65Label.Size = New System.Drawing.Size(MMBCOUNT, 19)
+        Me.LpoPay65Label.Size = New System.Drawing.Size(86, 19)
         Me.LpoPay65Label.TabIndex = 264
         Me.LpoPay65Label.Text = "Pay to 65"
         '
@@ -221,7 +221,7 @@ Partial Class Quote_Inputs_Universal
         Me.LpoPay20Label.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.LpoPay20Label.Location = New System.Drawing.Point(2, 58)
         Me.LpoPay20Label.Name = "LpoPay20Label"
-        Me.LpoPay20Label.Size = New System.Drawing.Size(MMBCOUNT, 19)
+        Me.LpoPay20Label.Size = New System.Drawing.Size(86, 19)
         Me.LpoPay20Label.TabIndex = 263
         Me.LpoPay20Label.Text = "20 Pay"
         '
@@ -248,7 +248,7 @@ Partial Class Quote_Inputs_Universal
         Me.LpoPay10Label.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
         Me.LpoPay10Label.Location = New System.Drawing.Point(2, 43)
         Me.LpoPay10Label.Name = "LpoPay10Label"
-        Me.LpoPay10Label.Size = New System.Drawing.Size(MMBCOUNT, 19)
+        Me.LpoPay10Label.Size = New System.Drawing.Size(86, 19)
         Me.LpoPay10Label.TabIndex = 262
         Me.LpoPay10Label.Text = "10 Pay"
         '
@@ -322,7 +322,7 @@ Partial Class Quote_Inputs_Universal
         Me.SpouseSurvivorshipYears8Label.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SpouseSurvivorshipYears8Label.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.SpouseSurvivorshipYears8Label.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.None
-        Me.SpouseSurvivorshipYears8Label.Location = New System.Drawing.Point(1, MMBINC)
+        Me.SpouseSurvivorshipYears8Label.Location = New System.Drawing.Point(1, 100)
         Me.SpouseSurvivorshipYears8Label.Name = "SpouseSurvivorshipYears8Label"
         Me.SpouseSurvivorshipYears8Label.Size = New System.Drawing.Size(150, 19)
         Me.SpouseSurvivorshipYears8Label.TabIndex = 247
@@ -465,7 +465,7 @@ Partial Class Quote_Inputs_Universal
         '
         'cSpouseSurvivorshipYears8
         '
-        Me.cSpouseSurvivorshipYears8.Location = New System.Drawing.Point(151, MMBINC)
+        Me.cSpouseSurvivorshipYears8.Location = New System.Drawing.Point(151, 100)
         Me.cSpouseSurvivorshipYears8.Name = "cSpouseSurvivorshipYears8"
         Me.cSpouseSurvivorshipYears8.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.cSpouseSurvivorshipYears8.Properties.Appearance.Options.UseBackColor = True
@@ -602,7 +602,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sSpouseSurvivorshipYears8
         '
-        Me.sSpouseSurvivorshipYears8.Location = New System.Drawing.Point(168, MMBINC)
+        Me.sSpouseSurvivorshipYears8.Location = New System.Drawing.Point(168, 100)
         Me.sSpouseSurvivorshipYears8.Name = "sSpouseSurvivorshipYears8"
         Me.sSpouseSurvivorshipYears8.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.sSpouseSurvivorshipYears8.Properties.Appearance.Options.UseBackColor = True
