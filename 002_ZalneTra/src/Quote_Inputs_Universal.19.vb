@@ -330,11 +330,11 @@ Partial Public Class Quote_Inputs_Universal
 
     ''' <summary>
     ''' Blinks the target indicator and the amount boxes. Each tick stops the timer, sets the next
-    ''' interval to MMBINC, and restarts the timer only while targetTimerCounter is still positive.
+    ''' interval to 100 ms, and restarts the timer only while targetTimerCounter is still positive.
     ''' </summary>
     Private Sub TargetTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TargetTimer.Tick
         TargetTimer.Enabled = False
-        TargetTimer.Interval = MMBINC
+        TargetTimer.Interval = 100
         ' Int(n / 2) = n / 2 is true only for an even count. Even ticks show the controls and odd
         ' ticks hide them. For example, a count of 4 runs show, hide, show, hide and then a final
         ' show. With no target active, every tick takes the hide branch.

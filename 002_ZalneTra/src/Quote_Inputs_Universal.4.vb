@@ -451,7 +451,7 @@ Partial Public Class Quote_Inputs_Universal
         TotalField.FieldName = "Premium"
         TotalField.Name = "TotalField"
         TotalField.SummaryType = DevExpress.Data.PivotGrid.PivotSummaryType.Sum
-        TotalField.MinWidth = MMBINC
+        TotalField.MinWidth = 100
         ' "n2" gives two decimals with group separators, so 1234.5 shows as 1,234.50. The same
         ' format is set for cells, total cells, values and total values, so every premium figure
         ' looks alike.

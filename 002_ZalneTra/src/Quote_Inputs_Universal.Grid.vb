@@ -260,7 +260,7 @@ Partial Public Class Quote_Inputs_Universal
     End Sub
     ''' <summary>
     ''' Shows the given table in a grid on a modal form. After the form closes it exports the grid
-    ''' to an xls file and disposes the form. The form's top-left corner reuses MMBINC (100, 100).
+    ''' to an xls file and disposes the form. The form's top-left corner is at (100, 100).
     ''' </summary>
     Private Sub DebugShowDataInAForm(ByVal dt As DataTable)
 
@@ -271,7 +271,7 @@ Partial Public Class Quote_Inputs_Universal
         g.DataSource = dt
         g.Refresh()
 
-        f.Bounds = New Rectangle(MMBINC, MMBINC, 1280, 400)
+        f.Bounds = New Rectangle(100, 100, 1280, 400)
         f.ShowDialog()
         g.ExportToXls("C:\users\user1\desktop\pivot.xls")
         f.Dispose()
