@@ -345,27 +345,27 @@ Partial Public Class Quote_Inputs_Universal
     End Sub
     ''' <summary>
     ''' Tooltip title with today's age, the saved age and the days remaining, where days remaining
-    ''' is Minage minus the days since the last birthday.
+    ''' is 30 minus the days since the last birthday.
     ''' </summary>
     Private Function getSavedTextTitle(ByVal bday As String) As String
         Dim s30 As String = getCurrentAge30DaysAgo(bday)
         Dim scur As String = getCurrentAge(bday)
-        Dim n As Integer = Minage - daysSinceLastBirthday(bday)
+        Dim n As Integer = 30 - daysSinceLastBirthday(bday)
         Return "Today: " & scur & "   Saved: " & s30 & "   Days Left: " & n
     End Function
     ''' <summary>
     ''' Tooltip body explaining how long the saved age can still be quoted. It returns "" when n
-    ''' falls outside 0..Minage.
+    ''' falls outside 0..30.
     ''' </summary>
     Private Function getSavedText(ByVal bday As String) As String
         Dim s30 As String = getCurrentAge30DaysAgo(bday)
         Dim scur As String = getCurrentAge(bday)
-        Dim n As Integer = Minage - daysSinceLastBirthday(bday)
+        Dim n As Integer = 30 - daysSinceLastBirthday(bday)
 
         Dim savedText As String = ""
-        ' n exceeds Minage only when daysSinceLastBirthday returned -1 (no usable date), and n is
-        ' negative once the birthday is more than Minage days past.
-        If n > Minage Or n < 0 Then Return ""
+        ' n exceeds 30 only when daysSinceLastBirthday returned -1 (no usable date), and n is
+        ' negative once the birthday is more than 30 days past.
+        If n > 30 Or n < 0 Then Return ""
 
         ' 0 and 1 get their own wording ("last day", "one day left"); larger counts use the
         ' number.
