@@ -455,7 +455,7 @@ Partial Public Class Quote_Inputs_Universal
 
         For n As Integer = 0 To 1
             ui(19).Enabled(n) = pNonforfeitureSBP
-            ui(Minage).Enabled(n) = pPartnership
+            ui(30).Enabled(n) = pPartnership
             ui(24).Enabled(n) = pPsb
         Next
 

@@ -188,8 +188,7 @@ Partial Public Class Quote_Inputs_Universal
         sProducerDiscount.Visible = hide And ui(IProducerDiscount).Enabled(1)
         sAssociationDiscount.Visible = hide And ui(IAssociationDiscount).Enabled(1)
         sCommonEmployerDiscount.Visible = hide And ui(ICommonEmployerDiscount).Enabled(1)
-        ' Partnership visibility is keyed to ui(Minage), not to a partnership entry.
-        sPartnership.Visible = hide And ui(Minage).Enabled(1)
+        sPartnership.Visible = hide And ui(uiEnum.Partnership).Enabled(1)
 
         sYears.Visible = hide
 
