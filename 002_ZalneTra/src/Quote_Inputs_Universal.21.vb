@@ -305,7 +305,7 @@ Partial Public Class Quote_Inputs_Universal
             mytest = fakeMmb
         Else
             fakeMmb = q(i).Mmb
-            fakeMlb = column * MLBMIN + (row - 1) * MLBINC
+            fakeMlb = column * 50000 + (row - 1) * MLBINC
             mytest = fakeMlb
         End If
 
