@@ -207,8 +207,8 @@ Partial Public Class Quote_Inputs_Universal
             ' Converts the amount back to a choice index. For example, Mlb 75000 gives (75000 -
             ' 50000) / 5000 = 5 and Mmb 2000 gives (2000 - 1500) / 100 = 5. CInt rounds a result
             ' that falls between two indexes to the nearest whole number.
-            Case uiEnum.Mlb : Return CInt((inp.Mlb - 50000) / 5000)
-            Case uiEnum.Mmb : Return CInt((inp.Mmb - 1500) / 100)
+            Case uiEnum.Mlb : Return CInt((inp.Mlb - MLBMIN) / MLBINC)
+            Case uiEnum.Mmb : Return CInt((inp.Mmb - MMBMIN) / MMBINC)
             Case uiEnum.Mode : Return inp.Mode
             Case uiEnum.Nfo : Return inp.Nfo
             Case uiEnum.Partnership : Return inp.Partnership
