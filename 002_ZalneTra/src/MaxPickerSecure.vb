@@ -489,7 +489,7 @@ Public Class MaxPickerSecure
         ' selection as it is.
         newBp = (p.Height - (e.Y + borderheight + 8)) / (cellheight + lineheight)
         'Flip the flag.
-        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= 3 Then
+        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= BPMAXINDEX Then
             mMmbIndex = newMmb
             mBpIndex = newBp
             mMmb = mmbValues(newMmb)
@@ -563,7 +563,7 @@ Public Class MaxPickerSecure
             Return
         End If
         'Flip the flag.
-        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= 3 Then
+        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= BPMAXINDEX Then
             mMmbIndex = newMmb
             mBpIndex = newBp
             mMmb = mmbValues(newMmb)
@@ -999,7 +999,7 @@ Public Class MaxPickerSecure
             Return
         End If
         'Make the change and flip the flag.
-        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= 3 Then
+        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= BPMAXINDEX Then
             mBpIndex = newBp
             mBp = bpValues(newBp)
             ' MCB does not depend on BP; it is recomputed so every path that changes the plan
@@ -1032,7 +1032,7 @@ Public Class MaxPickerSecure
             Return
         End If
         'Make the change and flip the flag.
-        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= 3 Then
+        If newMmb >= 0 And newMmb <= MMBMAXINDEX And newBp >= 0 And newBp <= BPMAXINDEX Then
             mMmbIndex = newMmb
             mMmb = mmbValues(newMmb)
             mMcb = getCashAmount(mMmb, mCashFactor, mHhcFactor)
