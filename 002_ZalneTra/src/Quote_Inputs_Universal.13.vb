@@ -20,7 +20,6 @@ Partial Public Class Quote_Inputs_Universal
     Dim ok As Boolean
     Dim rowheight As Int32 = 17 * DPIY
 
-    ' #2106
     Dim visible As Boolean
     Dim sok As Boolean
     ' Sets the top for the first visible row. Secure and Secure_WISE start 10 units lower, at 31
@@ -236,7 +235,6 @@ Partial Public Class Quote_Inputs_Universal
     ' Rows start at 25 times DPIY. For Secure products ElimLabel takes that position and the rows
     ' begin at 53 times DPIY instead.
     Dim y As Int32 = 25 * DPIY
-    ' #2106
     If (q(0).Product = Enums.Product.Secure Or q(0).Product = Enums.Product.Secure_WISE) Then
       ElimLabel.Top = y
       ElimLabel.Visible = True

@@ -435,14 +435,12 @@ Partial Public Class Quote_Inputs_Universal
                             z += 1
                         End While
 
-                        'bug #134:
                         If Not filteredOut Then
                             ui(n).Choices(y).InGridNth = countvisible
                             countvisible += 1
                         End If
                         ui(n).Choices(y).InGrid = Not filteredOut
 
-                        'end bug #134
                     End If
                 Next
                 ui(n).InGridChoicesVisible = countvisible
@@ -460,7 +458,7 @@ Partial Public Class Quote_Inputs_Universal
             ui(n).InGridBaseWeight = 0
         Next
 
-        'bug #134: compute inGridBaseWeights by values in Cells collection instead
+        'compute inGridBaseWeights by values in Cells collection instead
         'of by Fields collections' order, because pivotgridfield order can change when
         'filtered-out fields are tuned off and back on.
         Dim gridcells As PivotGridCells = PivotGridControl1.Cells
@@ -486,7 +484,6 @@ Partial Public Class Quote_Inputs_Universal
             ui(mm).InGridBaseWeight = accumulator
             accumulator *= ui(mm).InGridChoicesVisible
         Next
-        'end bug #134
     End Sub
 
     ''' <summary>
