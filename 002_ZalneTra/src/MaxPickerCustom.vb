@@ -836,7 +836,7 @@ Public Class MaxPickerCustom
 
         ' The years bar clamps to THEMIN..THEMAX so that its height and its getcolor index stay
         ' within range.
-        r = CDec(mYears)
+        r = mYears
         If r > THEMAX Then
             r = THEMAX
         End If

@@ -85,7 +85,7 @@ Partial Public Class MmbPicker
             End If
             ' Repaints the old and the new chosen client cells so the selection moves on screen.
             GridView1.InvalidateRowCell(CType(cremium_selectedrow, Integer), cremium_column)
-            GridView1.InvalidateRowCell(CType(e.RowHandle, Integer), cremium_column)
+            GridView1.InvalidateRowCell(e.RowHandle, cremium_column)
             ' A left click selects the same row for both people. Any other button on these columns
             ' changes only the client.
             If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -101,7 +101,7 @@ Partial Public Class MmbPicker
                     sBenefitPeriodChosen = CType(GridView1.GetDataRow(e.RowHandle).Item("years"), MoORateEngine.Enums.BenefitPeriod)
                 End If
                 GridView1.InvalidateRowCell(CType(sremium_selectedrow, Integer), sremium_column)
-                GridView1.InvalidateRowCell(CType(e.RowHandle, Integer), sremium_column)
+                GridView1.InvalidateRowCell(e.RowHandle, sremium_column)
             End If
         ElseIf e.Column.Name = "sPremiumColumn" Then
             ' A spouse-column click leaves the client's choice untouched.
@@ -117,7 +117,7 @@ Partial Public Class MmbPicker
                 sBenefitPeriodChosen = CType(GridView1.GetDataRow(e.RowHandle).Item("years"), MoORateEngine.Enums.BenefitPeriod)
             End If
             GridView1.InvalidateRowCell(CType(sremium_selectedrow, Integer), sremium_column)
-            GridView1.InvalidateRowCell(CType(e.RowHandle, Integer), sremium_column)
+            GridView1.InvalidateRowCell(e.RowHandle, sremium_column)
         End If
         'update the summary if it is displayed
         RaiseEvent updateSummary()
