@@ -67,7 +67,7 @@ Partial Module generateIllustrations
 
         For Each y As Integer In colYears
             ' Attained age cap: an offset whose age would pass 100 adds no row.
-            If currentage + y <= 100 Then
+            If currentage + y <= MAXPROJECTAGE Then
                 Dim r As DataRow = ds.Tables("breakEven").NewRow()
                 r("header_designed_for") = header_designed_for
                 r("header_benefit_duration") = header_benefit_duration
