@@ -336,8 +336,8 @@ Partial Public Class Quote_Inputs_Universal
         ' When the benefit period is not UseMLB, any MMB of 1500 or more is shown without the
         ' years or upper-limit checks. Otherwise the amount is hidden if the MMB is outside 1500
         ' to 10000 or the years are outside THEMIN to THEMAX.
-        If Not isGreaterThan150 AndAlso fakeMmb >= 1500 Then
-        ElseIf fakeMmb < 1500 OrElse fakeMmb > 10000 OrElse years < THEMIN OrElse years > THEMAX Then
+        If Not isGreaterThan150 AndAlso fakeMmb >= MMBMIN Then
+        ElseIf fakeMmb < MMBMIN OrElse fakeMmb > MMBMAX OrElse years < THEMIN OrElse years > THEMAX Then
             GoTo hide
         End If
         ' The cache is updated only for amounts that are shown. Hidden ones reset it to -1 at
