@@ -117,7 +117,7 @@ Partial Class Quote_Inputs_Universal
         Me.State.Properties.AppearanceDropDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.State.Properties.AppearanceDropDown.Options.UseFont = True
         Me.State.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.State.Properties.DropDownRows = MMBINC
+        Me.State.Properties.DropDownRows = 100
         Me.State.Properties.HighlightedItemStyle = DevExpress.XtraEditors.HighlightStyle.Skinned
         Me.State.Properties.Items.AddRange(New Object() {""})
         Me.State.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -492,7 +492,7 @@ Partial Class Quote_Inputs_Universal
         'sSexFemale
         '
         Me.sSexFemale.EditValue = True
-        Me.sSexFemale.Location = New System.Drawing.Point(Me.Maxage, 40)
+        Me.sSexFemale.Location = New System.Drawing.Point(79, 40)
         Me.sSexFemale.Name = "sSexFemale"
         Me.sSexFemale.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.sSexFemale.Properties.Appearance.Options.UseBackColor = True
@@ -517,7 +517,7 @@ Partial Class Quote_Inputs_Universal
         '
         'sSexMale
         '
-        Me.sSexMale.Location = New System.Drawing.Point(Me.Maxage, 25)
+        Me.sSexMale.Location = New System.Drawing.Point(79, 25)
         Me.sSexMale.Name = "sSexMale"
         Me.sSexMale.Properties.Appearance.BackColor = System.Drawing.Color.Yellow
         Me.sSexMale.Properties.Appearance.Options.UseBackColor = True
