@@ -512,7 +512,6 @@ Partial Public Class Mainform
     ''' Nothing, and Enabled is switched off and back on. This leaves the box empty and enabled.
     ''' </summary>
     Friend Sub CheckAgentPhoneNumber()
-        'Temporary stopgap to fix MOS-101
         If AgentPhonenumberTextbox.Text Is Nothing _
         OrElse Trim(AgentPhonenumberTextbox.Text) = "" Then
             AgentPhonenumberTextbox.Text = ""
