@@ -90,8 +90,6 @@ Module Quote_Utilities
                 outinfo.Write(arrybuff, 0, iBytesWritten)
                 iBytesWritten = instream.Read(arrybuff, 0, arrybuff.Length)
             Loop
-            instream.Close()
-            outinfo.Close()
         Finally
             If instream IsNot Nothing Then instream.Close()
             If outinfo IsNot Nothing Then outinfo.Close()
