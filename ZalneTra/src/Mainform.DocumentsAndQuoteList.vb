@@ -22,9 +22,9 @@ Partial Public Class Mainform
     ''' <summary>
     ''' Serializes the whole ClientDocument to filename as XML, replacing any existing file.
     ''' DoEvents lets the wait cursor appear before the work starts. Errors are shown to the agent
-    ''' and not rethrown, so callers get no signal of failure.
+    ''' and not rethrown; it returns False then, so callers can tell that nothing was saved.
     ''' </summary>
-    Public Sub SaveDocument(ByVal filename As String)
+    Public Function SaveDocument(ByVal filename As String) As Boolean
         Dim txtWriter As TextWriter
         Dim xs As XmlSerializer
 
@@ -48,6 +48,7 @@ Partial Public Class Mainform
             txtWriter = Nothing
 
             xs = Nothing
+            SaveDocument = True
 
         Catch ex As Exception
             MsgBox("An error occurred while saving.  " & _
@@ -64,7 +65,7 @@ Partial Public Class Mainform
         SaveAgentPhonenumberAndLicenseNumber()
 
         Cursor = crsrHold
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Replaces the current document with the one in filename and fills in missing inflation

@@ -457,9 +457,10 @@ Partial Public Class Mainform
         qspb = Nothing
     End Sub
     ''' <summary>
-    ''' Returns Yes when a save was attempted and Cancel when the names are invalid or the user
-    ''' backs out. Callers use Cancel to abandon whatever they were about to do. The file path
-    ''' follows the same root\agent\client\client.MCSQUOTE layout that OpenDocumentDialog reads.
+    ''' Returns Yes when the document was saved and Cancel when the names are invalid, the user
+    ''' backs out or the save fails. Callers use Cancel to abandon whatever they were about to do.
+    ''' The file path follows the same root\agent\client\client.MCSQUOTE layout that
+    ''' OpenDocumentDialog reads.
     ''' </summary>
     Private Function SaveClientDialog() As DialogResult
         Dim RetValue As DialogResult = Windows.Forms.DialogResult.Cancel
@@ -503,26 +504,28 @@ Partial Public Class Mainform
                     Try
                         IO.Directory.CreateDirectory(Quotefilename)
                         Quotefilename = IO.Path.Combine(Quotefilename, cd.FileAs & ".MCSQUOTE")
-                        SaveDocument(Quotefilename)
+                        If Not SaveDocument(Quotefilename) Then Return DialogResult.Cancel
                         FakeSave()
                         ' Both dirty flags are cleared only after SaveDocument and the progress
-                        ' display finish. An exception skips these lines, leaving both flags set,
-                        ' and is swallowed here.
+                        ' display finish. A failed save or an exception skips these lines, leaving
+                        ' both flags set, and Cancel is returned.
                         cd.Dirty = False
                         Quote_Inputs_Universal.ChangedSinceLoaded = False
 
                     Catch ex As Exception
-                        ' directory was created by user?
+                        MsgBox("An error occurred while saving." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "ElbeVia" & ChrW(174) & " Solutions")
+                        RetValue = DialogResult.Cancel
                     End Try
                 Else
                     Try
                         Quotefilename = IO.Path.Combine(Quotefilename, cd.FileAs & ".MCSQUOTE")
-                        SaveDocument(Quotefilename)
+                        If Not SaveDocument(Quotefilename) Then Return DialogResult.Cancel
                         FakeSave()
                         cd.Dirty = False
                         Quote_Inputs_Universal.ChangedSinceLoaded = False
                     Catch ex As Exception
-
+                        MsgBox("An error occurred while saving." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "ElbeVia" & ChrW(174) & " Solutions")
+                        RetValue = DialogResult.Cancel
                     End Try
                 End If
             Else
@@ -542,28 +545,29 @@ Partial Public Class Mainform
                     Try
                         IO.Directory.CreateDirectory(Quotefilename)
                         Quotefilename = IO.Path.Combine(Quotefilename, cd.FileAs & ".MCSQUOTE")
-                        SaveDocument(Quotefilename)
+                        If Not SaveDocument(Quotefilename) Then Return DialogResult.Cancel
                         FakeSave()
                         cd.Dirty = False
                         Quote_Inputs_Universal.ChangedSinceLoaded = False
                     Catch ex As Exception
-                        ' directory was created by user?
+                        MsgBox("An error occurred while saving." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "ElbeVia" & ChrW(174) & " Solutions")
+                        RetValue = DialogResult.Cancel
                     End Try
                 Else
                     RetValue = DialogResult.Cancel
                 End If
             Else
-                ' Yes is set before the save attempt, so it is what the caller receives whatever
-                ' SaveDocument does.
+                ' Yes is set before the save attempt; a failed save returns Cancel instead.
                 RetValue = DialogResult.Yes
                 Try
                     Quotefilename = IO.Path.Combine(Quotefilename, cd.FileAs & ".MCSQUOTE")
-                    SaveDocument(Quotefilename)
+                    If Not SaveDocument(Quotefilename) Then Return DialogResult.Cancel
                     FakeSave()
                     cd.Dirty = False
                     Quote_Inputs_Universal.ChangedSinceLoaded = False
                 Catch ex As Exception
-
+                    MsgBox("An error occurred while saving." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "ElbeVia" & ChrW(174) & " Solutions")
+                    RetValue = DialogResult.Cancel
                 End Try
             End If
         End If

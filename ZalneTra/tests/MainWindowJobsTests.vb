@@ -119,6 +119,53 @@ Public Class MainWindowJobsTests
     End Sub
 
     <Fact>
+    Public Sub A_save_that_fails_keeps_the_client_and_is_asked_for_again_before_a_new_one()
+        Dim family = "Tst" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim agentDir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "ElbeVia Solutions", family & ", Zoe")
+        Dim errors = 0
+        ' A file where the agent's folder goes, so the folders can't be made.
+        Directory.CreateDirectory(Path.GetDirectoryName(agentDir))
+        File.WriteAllText(agentDir, "")
+        Try
+            Using f As New Mainform, t As New Timer With {.Interval = 100}
+                f.Show()
+                ' Fills in the Save Client dialog and answers Yes or OK to each message box.
+                AddHandler t.Tick, Sub()
+                                       Dim d = Application.OpenForms.OfType(Of Quote_Save_Client)().FirstOrDefault()
+                                       If d IsNot Nothing Then
+                                           d.AgentTabControl.SelectedTabPage = d.CreateNewAgent
+                                           d.aFullName.Text = "Zoe " & family
+                                           d.cFullName.Text = "John Doe"
+                                           d.DialogResult = DialogResult.OK
+                                       End If
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                           If box.Controls.OfType(Of Button)().Count() = 1 Then errors += 1
+                                           box.Controls.OfType(Of Button)().First().PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                ' First save, through the dialog: the folders can't be made.
+                ClickItem(f, "Save Client...")
+                ClickItem(f, "New Client...")
+                Assert.Equal("John Doe", f.cFullName.Text)
+                Assert.Equal(2, errors)
+                ' A save into the client's folder: the file can't be written.
+                File.Delete(agentDir)
+                Directory.CreateDirectory(Path.Combine(agentDir, "Doe, John & Jane", "Doe, John & Jane.MCSQUOTE"))
+                f.sFullName.Text = "Jane Doe"
+                ClickItem(f, "Save Client...")
+                ClickItem(f, "New Client...")
+                Assert.Equal("Jane Doe", f.sFullName.Text)
+                Assert.Equal(4, errors)
+            End Using
+        Finally
+            If File.Exists(agentDir) Then File.Delete(agentDir)
+            If Directory.Exists(agentDir) Then Directory.Delete(agentDir, True)
+            File.Delete(Path.Combine(Quote_Utilities.getUserAppDataPathWithoutVersion(), "ElbeVia Solutions.xml"))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Names_typed_are_parsed_into_display_and_file_names()
         Dim name = Path.Combine(Path.GetTempPath(), "ZalneTraTest-" & Guid.NewGuid.ToString("N") & ".MCSQUOTE")
         Using f As New Mainform
